@@ -1,0 +1,77 @@
+Partial Class Form_PRINCIPAL
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridView_PERFIS As System.Windows.Forms.DataGridView
+    Friend WithEvents Button_TIRANTE_CALCULAR As System.Windows.Forms.Button
+    Friend WithEvents ListBox_TIPO_ACOES As System.Windows.Forms.ListBox
+
+    Friend WithEvents Label_TIRANTE_NPX As System.Windows.Forms.Label
+    Friend WithEvents Label_TIRANTE_NPY As System.Windows.Forms.Label
+    Friend WithEvents TextBox_TIRANTE_NPX As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_TIRANTE_NPY As System.Windows.Forms.TextBox
+    Friend WithEvents Label_TIRANTE_D_PARAFUSO As System.Windows.Forms.Label
+    Friend WithEvents TextBox_TIRANTE_D_PARAFUSO As System.Windows.Forms.TextBox
+    Friend WithEvents Label_TIRANTE_D_FURO As System.Windows.Forms.Label
+    Friend WithEvents Label_TIRANTE_D_FURO_RESULTADO As System.Windows.Forms.Label
+    Friend WithEvents Label_Ya1 As System.Windows.Forms.Label
+    Friend WithEvents Label_Ya2 As System.Windows.Forms.Label
+    Friend WithEvents Label_TIRANTE_FU As System.Windows.Forms.Label
+    Friend WithEvents TextBox_TIRANTE_FU As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_TIRANTE_FY As System.Windows.Forms.TextBox
+    Friend WithEvents Label_TIRANTE_FY As System.Windows.Forms.Label
+    Friend WithEvents TextBox_TIRANTE_DPX As System.Windows.Forms.TextBox
+    Friend WithEvents Label_TIRANTE_DPX As System.Windows.Forms.Label
+    Friend WithEvents Label_TIRANTE_DPY As System.Windows.Forms.Label
+    Friend WithEvents TextBox_TIRANTE_DPY As System.Windows.Forms.TextBox
+    Friend WithEvents Label_TIRANTE_DPB As System.Windows.Forms.Label
+    Friend WithEvents TextBox_TIRANTE_DPB As System.Windows.Forms.TextBox
+    Friend WithEvents Label_TIRANTE_RESISTENCIA_TRACAO As System.Windows.Forms.Label
+    Friend WithEvents Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO As System.Windows.Forms.Label
+    Friend WithEvents Label_COEFICIENTE_TENSAO As System.Windows.Forms.Label
+    Friend WithEvents ListBox_COEFICIENTE_TENSAO As System.Windows.Forms.ListBox
+    Friend WithEvents Label_COMBINACAO_ACOES As System.Windows.Forms.Label
+    Friend WithEvents Label_ESCOLHA_TIPO_PERFIL_TIRANTE As System.Windows.Forms.Label
+    Friend WithEvents PerfilDataSet As Projeto.PerfilDataSet
+    Friend WithEvents PerfisBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PerfisTableAdapter As Projeto.PerfilDataSetTableAdapters.PerfisTableAdapter
+    Friend WithEvents TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_TIRANTE As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_TRELICA As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_PILAR As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_VIGA As System.Windows.Forms.TabPage
+    Friend WithEvents ComboBox_ESCOLHA_TIPO_PERFIL_TIRANTE As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_ESCOLHA_TIPO_PERFIL_TRELICA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_ESCOLHA_TIPO_PERFIL_TRELICA As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_ESCOLHA_TIPO_PERFIL_PILAR As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_ESCOLHA_TIPO_PERFIL_PILAR As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_ESCOLHA_TIPO_PERFIL_VIGA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_ESCOLHA_TIPO_PERFIL_VIGA As System.Windows.Forms.Label
+    Friend WithEvents Label_TIRANTE_RESULTADOS As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents TextBox_TIRANTE_CARGA_TRACAO As System.Windows.Forms.TextBox
+    Friend WithEvents Label_TIRANTE_CARGA_TRACAO As System.Windows.Forms.Label
+    Friend WithEvents Label_TIRANTE_TRACAO_VALIDACAO_RESULTADO As System.Windows.Forms.Label
+    Friend WithEvents TabPage_ESCORA As System.Windows.Forms.TabPage
+    Friend WithEvents ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_ESCOLHA_TIPO_PERFIL_ESCORA As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents PictureBox_PERFIL As System.Windows.Forms.PictureBox
+    Friend WithEvents RichTextBox_CALCULOS As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label_ESCOLHA_TIPO_NOME_TIRANTE As System.Windows.Forms.Label
+    Friend WithEvents TipoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NomeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MassaDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ÁreaDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BfDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TwDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TfDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ZxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ZyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class

@@ -1,0 +1,23 @@
+Public Class Form_RESUMO
+
+    Private Sub Button_CALCULOS_SALVAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CALCULOS_SALVAR.Click
+
+        Dim saveFileDialogue As New System.Windows.Forms.SaveFileDialog
+        saveFileDialogue.DefaultExt = "*.doc"
+        saveFileDialogue.Filter = "Doc Arquivos|*.doc"
+        If saveFileDialogue.ShowDialog() = DialogResult.OK And _
+        saveFileDialogue.FileName.Length > 0 Then
+            ' Writes plain text despite the .doc extension, so formatting in the box is lost.
+            Me.RichTextBox_CALCULOS.SaveFile(saveFileDialogue.FileName, System.Windows.Forms.RichTextBoxStreamType.PlainText)
+        End If
+
+
+    End Sub
+
+    Private Sub Button_CALCULOS_LIMPAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CALCULOS_LIMPAR.Click
+
+        ' ReadOnly blocks only user typing, so setting Text still clears the summary.
+        Me.RichTextBox_CALCULOS.Text = ""
+
+    End Sub
+End Class
