@@ -45,7 +45,7 @@ Partial Public Class Form_BELNETOR
 
         Dim Mpl As Double = Z * Fy
         Dim Mr As Double = W * Fy
-        Dim My As Double
+        Dim Mrd As Double
 
         Dim MplFLA As Double
         ' Web local buckling is computed for every class before classification, including slender
@@ -76,72 +76,72 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text += "======================================================" + Environment.NewLine
             If Contencao_Lateral = 1 Then
                 If MplFLA <= MplFLM Then
-                    My = MplFLA
+                    Mrd = MplFLA
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLA" + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
-                    ' Dividing by 100 turns kN.cm into kN.m for display. The returned My keeps the
+                    ' Dividing by 100 turns kN.cm into kN.m for display. The returned Mrd keeps the
                     ' undivided value.
-                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLA" + Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                    Return My
+                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    Return Mrd
                 Else
-                    My = MplFLM
+                    Mrd = MplFLM
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
-                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM" + Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                    Return My
+                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    Return Mrd
                 End If
             ElseIf Contencao_Lateral = 0 Then
 
                 ' A tie between FLA and another limit state goes to FLA because this test uses <=.
                 ' The two tests after it are strict.
                 If MplFLA <= MplFLM And MplFLA <= MplFLT Then
-                    My = MplFLA
+                    Mrd = MplFLA
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLA." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
-                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLA" + Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                    Return My
+                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    Return Mrd
                 ElseIf MplFLM < MplFLA And MplFLM < MplFLT Then
-                    My = MplFLM
+                    Mrd = MplFLM
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
-                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM" + Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                    Return My
+                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    Return Mrd
                 ElseIf MplFLT < MplFLA And MplFLT < MplFLM Then
-                    My = MplFLT
+                    Mrd = MplFLT
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLT." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
-                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLT" + Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                    Return My
+                    Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                    Return Mrd
                 End If
             End If
 
@@ -233,29 +233,29 @@ Partial Public Class Form_BELNETOR
                     If Contencao_Lateral = 1 Then
 
                         If MplFLMTracionada <= MplFLMEsbelta Then
-                            My = MplFLMTracionada
+                            Mrd = MplFLMTracionada
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Escoamento da Mesa Tracionada" + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
-                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Escoamento da Mesa Tracionada" + Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                            Return My
+                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            Return Mrd
                         Else
-                            My = MplFLMEsbelta
+                            Mrd = MplFLMEsbelta
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM Esbelta." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
-                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM Esbelta." + Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                            Return My
+                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            Return Mrd
                         End If
 
                     ElseIf Contencao_Lateral = 0 Then
@@ -263,41 +263,41 @@ Partial Public Class Form_BELNETOR
                         ' A tie between tension flange yielding and another state goes to tension
                         ' flange yielding. The later tests are strict.
                         If MplFLMTracionada <= MplFLMEsbelta And MplFLMTracionada <= MplFLTEsbelta Then
-                            My = MplFLMTracionada
+                            Mrd = MplFLMTracionada
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Escoamento da Mesa Tracionada." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
-                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Escoamento da Mesa Tracionada." + Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                            Return My
+                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            Return Mrd
                         ElseIf MplFLMEsbelta < MplFLMTracionada And MplFLMEsbelta < MplFLTEsbelta Then
-                            My = MplFLMEsbelta
+                            Mrd = MplFLMEsbelta
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM Esbelta." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
-                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM Esbelta." + Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                            Return My
+                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            Return Mrd
                         ElseIf MplFLTEsbelta < MplFLMTracionada And MplFLTEsbelta < MplFLMEsbelta Then
-                            My = MplFLTEsbelta
+                            Mrd = MplFLTEsbelta
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLT Esbelta." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
-                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
 
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLT Esbelta." + Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((My / 100.0), 2), String) + " KN.m" + Environment.NewLine
-                            Return My
+                            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
+                            Return Mrd
                         End If
                     End If
 
