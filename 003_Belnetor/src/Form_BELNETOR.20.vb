@@ -96,7 +96,7 @@ Partial Public Class Form_BELNETOR
 
         TabControl.SelectedTab = TabPage_TRELICA
 
-        ComboBox_ESCOLHA_TIPO_PERFIL_TIRANTE.SelectedItem = "Cantoneira Abas Iguais"
+        ComboBox_ESCOLHA_TIPO_PERFIL_TRELICA.SelectedItem = "Cantoneira Abas Iguais"
 
         ' These form-wide fields hold one section at a time. Each truss and column example assigns
         ' every one of them, so no value from an earlier section survives.
@@ -159,7 +159,7 @@ Partial Public Class Form_BELNETOR
 
         TabControl.SelectedTab = TabPage_TRELICA
 
-        ComboBox_ESCOLHA_TIPO_PERFIL_TIRANTE.SelectedItem = "Perfil U"
+        ComboBox_ESCOLHA_TIPO_PERFIL_TRELICA.SelectedItem = "Perfil U"
 
         Tipo = "Perfil U"
         Nome = "152x23,1"

@@ -89,7 +89,7 @@ Partial Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text += ("Lambda AL Limite = ") + CStr(Math.Round(Lambda_ALLimite, 2)) + Environment.NewLine
 
         ElseIf Tipo = "Perfil U" Or Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" _
-                Or Tipo = "Perfil Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
+                Or Tipo = "Perfil W Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
 
             '4.2.Q - p.65
             Lambda_ALLimite = 0.56 * Math.Sqrt(E / Fy)
@@ -207,7 +207,7 @@ Partial Class Form_BELNETOR
                 End If
 
             ElseIf Tipo = "Perfil U" Or Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" _
-            Or Tipo = "Perfil Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
+            Or Tipo = "Perfil W Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
 
                 ' The lower bound repeats Lambda_ALLimite for this group, so only the upper bound
                 ' selects between the two formulas.

@@ -444,10 +444,9 @@ Partial Public Class Form_BELNETOR
 
         ' ESCORA
         TabControl.SelectedTab = TabPage_ESCORA
-        ' The handler raised here sets Tipo and the picture from the combo text. Tipo is then
-        ' reassigned on the next line, so the logged "(1)" block and the "(2)" block can name
-        ' different types.
-        ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.SelectedItem = "Perfil W Tipo HP"
+        ' The handler raised here sets Tipo and the picture from the combo text, the same type
+        ' that is assigned again on the next line.
+        ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.SelectedItem = "Perfil CVS"
 
         Tipo = "Perfil CVS"
         Nome = "300x47,5"
