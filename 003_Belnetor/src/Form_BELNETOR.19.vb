@@ -245,6 +245,13 @@ Partial Public Class Form_BELNETOR
         Call SUB_Pega_Valores_Tabela()
         Call SUB_Mostra_Valores_Textbox()
     End Sub
+
+    'Mono's DataGridView never raises RowHeaderMouseClick: there a click on a row header comes only as MouseClick
+    Sub DataGridView_PERFIS_MouseClick(ByVal sender As System.Object, ByVal e As MouseEventArgs) Handles DataGridView_PERFIS.MouseClick
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso DataGridView_PERFIS.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.RowHeader Then
+            Call DataGridView_PERIS_RowHeaderMouseClick(sender, e)
+        End If
+    End Sub
 #End Region
 
 #Region "FUN_Filtra_Tipo"
