@@ -18,9 +18,7 @@ Public Class Projeto003Tests
     End Sub
 
     Private Sub EscolheCantoneira(ByVal Linha As Integer)
-        Janela.DataGridView1.ClearSelection()
-        Janela.DataGridView1.Rows(Linha).Selected = True
-        Janela.DataGridView1_RowHeaderMouseClick(Janela.DataGridView1, EventArgs.Empty)
+        Grade.ClicaCabecalhoLinha(Janela.DataGridView1, Linha)
     End Sub
 
     <Fact>

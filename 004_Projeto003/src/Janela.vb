@@ -137,6 +137,15 @@ Public Class Janela
 
     '===================================================================================================================================================================
 
+    'O WinForms do Mono não dispara RowHeaderMouseClick: o clique no cabeçalho da linha chega por aqui
+    Sub DataGridView1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseClick
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso DataGridView1.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.RowHeader Then
+            DataGridView1_RowHeaderMouseClick(sender, e)
+        End If
+    End Sub
+
+    '===================================================================================================================================================================
+
     'Calculos iniciais
 
     Sub Button_CALCULAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CALCULAR.Click
