@@ -6,8 +6,8 @@ Partial Public Class Form_BELNETOR
     ''' <summary>
     ''' Fills one new workbook through late-bound COM automation: profile data in rows 1-18, the
     ''' load combination in row 20, then the inputs of the selected design tab from row 21 down.
-    ''' Excel must be installed, because CreateObject throws when the Excel.Application class is not
-    ''' registered.
+    ''' CreateObject finds the Excel.Application class by its ProgId: here the stand-in in
+    ''' stubs/Excel.vb, which saves the cells as plain text.
     ''' </summary>
     Private Sub ExportarDadosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportarDadosToolStripMenuItem.Click
 

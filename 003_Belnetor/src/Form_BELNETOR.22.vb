@@ -15,7 +15,21 @@ Partial Public Class Form_BELNETOR
         IMPORTAR_DADOS.Filter = "Excel Arquivos|*.xlsx"
 
         If IMPORTAR_DADOS.ShowDialog() = Windows.Forms.DialogResult.OK And IMPORTAR_DADOS.FileName.Length > 0 Then
+            ' Reads back what Exportar Dados wrote, through the same late-bound automation.
+            Dim oExcel, oWorkSheet As Object
+            oExcel = CreateObject("Excel.Application")
+            oWorkSheet = oExcel.Workbooks.Open(IMPORTAR_DADOS.FileName).Worksheets(1)
 
+            ' Rows 2 to 18 hold the section: the first word of each label in column A is the name
+            ' of the field that takes the value in column B, such as Ag for "Ag (cm2)".
+            For Linha As Integer = 2 To 18
+                CallByName(Me, Split(oWorkSheet.Range("A" & Linha).Value, " ")(0), CallType.Let, oWorkSheet.Range("B" & Linha).Value)
+            Next
+            SUB_Mostra_Valores_Textbox()
+            ' Row 20 holds the load combination.
+            ListBox_TIPO_ACOES.SelectedItem = oWorkSheet.Range("B20").Value
+
+            oExcel.Quit()
         End If
     End Sub
 

@@ -127,7 +127,6 @@ Partial Class Form_BELNETOR
         ImportarDadosToolStripMenuItem.Name = "ImportarDadosToolStripMenuItem"
         ImportarDadosToolStripMenuItem.Size = New System.Drawing.Size(156, 22)
         ImportarDadosToolStripMenuItem.Text = "Importar Dados"
-        ImportarDadosToolStripMenuItem.Visible = False
         ExportarDadosToolStripMenuItem.Name = "ExportarDadosToolStripMenuItem"
         ExportarDadosToolStripMenuItem.Size = New System.Drawing.Size(156, 22)
         ExportarDadosToolStripMenuItem.Text = "Exportar Dados"
