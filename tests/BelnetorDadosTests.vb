@@ -24,27 +24,7 @@ Public Class BelnetorDadosTests
 
     'Clica o item; no diálogo de arquivo que ele abre escolhe Arquivo, a outro diálogo modal responde OK
     Private Sub NoArquivo(ByVal Item As ToolStripMenuItem)
-        Dim Relogio As New Timer With {.Interval = 50}
-        AddHandler Relogio.Tick,
-            Sub()
-                For Each Dialogo As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                    If Dialogo.Modal AndAlso Dialogo.Visible Then
-                        Dim Nome = Dialogo.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(Caixa) Caixa.DropDownStyle = ComboBoxStyle.DropDown)
-                        If Nome Is Nothing Then
-                            Dialogo.DialogResult = DialogResult.OK
-                        Else
-                            Nome.Text = Arquivo
-                            Dialogo.AcceptButton.PerformClick()
-                        End If
-                    End If
-                Next
-            End Sub
-        Relogio.Start()
-        Try
-            Item.PerformClick()
-        Finally
-            Relogio.Dispose()
-        End Try
+        Dialogs.Fechando(Sub() Item.PerformClick(), Arquivo:=Arquivo)
     End Sub
 
     'Os campos da seção que Exportar Dados escreve, como texto
