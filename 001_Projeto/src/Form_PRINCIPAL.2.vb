@@ -181,7 +181,7 @@ Partial Public Class Form_PRINCIPAL
         Dim r_parafuso As Double
 
         FUN_Verificacao_Dados_Entrada()
-        FUN_Verificacao_Dados_Entrada_TRELICA_TRACAO(Nsd_Tração, NPx, NPy, fu, fy, d_parafuso, dpy, dpx, dpb, tipo_A_B)
+        FUN_Verificacao_Dados_Entrada_TRELICA_TRACAO(Nsd_Tração, NPy, NPx, fu, fy, d_parafuso, dpy, dpx, dpb, tipo_A_B)
         FUN_Verificacao_Dados_Entrada_TRELICA_COMPRESSAO(Nsd_Compressao, r_parafuso, Ne, Lf)
 
         ' Tension and compression share one gate. A missing field on either side stops both

@@ -23,7 +23,7 @@ Partial Public Class Form_PRINCIPAL
                                 ByRef E As Double, _
                                 ByRef Fy As Double, _
                                 ByRef Ag As Double, _
-                                ByRef bf As Double, _
+                                ByVal bf As Double, _
                                 ByRef tf As Double, _
                                 ByRef d As Double, _
                                 ByRef tw As Double)
@@ -159,9 +159,8 @@ Partial Public Class Form_PRINCIPAL
             RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Cálculo da Flambagem Local da Mesa:" & Environment.NewLine
 
             If Tipo <> "Cantoneira Abas Iguais" And Tipo <> "Perfil U" Then
-                ' bf is ByRef, so this halving also changes the caller's variable, and a second
-                ' call with that same variable halves it again. Only the I, H, W and welded types
-                ' are halved; the angle and U keep the full width.
+                ' bf is ByVal, so only this call's copy is halved. Only the I, H, W and welded
+                ' types are halved; the angle and U keep the full width.
                 bf = bf / 2
 
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
@@ -191,7 +190,7 @@ Partial Public Class Form_PRINCIPAL
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Lambda AL Limite = " & Round(Lambda_AL_lim, 2) & Environment.NewLine
             ElseIf Tipo = "Perfil U" Or Tipo = "Perfil I" Or _
             Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or _
-            Tipo = "Perfil Tipo H" Then
+            Tipo = "Perfil W Tipo H" Then
                 ' Example: with (E / Fy)^1/2 = 28.28 the limit is 15.84.
                 Lambda_AL_lim = 0.56 * Sqrt(E / Fy)
 
@@ -202,7 +201,7 @@ Partial Public Class Form_PRINCIPAL
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Lambda AL Limite = " & Round(Lambda_AL_lim, 2) & Environment.NewLine
             ElseIf Tipo = "Perfil CS" Or Tipo = "Perfil CVS" Or _
-            Tipo = "Perfil VS" Then
+            Tipo = "Perfil VS" Or Tipo = "Custom Perfil I Soldado" Then
                 ' Example: h / tw = 40 gives kc = 4 / 6.32 = 0.632, which lies inside the bounds.
                 ' h / tw = 200 gives 0.283, which is raised to 0.35, and h / tw = 16 gives 1.0,
                 ' which is cut to 0.76.
@@ -276,7 +275,7 @@ Partial Public Class Form_PRINCIPAL
                     End If
                 ElseIf Tipo = "Perfil U" Or Tipo = "Perfil I" Or _
                Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or _
-               Tipo = "Perfil Tipo H" Then
+               Tipo = "Perfil W Tipo H" Then
                     If Lambda_AL <= 1.03 * Sqrt(E / Fy) Then
                         ' At 0.56 * (E / Fy)^1/2 this gives about 1.00. At 1.03 * (E / Fy)^1/2 it
                         ' gives 0.653, against 0.650 from the elastic formula.
@@ -299,7 +298,7 @@ Partial Public Class Form_PRINCIPAL
                         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Qs = " & Round(Qs, 2) & Environment.NewLine
                     End If
                 ElseIf Tipo = "Perfil CS" Or Tipo = "Perfil CVS" Or _
-                Tipo = "Perfil VS" Then
+                Tipo = "Perfil VS" Or Tipo = "Custom Perfil I Soldado" Then
                     If Lambda_AL <= 1.17 * (Sqrt(E / Fy) * Sqrt(kc)) Then
                         ' kc is assigned only in the welded branch of the limit step, and only
                         ' welded types reach here, so kc is always set at this point.
