@@ -416,8 +416,7 @@ Partial Public Class Form_PRINCIPAL
         RichTextBox_CALCULOS.Text &= "(1) Escolha o Tipo de Perfil: " & Environment.NewLine
         RichTextBox_CALCULOS.Text &= "Tipo: " & Tipo & Environment.NewLine
 
-        ' The custom section form opens only from the strut tab's combo. Picking the same type in
-        ' other tabs does not open it.
+        ' The beam and column combos open the custom section form too (Form_PRINCIPAL.11.vb).
         If ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.Text = "Custom Perfil I Soldado" Then
             Form_CUSTOM.Show()
         End If
