@@ -240,7 +240,7 @@ Partial Public Class Form_PRINCIPAL
 
     Public Sub CheckBox_PILAR_K_TEORICO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_PILAR_K_TEORICO.CheckedChanged
 
-        If CheckBox_PILAR_K_RECOMENDADO.Checked = True Then
+        If CheckBox_PILAR_K_TEORICO.Checked And CheckBox_PILAR_K_RECOMENDADO.Checked = True Then
             CheckBox_PILAR_K_RECOMENDADO.Checked = False
         End If
 
@@ -248,7 +248,7 @@ Partial Public Class Form_PRINCIPAL
 
     Public Sub CheckBox_PILAR_K_RECOMENDADO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_PILAR_K_RECOMENDADO.CheckedChanged
 
-        If CheckBox_PILAR_K_TEORICO.Checked = True Then
+        If CheckBox_PILAR_K_RECOMENDADO.Checked And CheckBox_PILAR_K_TEORICO.Checked = True Then
             CheckBox_PILAR_K_TEORICO.Checked = False
         End If
 
