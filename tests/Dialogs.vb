@@ -3,8 +3,8 @@ Imports System.Reflection
 'Fecha os diálogos modais (MsgBox, ShowDialog) que uma ação abre, para que nenhum teste fique parado neles
 Public Module Dialogs
 
-    'Executa a ação respondendo Resposta a cada diálogo modal; devolve o texto das mensagens (ou o título de outros diálogos)
-    Public Function Fechando(ByVal Acao As Action, Optional ByVal Resposta As DialogResult = DialogResult.OK) As List(Of String)
+    'Executa a ação respondendo Resposta a cada diálogo modal (ou passando-o a Responde); devolve o texto das mensagens (ou o título de outros diálogos)
+    Public Function Fechando(ByVal Acao As Action, Optional ByVal Resposta As DialogResult = DialogResult.OK, Optional ByVal Responde As Action(Of Form) = Nothing) As List(Of String)
         Dim Mensagens As New List(Of String)
         Dim Relogio As New Timer With {.Interval = 50}
         AddHandler Relogio.Tick,
@@ -13,7 +13,7 @@ Public Module Dialogs
                     If Dialogo.Modal AndAlso Dialogo.Visible Then
                         Dim Texto = Dialogo.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                         Mensagens.Add(If(Texto Is Nothing, Dialogo.Text, CStr(Texto.GetValue(Dialogo))))
-                        Dialogo.DialogResult = Resposta
+                        If Responde Is Nothing Then Dialogo.DialogResult = Resposta Else Responde(Dialogo)
                     End If
                 Next
             End Sub

@@ -25,10 +25,8 @@ Public Class ProjetoTests
     Private Sub Escolhe(ByVal Aba As TabPage, ByVal Combo As ComboBox, ByVal Tipo As String, ByVal Nome As String, ByVal Aco As String)
         Janela.TabControl.SelectedTab = Aba
         Combo.SelectedItem = Tipo
-        For Each Linha As DataGridViewRow In Janela.DataGridView_PERFIS.Rows
-            Linha.Selected = (Linha.Cells(1).Value = Nome)
-        Next
-        Janela.DataGridView_PERIS_RowHeaderMouseClick(Janela.DataGridView_PERFIS, EventArgs.Empty)
+        Dim Linha = Janela.DataGridView_PERFIS.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(L) L.Cells(1).Value = Nome)
+        If Linha IsNot Nothing Then Grade.ClicaCabecalhoLinha(Janela.DataGridView_PERFIS, Linha.Index)
         Janela.ListBox_TIPO_ACOES.SelectedItem = "Normais"
         Janela.ComboBox_TIPO_ACO.SelectedItem = Aco
     End Sub
@@ -44,21 +42,6 @@ Public Class ProjetoTests
     Private Sub Tipos_Na_Tabela(ByVal Tipo As String)
         Assert.NotEmpty(Janela.DataGridView_PERFIS.Rows)
         Assert.All(Janela.DataGridView_PERFIS.Rows.Cast(Of DataGridViewRow), Sub(Linha) Assert.Equal(Tipo, Linha.Cells(0).Value))
-    End Sub
-
-    'Um Timer aplica Fecha ao diálogo modal que Acao abrir
-    Private Sub ComDialogo(ByVal Acao As Action, ByVal Fecha As Action(Of Form))
-        Dim Relogio As New Timer With {.Interval = 300}
-        AddHandler Relogio.Tick, Sub()
-                                     Dim Dialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.Modal)
-                                     If Dialogo IsNot Nothing Then
-                                         Relogio.Stop()
-                                         Fecha(Dialogo)
-                                     End If
-                                 End Sub
-        Relogio.Start()
-        Acao()
-        Relogio.Dispose()
     End Sub
 
     '=== Programa (issue 4) ===
@@ -350,7 +333,7 @@ Public Class ProjetoTests
         Janela.RichTextBox_CALCULOS.Text = "Verificação de Resistência do Tirante" & vbLf & "Área: 18.45 cm²"
         Janela.SaveFileDialog1.FileName = Arquivo
         'O nome já está no diálogo: Enter (o botão de aceitar) grava
-        ComDialogo(Sub() Janela.Button_CALCULOS_SALVAR.PerformClick(), Sub(Dialogo) Dialogo.AcceptButton.PerformClick())
+        Dialogs.Fechando(Sub() Janela.Button_CALCULOS_SALVAR.PerformClick(), Responde:=Sub(Dialogo) Dialogo.AcceptButton.PerformClick())
         Assert.Equal(Janela.RichTextBox_CALCULOS.Text, IO.File.ReadAllText(Arquivo))
     End Sub
 

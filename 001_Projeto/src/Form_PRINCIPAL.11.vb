@@ -23,6 +23,17 @@ Partial Public Class Form_PRINCIPAL
 
 #End Region
 
+#Region "DataGridView - Perfis (Mono)"
+
+    'O WinForms do Mono não dispara RowHeaderMouseClick: o clique no cabeçalho da linha chega por aqui
+    Public Sub DataGridView_PERFIS_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView_PERFIS.MouseClick
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso DataGridView_PERFIS.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.RowHeader Then
+            DataGridView_PERIS_RowHeaderMouseClick(sender, e)
+        End If
+    End Sub
+
+#End Region
+
 #Region "Salvar e Limpar"
 
     Public Sub SalvarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvarToolStripMenuItem.Click, Button_CALCULOS_SALVAR.Click
