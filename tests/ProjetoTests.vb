@@ -343,7 +343,10 @@ Public Class ProjetoTests
         Assert.Same(Janela.TabPage_TIRANTE, Janela.TabControl.SelectedTab)
         Assert.Equal("381x50,4", Janela.Nome)
         Janela.Button_TIRANTE_CALCULAR.PerformClick()
-        Assert.True(Janela.Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.Visible)
+        'U 381 (tw 1,02), 2 x 4 parafusos de 22 (furo 2,55): bloco B = (0,6 fy 2 Agv + fu Ant) / ya2
+        Dim Agv = 1.02 * (7.5 + 7.5)
+        Dim Ant = (3 * 8.5 - 3 * 2.55) * 1.02
+        Assert.Equal(Math.Round((0.6 * 25 * 2 * Agv + 40 * Ant) / 1.35, 2) & " KN", Janela.Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.Text)
 
         Janela.Escora1ToolStripMenuItem.PerformClick()
         Assert.Equal("310x93", Janela.Nome)
@@ -355,7 +358,9 @@ Public Class ProjetoTests
         Assert.Equal("30x12.6", Janela.Nome)
         Assert.Equal(2.0, Janela.Deslocamento_Maximo)
         Janela.Button_VIGA_CALCULAR.PerformClick()
-        Assert.True(Janela.Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Visible)
+        'Mesa esbelta (bf / 2tf = 20) governa: Mrd = 0,9 E kc W / 20² / ya1, kc = 4 / (h / tw)^1/2, W = 148,21
+        Dim Mcr = 0.9 * 20000 * (4 / Math.Sqrt(29.4 / 0.3)) / 20 ^ 2 * 148.21
+        Assert.Equal(Math.Round(Math.Round(Mcr / 1.1, 2) / 100, 2) & " KN.m", Janela.Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Text)
     End Sub
 
 End Class
