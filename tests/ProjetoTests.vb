@@ -338,6 +338,14 @@ Public Class ProjetoTests
     End Sub
 
     <Fact>
+    Public Sub About_Diz_O_Que_E_O_Programa_E_A_Versao()
+        Dim Mensagem = Assert.Single(Dialogs.Fechando(Sub() Janela.AboutToolStripMenuItem1.PerformClick()))
+        Assert.StartsWith("Verificação de Resistência de Elementos de Estrutura Metálica", Mensagem)
+        Assert.Contains("Programa: Belnetor", Mensagem)
+        Assert.Contains("Versão: 1.0.0.0", Mensagem)
+    End Sub
+
+    <Fact>
     Public Sub Exemplos_Deixam_A_Aba_Pronta_Para_Calcular()
         Janela.Tirante1ToolStripMenuItem.PerformClick()
         Assert.Same(Janela.TabPage_TIRANTE, Janela.TabControl.SelectedTab)
