@@ -24,7 +24,7 @@ Public Class BelnetorDadosTests
 
     'Clica o item; no diálogo de arquivo que ele abre escolhe Arquivo, a outro diálogo modal responde OK
     Private Sub NoArquivo(ByVal Item As ToolStripMenuItem)
-        Dialogs.Fechando(Sub() Item.PerformClick(), Arquivo:=Arquivo)
+        Dialogs.Fechando(Sub() Item.PerformClick(), Responde:=Dialogs.EscolheArquivo(Arquivo))
     End Sub
 
     'Os campos da seção que Exportar Dados escreve, como texto

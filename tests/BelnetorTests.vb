@@ -174,7 +174,7 @@ Public Class BelnetorTests
         Dim Ultima = Resumo.RichTextBox_CALCULOS.Lines.Last(Function(Linha) Linha <> "")
         Assert.StartsWith("Nrd = ", Ultima)
 
-        Dialogs.Fechando(Sub() Resumo.Button_CALCULOS_SALVAR.PerformClick(), Arquivo:=Arquivo)
+        Dialogs.Fechando(Sub() Resumo.Button_CALCULOS_SALVAR.PerformClick(), Responde:=Dialogs.EscolheArquivo(Arquivo))
         Assert.Contains(Ultima, File.ReadAllLines(Arquivo))
 
         Resumo.Button_CALCULOS_LIMPAR.PerformClick()
@@ -184,7 +184,7 @@ Public Class BelnetorTests
     <Fact>
     Public Sub Opcoes_Salvar_Escreve_O_Log_E_Limpar_O_Apaga()
         Belnetor.ComboBox_TIPO_ACO.SelectedItem = "MR250"
-        Dialogs.Fechando(Sub() Belnetor.SalvarToolStripMenuItem.PerformClick(), Arquivo:=Arquivo)
+        Dialogs.Fechando(Sub() Belnetor.SalvarToolStripMenuItem.PerformClick(), Responde:=Dialogs.EscolheArquivo(Arquivo))
         Assert.Contains(File.ReadAllLines(Arquivo), Function(Linha) Linha.StartsWith("Fy: 25 KN/cm"))
 
         Belnetor.LimparToolStripMenuItem.PerformClick()
