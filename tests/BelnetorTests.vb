@@ -171,11 +171,10 @@ Public Class BelnetorTests
         Dialogs.Fechando(Sub() Belnetor.Button_ESCORA_CALCULAR.PerformClick())
         Dim Resumo = Global.Belnetor.My.MyProject.Forms.Form_RESUMO
         Assert.True(Resumo.Visible)
-        Dim Ultima = Resumo.RichTextBox_CALCULOS.Lines.Last(Function(Linha) Linha <> "")
-        Assert.StartsWith("Nrd = ", Ultima)
+        Assert.StartsWith("Inicio do Cálculo da Resistencia à Compressão:", Resumo.RichTextBox_CALCULOS.Text)
 
         Dialogs.Fechando(Sub() Resumo.Button_CALCULOS_SALVAR.PerformClick(), Responde:=Dialogs.EscolheArquivo(Arquivo))
-        Assert.Contains(Ultima, File.ReadAllLines(Arquivo))
+        Assert.Equal(Resumo.RichTextBox_CALCULOS.Text, File.ReadAllText(Arquivo))
 
         Resumo.Button_CALCULOS_LIMPAR.PerformClick()
         Assert.Equal("", Resumo.RichTextBox_CALCULOS.Text)
@@ -185,7 +184,8 @@ Public Class BelnetorTests
     Public Sub Opcoes_Salvar_Escreve_O_Log_E_Limpar_O_Apaga()
         Belnetor.ComboBox_TIPO_ACO.SelectedItem = "MR250"
         Dialogs.Fechando(Sub() Belnetor.SalvarToolStripMenuItem.PerformClick(), Responde:=Dialogs.EscolheArquivo(Arquivo))
-        Assert.Contains(File.ReadAllLines(Arquivo), Function(Linha) Linha.StartsWith("Fy: 25 KN/cm"))
+        Assert.Contains("Fy: 25 KN/cm²", File.ReadAllText(Arquivo))
+        Assert.Equal(Log, File.ReadAllText(Arquivo))
 
         Belnetor.LimparToolStripMenuItem.PerformClick()
         Assert.Equal("", Log)

@@ -225,14 +225,14 @@ Partial Public Class Form_BELNETOR
 
     Public Sub SalvarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvarToolStripMenuItem.Click
         Dim SV As New SaveFileDialog()
-        ' The file is written as plain text whatever the extension. Rich formatting is not kept.
+        ' The log is written as plain UTF-8 text, accents kept, whatever the extension. Rich formatting is not kept.
         SV.DefaultExt = "*.doc"
         SV.Filter = "Doc Arquivos|*.doc"
         ' And evaluates both operands. On Cancel, FileName is empty, so the length test is false
         ' as well.
         If SV.ShowDialog = DialogResult.OK _
         And SV.FileName.Length > 0 Then
-            RichTextBox_CALCULOS.SaveFile(SV.FileName, RichTextBoxStreamType.PlainText)
+            My.Computer.FileSystem.WriteAllText(SV.FileName, RichTextBox_CALCULOS.Text, False)
         End If
     End Sub
 #End Region

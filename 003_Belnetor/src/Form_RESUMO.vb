@@ -7,8 +7,8 @@ Public Class Form_RESUMO
         saveFileDialogue.Filter = "Doc Arquivos|*.doc"
         If saveFileDialogue.ShowDialog() = DialogResult.OK And _
         saveFileDialogue.FileName.Length > 0 Then
-            ' Writes plain text despite the .doc extension, so formatting in the box is lost.
-            Me.RichTextBox_CALCULOS.SaveFile(saveFileDialogue.FileName, System.Windows.Forms.RichTextBoxStreamType.PlainText)
+            ' Writes plain UTF-8 text, accents kept, despite the .doc extension, so formatting in the box is lost.
+            My.Computer.FileSystem.WriteAllText(saveFileDialogue.FileName, Me.RichTextBox_CALCULOS.Text, False)
         End If
 
 
