@@ -30,9 +30,7 @@ Public Class BelnetorCalculoTests
     Private Sub Escolhe(ByVal Aba As TabPage, ByVal Combo As ComboBox, ByVal Tipo As String, ByVal Nome As String)
         Belnetor.TabControl.SelectedTab = Aba
         Combo.SelectedItem = Tipo
-        Belnetor.DataGridView_PERFIS.ClearSelection()
-        Belnetor.DataGridView_PERFIS.Rows.Cast(Of DataGridViewRow)().First(Function(Linha) CStr(Linha.Cells(1).Value) = Nome).Selected = True
-        Belnetor.DataGridView_PERIS_RowHeaderMouseClick(Belnetor.DataGridView_PERFIS, EventArgs.Empty)
+        Grade.ClicaCabecalhoLinha(Belnetor.DataGridView_PERFIS, Belnetor.DataGridView_PERFIS.Rows.Cast(Of DataGridViewRow)().First(Function(Linha) CStr(Linha.Cells(1).Value) = Nome).Index)
     End Sub
 
     Private Sub Aco(ByVal Tipo As String)
