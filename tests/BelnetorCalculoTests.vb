@@ -186,6 +186,27 @@ Public Class BelnetorCalculoTests
     End Sub
 
     <Fact>
+    Public Sub Pilar_Aplica_Cada_K_Uma_Vez_Ao_Comprimento()
+        'CVS 300x47,5 (Ag 60; rx 12,5; Q = 1), MR250, Lb = 400 cm, Kx = 0,7: λx = K Lb / rx = 22,4
+        Escolhe(Belnetor.TabPage_PILAR, Belnetor.ComboBox_ESCOLHA_TIPO_PERFIL_PILAR, "Perfil CVS", "300x47,5")
+        Aco("MR250")
+        Belnetor.TextBox_PILAR_LB.Text = 400
+        Belnetor.RadioButton_PILAR_K_TEORICO.Checked = True
+        Belnetor.RadioButton2.Checked = True
+        Belnetor.RadioButton10.Checked = True
+        Belnetor.Button_PILAR_CARREGAMENTO.PerformClick()
+        With Global.Belnetor.My.MyProject.Forms.Form_CARREGAMENTO_PILAR
+            .TextBox_PILAR_CARGA_COMPRESSAO.Text = 100
+            .TextBox_PILAR_Msdx_Sup.Text = 10 : .TextBox_PILAR_Msdx_Inf.Text = 5
+            .TextBox_PILAR_Msdy_Sup.Text = 2 : .TextBox_PILAR_Msdy_Inf.Text = 1
+            .Button1.PerformClick()
+        End With
+        Assert.Empty(Clica(Belnetor.Button_PILAR_CALCULAR))
+        Assert.Contains("Indice Esbeltez = " & 0.7 * 400 / 12.5 & Environment.NewLine, Belnetor.RichTextBox_CALCULOS.Text)
+        Assert.Equal(Math.Round(Qui(0.7 * 400 / 12.5, 25) * 25 * 60 / 1.1, 2), Valor(Belnetor.Label_PILAR_NRDX_RESULTADO), 6)
+    End Sub
+
+    <Fact>
     Public Sub Exemplos_Preenchem_A_Aba_E_Calcular_Roda()
         Dim Exemplos = {
             (Belnetor.Tirante1ToolStripMenuItem, Belnetor.ComboBox_ESCOLHA_TIPO_PERFIL_TIRANTE, "Perfil U", Belnetor.Button_TIRANTE_CALCULAR, Belnetor.Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO, 911.2),
@@ -235,6 +256,30 @@ Public Class BelnetorCalculoTests
         Assert.Equal(1.0, Qs(20))
         Assert.Equal(Math.Round(1.415 - 0.74 * 20 * Math.Sqrt(25 / E), 2), Qs(40), 6)
         Assert.Equal(Math.Round(0.69 * E / (25 * 35 ^ 2), 2), Qs(70), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Viga_Custom_Laminada_Com_Mesa_Semicompacta()
+        'I laminado 40 x 30 x 1 x 1 cm, MR250, contida: alma compacta (38 < 106,3); mesa λ = 15 entre λp 10,7 e λr 28,1 (laminados): a FLM governa
+        Belnetor.TabControl.SelectedTab = Belnetor.TabPage_VIGA
+        Aco("MR250")
+        Belnetor.ComboBox_ESCOLHA_TIPO_PERFIL_VIGA.SelectedItem = "Custom Perfil I Laminado"
+        With Global.Belnetor.My.MyProject.Forms.Form_PERFIL_CUSTOM
+            .TextBox_D.Text = 40 : .TextBox_BF.Text = 30 : .TextBox_TW.Text = 1 : .TextBox_TF.Text = 1
+            .Button_PERFIL_CUSTOM.PerformClick()
+        End With
+        Belnetor.TextBox_VIGA_LB.Text = 500
+        Dialogs.Fechando(Sub() Belnetor.CheckBox_VIGA_CONTENCAO_LATERAL.Checked = True)
+        Belnetor.ListBox_VIGA_CARREGAMENTOS.SelectedItem = "Entrada Manual do Momento, Cortante e Deslocamento Maximo"
+        With Global.Belnetor.My.MyProject.Forms.Form_CARREGAMENTOS_VIGA_MANUAL
+            .TextBox_MA.Text = 100 : .TextBox_MB.Text = 100 : .TextBox_MC.Text = 100 : .TextBox_MMAX.Text = 100
+            .TextBox_DESLOCAMENTO.Text = 1 : .TextBox_VIGA_VSD.Text = 50
+            .Button_CARREGAMENTOS.PerformClick()
+        End With
+        Assert.Empty(Clica(Belnetor.Button_VIGA_CALCULAR))
+        Dim Wx = (30 * 40 ^ 3 - 29 * 38 ^ 3) / (6 * 40), Zx = 30 * 1 * 39 + 1 * 38 ^ 2 / 4
+        Dim Mpl = Zx * 25, Mr = 0.7 * 25 * Wx, LambP = 0.38 * Math.Sqrt(E / 25), LambR = 0.83 * Math.Sqrt(E / (0.7 * 25))
+        Assert.Equal((Mpl - (Mpl - Mr) * (15 - LambP) / (LambR - LambP)) / 1.1 / 100, Valor(Belnetor.Label_VIGA_MOMENTO_RESISTENTE_RESULTADO), 2)
     End Sub
 
     <Fact>

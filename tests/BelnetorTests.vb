@@ -54,23 +54,6 @@ Public Class BelnetorTests
         Return Custom
     End Function
 
-    'Imprime o log como o PrintDocument1 o faria, página a página num bitmap (BeginPrint, PrintPage enquanto HasMorePages):
-    'o Mono só imprime, mesmo em prévia, com uma impressora instalada; devolve o número de páginas
-    Private Function Paginas() As Integer
-        Dim Evento = Sub(Metodo As String, Args As EventArgs) GetType(PrintDocument).GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Belnetor.PrintDocument1, {Args})
-        Dim Total = 0
-        Using Folha As New Bitmap(850, 1100), Grafico = Graphics.FromImage(Folha)
-            Evento("OnBeginPrint", New PrintEventArgs())
-            Dim Pagina As PrintPageEventArgs
-            Do
-                Pagina = New PrintPageEventArgs(Grafico, New Rectangle(100, 100, 650, 900), New Rectangle(0, 0, 850, 1100), Nothing)
-                Evento("OnPrintPage", Pagina)
-                Total += 1
-            Loop While Pagina.HasMorePages AndAlso Total < 100
-        End Using
-        Return Total
-    End Function
-
     <Fact>
     Public Sub Abre_Com_A_Mensagem_De_Carga()
         Assert.Contains("Programa: Belnetor", Assert.Single(Abertura))
@@ -191,15 +174,34 @@ Public Class BelnetorTests
         Assert.Equal("", Log)
     End Sub
 
+    'Páginas que a prévia do PrintPreviewDialog1 desenhou (0 enquanto não a gerou)
+    Private Function Paginas_Da_Previa() As Integer
+        Dim Paginas = GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Belnetor.PrintPreviewDialog1.PrintPreviewControl)
+        Return If(Paginas Is Nothing, 0, CType(Paginas, Array).Length)
+    End Function
+
+    'Com uma impressora instalada (o Mono a exige até para a prévia), mas a impressão vai para um PreviewPrintController do teste
     <Fact>
-    Public Sub Impressao_De_Log_Longo_Da_Mais_De_Uma_Pagina()
+    Public Sub Visualizar_E_Imprimir_Em_Qualquer_Ordem_Desenham_As_Paginas_Do_Log()
         Belnetor.RichTextBox_CALCULOS.Text = String.Join(Environment.NewLine, Enumerable.Range(1, 200).Select(Function(Linha) "Linha " & Linha))
-        Dim Total = Paginas()
-        Assert.InRange(Total, 2, 99)
+        Dim Impressora As New PreviewPrintController()
+        Belnetor.PrintDocument1.PrintController = Impressora
+        Dim Previas As New List(Of Integer)
+        Dim Visualizar = Sub()
+                             Dim Espera = 0
+                             Dialogs.Fechando(Sub() Belnetor.VisualizaçãoToolStripMenuItem.PerformClick(), Responde:=
+                                 Sub(Dialogo)
+                                     Espera += 1
+                                     If Paginas_Da_Previa() > 0 OrElse Espera > 100 Then Previas.Add(Paginas_Da_Previa()) : Dialogo.DialogResult = DialogResult.OK
+                                 End Sub)
+                         End Sub
+        Visualizar()
+        Dialogs.Fechando(Sub() Belnetor.ImpressãoToolStripMenuItem.PerformClick(), Responde:=Sub(Dialogo) Dialogo.AcceptButton.PerformClick())
+        Dim Impressas = Impressora.GetPreviewPageInfo().Length
+        Visualizar()
+        Assert.InRange(Impressas, 2, 99)
         'Cada impressão recomeça do início do log
-        Assert.Equal(Total, Paginas())
-        Belnetor.LimparToolStripMenuItem.PerformClick()
-        Assert.Equal(1, Paginas())
+        Assert.Equal({Impressas, Impressas}, Previas)
     End Sub
 
     <Fact>

@@ -59,9 +59,9 @@ Public Class Projeto003Tests
         Assert.Equal(Ae, CDbl(Janela.Label_AREA_LIQUIDA_EFETIVA_RESULTADO.Text), 6)
         Assert.Equal(Ae * 400 / 1.35 / 1000, CDbl(Janela.Label_RUPTURA_SECAO_LIQUIDA_RESULTADO.Text), 6)
         Assert.Equal(605 * 250 / 1.1 / 1000, CDbl(Janela.Label_ESCOAMENTO_SECAO_BRUTA_RESULTADO.Text), 6)
-        'Uma linha em Y: só o caminho 2 (largura 0, espaçamento Y 0)
+        'Uma linha em Y: só o caminho 2 (largura da aba 50,8, espaçamento Y 0)
         Dim C2 = (2 * 50 + 30) * 6.35 - 2.5 * 13 * 6.35
-        Dim F2 = (0 + 0 - 0.5 * 13) * 6.35
+        Dim F2 = (0 + 50.8 / 2 - 0.5 * 13) * 6.35
         Dim H2 = 400 / 1.35 * (0.6 * C2 + 0.5 * F2) / 1000
         Dim I2 = (0.6 * 250 * C2 + 0.5 * 400 * F2) / 1.35 / 1000
         Assert.Equal(Math.Min(H2, I2), CDbl(Janela.Label_CISALHAMENTO_BLOCO_RESULTADO.Text), 6)
@@ -86,9 +86,12 @@ Public Class Projeto003Tests
 
     <Fact>
     Public Sub Coeficiente_De_Tensao_Nao_Uniforme_0_5_Outro_1()
-        Dim F2 = (0 + 0 - 0.5 * 13) * 6.35
-        Assert.Equal(Caminho(1, 3, F2, 0.5), Cisalhamento("3", "1", "0", "Não Uniforme"), 6)
+        Dim F2 = (0 + 50.8 / 2 - 0.5 * 13) * 6.35
+        Dim Nao_Uniforme = Cisalhamento("3", "1", "0", "Não Uniforme")
+        Assert.Equal(Caminho(1, 3, F2, 0.5), Nao_Uniforme, 6)
         Assert.Equal(Caminho(1, 3, F2, 1), Cisalhamento("3", "1", "0", "Uniforme"), 6)
+        'Com a largura da aba a área tracionada é positiva: Ct maior dá bloco maior
+        Assert.True(CDbl(Janela.Label_CISALHAMENTO_BLOCO_RESULTADO.Text) > Nao_Uniforme)
     End Sub
 
     <Fact>
@@ -102,7 +105,7 @@ Public Class Projeto003Tests
     Public Sub Duas_Linhas_Em_Y_Usam_O_Menor_Caminho()
         'Duas linhas a 25 mm: o menor dos caminhos 1 (n = 2, F1 = (25 - 13) t) e 2
         Dim F1 = (25 - 13) * 6.35
-        Dim F2 = (25 + (0 - 25) / 2 - 1.5 * 13) * 6.35
+        Dim F2 = (25 + (50.8 - 25) / 2 - 1.5 * 13) * 6.35
         Dim Esperado = Math.Min(Caminho(2, 3, F1, 1), Caminho(1, 3, F2, 1))
         Assert.Equal(Esperado, Cisalhamento("3", "2", "25", "Uniforme"), 6)
     End Sub

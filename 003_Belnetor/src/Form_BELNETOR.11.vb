@@ -58,7 +58,7 @@ Partial Public Class Form_BELNETOR
         ' The same two name lists are repeated in the reporting blocks below, and a new profile
         ' name must be added to every copy. If Tipo matches neither list, LambR and Mcr stay 0.
         ' Any Lamb above LambP then takes the slender branch and MRD is 0.
-        If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Then
+        If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
 
             LambR = 0.83 * Math.Sqrt(E / (Fy - 0.3 * Fy))
             ' At Lamb = LambR this Mcr equals Mr times 0.69 / 0.6889 (about 1.002), so the
@@ -141,7 +141,7 @@ Partial Public Class Form_BELNETOR
 
         ElseIf LambP < Lamb And Lamb <= LambR Then
 
-            If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Then
+            If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
 
                 RichTextBox_CALCULOS.Text += System.Environment.NewLine
                 RichTextBox_CALCULOS.Text += "Se Tipo Perfil = I, W, HP, H então:" & System.Environment.NewLine
@@ -254,7 +254,7 @@ Partial Public Class Form_BELNETOR
 
         ElseIf Lamb > LambR Then
 
-            If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Then
+            If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
 
                 RichTextBox_CALCULOS.Text += System.Environment.NewLine
                 RichTextBox_CALCULOS.Text += "Se Tipo Perfil = I, W, HP, H então:" & System.Environment.NewLine
@@ -322,7 +322,7 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text += System.Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Seção Esbelta" & System.Environment.NewLine
 
-            If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Then
+            If Tipo = "Perfil I" Or Tipo = "Perfil W Tipo I" Or Tipo = "Perfil W Tipo HP" Or Tipo = "Perfil W Tipo H" Or Tipo = "Custom Perfil I Laminado" Then
 
                 RichTextBox_CALCULOS.Text += System.Environment.NewLine
                 RichTextBox_CALCULOS.Text += "Mcr = ((0.69 * E) / Lambda^2) * W" & System.Environment.NewLine

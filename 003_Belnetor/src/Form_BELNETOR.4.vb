@@ -64,7 +64,7 @@ Partial Public Class Form_BELNETOR
         ny = 1
         ' ny is 1 for the X-axis call and 2 for the Y-axis call. Each call gets that axis's K,
         ' length and radius of gyration, while the section properties are shared.
-        FCC_Compressao_X = FUN_Compressao(Kx, Lx, Rx, h, Tipo, Modulo_E, Fy, Ag, bf, tf, d, tw, ny)
+        FCC_Compressao_X = FUN_Compressao(Kx, Lb, Rx, h, Tipo, Modulo_E, Fy, Ag, bf, tf, d, tw, ny)
 
         ' Rachar para Eixo Y
 
@@ -79,7 +79,7 @@ Partial Public Class Form_BELNETOR
         Form_RESUMO.RichTextBox_CALCULOS.Text = Form_RESUMO.RichTextBox_CALCULOS.Text & "=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=" & Environment.NewLine
 
         ny = 2
-        FCC_Compressao_Y = FUN_Compressao(Ky, Ly, Ry, h, Tipo, Modulo_E, Fy, Ag, bf, tf, d, tw, ny)
+        FCC_Compressao_Y = FUN_Compressao(Ky, Lb, Ry, h, Tipo, Modulo_E, Fy, Ag, bf, tf, d, tw, ny)
 
         ' Parcela para a Equação de Interação - Resistencia do Pilar à Compressão
 
@@ -117,7 +117,7 @@ Partial Public Class Form_BELNETOR
         ' directly before its own FUN_Mrd call.
         FCC_Mrd_X = FUN_Mrd(contencao, Modulo_E, Fy, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Ix, Iy)
         ' Msdx Final
-        Msdx_Final = FUN_Msd_Final(Msdx_Inf, Msdx_Sup, Nsd_Compressao, Modulo_E, Ix, Kx, Lx)
+        Msdx_Final = FUN_Msd_Final(Msdx_Inf, Msdx_Sup, Nsd_Compressao, Modulo_E, Ix, Kx, Lb)
 
         ' Mrd para Eixo Y
         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
@@ -140,7 +140,7 @@ Partial Public Class Form_BELNETOR
         ' the place of Wx, Zx. Ry and the unscaled Lb are passed for both axes.
         FCC_Mrd_Y = FUN_Mrd(contencao, Modulo_E, Fy, Wy, Zy, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy, Ix)
         ' Msdy Final
-        Msdy_Final = FUN_Msd_Final(Msdy_Inf, Msdy_Sup, Nsd_Compressao, Modulo_E, Iy, Ky, Ly)
+        Msdy_Final = FUN_Msd_Final(Msdy_Inf, Msdy_Sup, Nsd_Compressao, Modulo_E, Iy, Ky, Lb)
 
         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=" & Environment.NewLine

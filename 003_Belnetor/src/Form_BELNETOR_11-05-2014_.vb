@@ -197,13 +197,18 @@ Partial Public Class Form_BELNETOR
     End Sub
 
     Public Sub VisualizaçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisualizaçãoToolStripMenuItem.Click
+        ' Mono's preview and print dialogs replace the document's PrintController and leave it replaced: give it back.
+        Dim Controlador = PrintDocument1.PrintController
         PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.PrintController = Controlador
     End Sub
 
     Public Sub ImpressãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpressãoToolStripMenuItem.Click
+        Dim Controlador = PrintDocument1.PrintController
         If PrintDialog1.ShowDialog = DialogResult.OK Then
             PrintDocument1.Print()
         End If
+        PrintDocument1.PrintController = Controlador
     End Sub
 
 #End Region

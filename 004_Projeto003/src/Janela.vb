@@ -115,6 +115,7 @@ Public Class Janela
             If SelectedRow = "Cantoneira Abas Iguais" Then
                 Var_Tipo = DataGridView1.SelectedRows(0).Cells(0).Value.ToString
                 Var_Altura = DataGridView1.SelectedRows(0).Cells(2).Value.ToString
+                Var_Largura = DataGridView1.SelectedRows(0).Cells(2).Value.ToString
                 Var_Espessura = DataGridView1.SelectedRows(0).Cells(3).Value.ToString
                 ' area_cm2 times 100 gives mm², and X_cm times 10 gives mm. Cells are read by
                 ' index (2 h_mm, 3 to_mm, 4 area_cm2, 11 X_cm), so reordering the grid columns
