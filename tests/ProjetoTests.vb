@@ -94,6 +94,14 @@ Public Class ProjetoTests
     End Sub
 
     <Fact>
+    Public Sub Custom_Zy_Soma_Mesas_E_Alma()
+        'I soldado 20 x 10 x 0,6 x 1: Zy = bf² tf / 2 + h tw² / 4 com h = 18
+        Janela.ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.SelectedItem = "Custom Perfil I Soldado"
+        Preenche_Custom(Projeto.My.MyProject.Forms.Form_CUSTOM)
+        Assert.Equal(Math.Round(10 ^ 2 * 1 / 2 + 18 * 0.6 ^ 2 / 4, 2), Janela.Zy)
+    End Sub
+
+    <Fact>
     Public Sub Clique_Na_Linha_Le_A_Secao_E_O_Comprimento_Limite()
         Escolhe(Janela.TabPage_ESCORA, Janela.ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA, "Perfil W Tipo HP", "310x93", "G-35")
         Assert.Equal(119.2, Janela.Ag)
@@ -138,6 +146,14 @@ Public Class ProjetoTests
         Dim Bloco = Math.Round((0.6 * 40 * Anv + 40 * Ant) / 1.35, 2)
         Assert.Equal(Bloco & " KN", Janela.Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.Text)
         Assert.Equal("RESISTE AO ESFORÇO", Janela.Label_TIRANTE_TRACAO_VALIDACAO_RESULTADO.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Tirante_Escoamento_Da_Secao_Bruta_Usa_Fy()
+        Tirante(Janela.TabPage_TIRANTE, "TIRANTE", 1)
+        Janela.Button_TIRANTE_CALCULAR.PerformClick()
+        'Escoamento = Ag fy / ya1 (MR250: fy 25)
+        Assert.Contains("Resistência à Escoamento da Seção Bruta = " & Math.Round(18.45 * 25 / 1.1, 2) & " KN", Janela.RichTextBox_CALCULOS.Text)
     End Sub
 
     'Compressão com Q = 1 e ya1 = 1,1: lambda0 = KL/r (fy / pi² E)^1/2, chi = 0,658^(lambda0²), Nrd = chi fy Ag / ya1
@@ -228,6 +244,41 @@ Public Class ProjetoTests
         Assert.Contains("Mmax = 4 KN.m", Janela.RichTextBox_CALCULOS.Text)
     End Sub
 
+    <Fact>
+    Public Sub Viga_Com_Mrd_Menor_Que_Mmax_Nao_Resiste()
+        'Exemplos > Viga 1: mesa esbelta, Mrd = 0,9 E kc W / 20² / ya1 contra Mmax = 120 kN.m
+        Janela.Viga1ToolStripMenuItem.PerformClick()
+        Janela.Button_VIGA_CALCULAR.PerformClick()
+        Assert.True(0.9 * 20000 * (4 / Math.Sqrt(29.4 / 0.3)) / 20 ^ 2 * 148.21 / 1.1 < 120 * 100)
+        Assert.Equal("NÃO RESISTE AO ESFORÇO", Janela.Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Text)
+        Assert.Equal(Color.Red, Janela.Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub Viga_Sem_Contencao_Lateral_FLT_Usa_Iy()
+        Viga()
+        Janela.ListBox_VIGA_CARREGAMENTOS.SelectedItem = "Entrada Manual dos Momentos e Deslocamento Maximo"
+        Dim Manual = Projeto.My.MyProject.Forms.Form_CARREGAMENTOS_MANUAL
+        For Each Momento In {Manual.TextBox_MA, Manual.TextBox_MB, Manual.TextBox_MC, Manual.TextBox_MMAX}
+            Momento.Text = "10"
+        Next
+        Manual.TextBox_DESLOCAMENTO.Text = "0.5"
+        Manual.Button_CARREGAMENTOS.PerformClick()
+        Janela.Button_VIGA_CALCULAR.PerformClick()
+        'I 203 x 27,3: d 20,32, bf 10,16, tw 0,686, tf 1,08, h 18,16, Iy 189,3, ry 2,346, Wx 233,8, Zx 267,7; Cb = 1
+        'FLA e FLM compactas; FLT com lambda = Lb / ry entre lambda p e lambda r governa
+        Dim J = (2 * 10.16 * 1.08 ^ 3 + 18.16 * 0.686 ^ 3) / 3
+        Dim Beta = 0.7 * 25 * 233.8 / (20000 * J)
+        Dim Cw = 189.3 * (20.32 - 1.08) ^ 2 / 4
+        Dim LambdaP = 1.76 * Math.Sqrt(20000 / 25)
+        Dim LambdaR = 1.38 * Math.Sqrt(189.3 * J) / (2.346 * J * Beta) * Math.Sqrt(1 + Math.Sqrt(1 + 27 * Cw * Beta ^ 2 / 189.3))
+        Dim Mpl = 267.7 * 25
+        Dim Mrd = (Mpl - (Mpl - 0.7 * 25 * 233.8) * (300 / 2.346 - LambdaP) / (LambdaR - LambdaP)) / 1.1
+        Assert.Contains("Cw = " & Math.Round(Cw, 2) & Environment.NewLine, Janela.RichTextBox_CALCULOS.Text)
+        Assert.Equal(Math.Round(Mrd / 100, 2) & " KN.m", Janela.Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Text)
+        Assert.Equal("RESISTE AO ESFORÇO", Janela.Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Text)
+    End Sub
+
     'Clica os seis botões de condição de apoio e devolve o K de cada um
     Private Function Botoes_K(ByVal K As Func(Of Double)) As Double()
         Dim Botoes = {Janela.Button_PILAR_KXKY1, Janela.Button_PILAR_KXKY2, Janela.Button_PILAR_KXKY3, Janela.Button_PILAR_KXKY4, Janela.Button_PILAR_KXKY5, Janela.Button_PILAR_KXKY6}
@@ -267,6 +318,27 @@ Public Class ProjetoTests
         Assert.Equal(Janela.Label_PILAR_NRDY_RESULTADO.Text, Janela.Label_PILAR_NRD_RESULTADO.Text)
         'Nsd / Nrd < 0,2: Nsd / 2 Nrd + Msdx / Mrdx + Msdy / Mrdy = 0,02 + 10 / 110,84 + 10 / 52,05 < 1
         Assert.Contains("Pilar Resiste", Janela.RichTextBox_CALCULOS.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Pilar_Amplifica_O_Maior_Momento_Das_Pontas()
+        Escolhe(Janela.TabPage_PILAR, Janela.ComboBox_ESCOLHA_TIPO_PERFIL_PILAR, "Perfil W Tipo H", "200x46,1", "MR250")
+        For Each Eixo In {Janela.RadioButton_PILAR_KX, Janela.RadioButton_PILAR_KY}
+            Eixo.Checked = True
+            Janela.Button_PILAR_KXKY4.PerformClick()
+        Next
+        Janela.TextBox_PILAR_LX.Text = "1000"
+        Janela.Button_PILAR_CARREGAMENTO.PerformClick()
+        Dim Cargas = Projeto.My.MyProject.Forms.Form_CARREGAMENTO_PILAR
+        Cargas.TextBox_PILAR_CARGA_COMPRESSAO.Text = "600"
+        Cargas.TextBox_PILAR_Msdx_Sup.Text = "40"
+        Cargas.TextBox_PILAR_Msdx_Inf.Text = "20"
+        Cargas.Button1.PerformClick()
+        Janela.Button_PILAR_CALCULAR.PerformClick()
+        'Cm = 0,6 - 0,4 M1 / M2 com M1 = 20 (menor) e M2 = 40 (maior); Ne = pi² E Ix / (Kx Lx)², Ix 4476,2; Msd = B1 M2
+        Dim Ne = Math.Round(Math.PI ^ 2 * 20000 * 4476.2 / 1000 ^ 2, 2)
+        Dim B1 = Math.Round(Math.Round(0.6 - 0.4 * 20 / 40, 2) / (1 - 600 / Ne), 2)
+        Assert.Equal(Math.Round(B1 * 40, 2) & " KN.m", Janela.Label_PILAR_MSDX_RESULTADO.Text)
     End Sub
 
     '=== Regras ===

@@ -176,8 +176,8 @@ Partial Public Class Form_PRINCIPAL
     Public Function FUN_Msd_Final(ByRef Aux_Msd_Inf As Double, ByRef Aux_Msd_Sup As Double, ByRef Nsd As Double, ByRef E As Double, ByRef I As Double, ByRef K As Double, ByRef L As Double)
 
         Dim Msd_Final As Double  '------> VARIÁVEL PARA ARMAZENAR O VALOR DO MOMENTO DE CÁLCULO AMPLIFICADO
-        Dim M1 As Double    '------> VARIÁVEL PARA ARMAZENAR O MAIOR MOMENTO SOLICITANTE DO PERFIL (EM VALOR ABSOLUTO)
-        Dim M2 As Double    '------> VARIÁVEL PARA ARMAZENAR O MENNO MOMENTO SOLICITANTE DO PERFIL (EM VALOR ABSOLUTO)
+        Dim M1 As Double    '------> VARIÁVEL PARA ARMAZENAR O MENOR MOMENTO SOLICITANTE DO PERFIL (EM VALOR ABSOLUTO)
+        Dim M2 As Double    '------> VARIÁVEL PARA ARMAZENAR O MAIOR MOMENTO SOLICITANTE DO PERFIL (EM VALOR ABSOLUTO)
         Dim Cm As Double    '------> VARIÁVEL PARA ARMAZENAR O CÁLCULO DO COEFICIENTE Cm
         Dim B1 As Double    '------> VARIÁVEL PARA ARMAZENAR O CÁLCULO DO COEFICIENTE B1
         Dim Ne As Double    '------> VARIÁVEL PARA ARMAZENAR O CÁLCULO DO ESFORÇO CRÍTICO ELÁSTICO NE
@@ -186,12 +186,12 @@ Partial Public Class Form_PRINCIPAL
         '           CÁLCULO DO MOMENTO DE CÁLCULO B1 * Msd COFORME NBR8800:2008 - 5.4.1.1 - 5.4.1.2
         '=====================================================================================================================================
 
-        M1 = System.Math.Max(System.Math.Abs(Aux_Msd_Inf), System.Math.Abs(Aux_Msd_Sup))
-        M2 = System.Math.Min(System.Math.Abs(Aux_Msd_Inf), System.Math.Abs(Aux_Msd_Sup))
+        M1 = System.Math.Min(System.Math.Abs(Aux_Msd_Inf), System.Math.Abs(Aux_Msd_Sup))
+        M2 = System.Math.Max(System.Math.Abs(Aux_Msd_Inf), System.Math.Abs(Aux_Msd_Sup))
 
-        ' M1 is the larger absolute end moment, so M1 / M2 is at least 1 and Cm is at most 0.2.
-        ' For example, equal end moments give 0.6 - 0.4 * 1 = 0.2. If M2 is zero, the Double
-        ' division yields Infinity, or NaN when both are zero, and Cm follows. Cm is rounded to 2
+        ' M1 is the smaller absolute end moment, so M1 / M2 is at most 1 and Cm is at least 0.2.
+        ' For example, equal end moments give 0.6 - 0.4 * 1 = 0.2. If M2 is zero, both are, the
+        ' Double division yields NaN, and Cm follows. Cm is rounded to 2
         ' decimals here, and that rounded value is what feeds B1.
         Cm = Math.Round(0.6 - 0.4 * (M1 / M2), 2)
 
@@ -202,9 +202,9 @@ Partial Public Class Form_PRINCIPAL
         RichTextBox_CALCULOS.Text &= Environment.NewLine
         RichTextBox_CALCULOS.Text &= "Cálculo do Coeficiente Cm: " & Environment.NewLine
         RichTextBox_CALCULOS.Text &= Environment.NewLine
-        RichTextBox_CALCULOS.Text &= "M1 Maior Momento Entre Msd Inferior e Msd Superior: " & CStr(M1 / 100) & " KN.m" & Environment.NewLine
+        RichTextBox_CALCULOS.Text &= "M1 Menor Momento Entre Msd Inferior e Msd Superior: " & CStr(M1 / 100) & " KN.m" & Environment.NewLine
         RichTextBox_CALCULOS.Text &= Environment.NewLine
-        RichTextBox_CALCULOS.Text &= "M2 Menor Momento Entre Msd Inferior e Msd Superior: " & CStr(M2 / 100) & " KN.m" & Environment.NewLine
+        RichTextBox_CALCULOS.Text &= "M2 Maior Momento Entre Msd Inferior e Msd Superior: " & CStr(M2 / 100) & " KN.m" & Environment.NewLine
         RichTextBox_CALCULOS.Text &= Environment.NewLine
         RichTextBox_CALCULOS.Text &= "Cm = 0.6 - 0.4 * (M1 / M2)" & Environment.NewLine
         RichTextBox_CALCULOS.Text &= Environment.NewLine

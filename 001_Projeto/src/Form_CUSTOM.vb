@@ -41,7 +41,7 @@ Public Class Form_CUSTOM
             Zx = (bf * tf * (d - tf) + (tw * (d - 2 * tf) ^ 2 / 4))
             Iy = (tf * bf ^ 3) / 6 + (h * tw ^ 3) / 12
             Wy = (bf ^ 2 * tf) / 3 + (tw ^ 3 * h) / (6 * bf)
-            Zy = (bf ^ 2 * tf) / 2 + ((d - 2 * tf) * tf ^ 2) / 4
+            Zy = (bf ^ 2 * tf) / 2 + ((d - 2 * tf) * tw ^ 2) / 4
 
             Rx = Math.Sqrt(Ix / Ag)
             Ry = Math.Sqrt(Iy / Ag)

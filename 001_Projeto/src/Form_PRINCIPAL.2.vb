@@ -286,7 +286,7 @@ Partial Public Class Form_PRINCIPAL
                 FUN_Verificacao_Dados_Entrada_2(Ma, Mb, Mc, Mmax, Deslocamento_Maximo)
             End If
 
-            Mrd = FUN_Mrd(Cb, Lb, fu, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, fy, Ry, Ix)
+            Mrd = FUN_Mrd(Cb, Lb, fu, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, fy, Ry, Iy)
 
             Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Visible = True
             Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Visible = True
@@ -295,9 +295,16 @@ Partial Public Class Form_PRINCIPAL
             ' shown as 123.45 KN.m after rounding to two places.
             Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Text = Math.Round(Mrd / 100, 2) & " " & "KN.m"
 
-            Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.ForeColor = Color.Blue
-            Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.ForeColor = Color.Blue
-            Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Text = "RESISTE AO ESFORÇO"
+            ' Mrd and Mmax are both in kN.cm; strictly greater than resists.
+            If Mrd > Mmax Then
+                Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.ForeColor = Color.Blue
+                Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.ForeColor = Color.Blue
+                Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Text = "RESISTE AO ESFORÇO"
+            Else
+                Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.ForeColor = Color.Red
+                Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.ForeColor = Color.Red
+                Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Text = "NÃO RESISTE AO ESFORÇO"
+            End If
 
 
         End If

@@ -58,7 +58,7 @@ Partial Public Class Form_PRINCIPAL
         ' Sub_Momento_Pilar call directly before the FUN_Mrd for the same axis so they run in
         ' matching pairs.
         Call Sub_Momento_Pilar(Msdx_Sup, Msdx_Inf, Lx)
-        MRdx = FUN_Mrd(Cb, Modulo_E, Fy, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Rx, Ix)
+        MRdx = FUN_Mrd(Cb, Modulo_E, Fy, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy)
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
         RichTextBox_CALCULOS.Text += "=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=" + System.Environment.NewLine
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
@@ -66,8 +66,8 @@ Partial Public Class Form_PRINCIPAL
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
         RichTextBox_CALCULOS.Text += "=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=" + System.Environment.NewLine
         Call Sub_Momento_Pilar(Msdy_Sup, Msdy_Inf, Ly)
-        ' The y-axis check passes Wy, Zy, Ry and Iy. All other arguments are the same as for the x
-        ' axis.
+        ' The y-axis check passes Wy and Zy. All other arguments, Ry and Iy for the lateral-torsional
+        ' buckling among them, are the same as for the x axis.
         MRdy = FUN_Mrd(Cb, Modulo_E, Fy, Wy, Zy, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy)
         ' Each axis must pair its own inertia, effective length factor and length (Ix/Kx/Lx,
         ' Iy/Ky/Ly). Both axes use the same axial force.
@@ -156,14 +156,14 @@ Partial Public Class Form_PRINCIPAL
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
         RichTextBox_CALCULOS.Text += "Área Liquida Efetiva = " & ALE & " cm²" + System.Environment.NewLine
 
-        Resistencia_Escoamento = Round((Ag * (Fu / ya1)), 2)
+        Resistencia_Escoamento = Round((Ag * (Fy / ya1)), 2)
 
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
         RichTextBox_CALCULOS.Text += "======================================================" + System.Environment.NewLine
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
         RichTextBox_CALCULOS.Text += "Cálculo da Resistência ao Escoamento da Seção Bruta:" + System.Environment.NewLine
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
-        RichTextBox_CALCULOS.Text += "Escoamento da Seção Bruta = Ag * (Fu / ya1)" + System.Environment.NewLine
+        RichTextBox_CALCULOS.Text += "Escoamento da Seção Bruta = Ag * (Fy / ya1)" + System.Environment.NewLine
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
         RichTextBox_CALCULOS.Text += "Resistência à Escoamento da Seção Bruta = " & Resistencia_Escoamento & " KN" + System.Environment.NewLine
 
