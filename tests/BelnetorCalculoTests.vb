@@ -47,6 +47,16 @@ Public Class BelnetorCalculoTests
         Return CDbl(Rotulo.Text.Split(" "c)(0))
     End Function
 
+    'Viga: entrada manual de Ma = Mb = Mc = Mmax = 100 kN.m (Cb = 1), flecha 1 cm e Vsd 50 kN
+    Private Sub Momentos_Manuais()
+        Belnetor.ListBox_VIGA_CARREGAMENTOS.SelectedItem = "Entrada Manual do Momento, Cortante e Deslocamento Maximo"
+        With Global.Belnetor.My.MyProject.Forms.Form_CARREGAMENTOS_VIGA_MANUAL
+            .TextBox_MA.Text = 100 : .TextBox_MB.Text = 100 : .TextBox_MC.Text = 100 : .TextBox_MMAX.Text = 100
+            .TextBox_DESLOCAMENTO.Text = 1 : .TextBox_VIGA_VSD.Text = 50
+            .Button_CARREGAMENTOS.PerformClick()
+        End With
+    End Sub
+
     'Fator de redução de flambagem global para λ0 <= 1,5
     Private Shared Function Qui(ByVal Esbeltez As Double, ByVal Fy As Double) As Double
         Dim Lambda0 = Esbeltez * Math.Sqrt(Fy / (Math.PI ^ 2 * E))
@@ -270,12 +280,7 @@ Public Class BelnetorCalculoTests
         End With
         Belnetor.TextBox_VIGA_LB.Text = 500
         Dialogs.Fechando(Sub() Belnetor.CheckBox_VIGA_CONTENCAO_LATERAL.Checked = True)
-        Belnetor.ListBox_VIGA_CARREGAMENTOS.SelectedItem = "Entrada Manual do Momento, Cortante e Deslocamento Maximo"
-        With Global.Belnetor.My.MyProject.Forms.Form_CARREGAMENTOS_VIGA_MANUAL
-            .TextBox_MA.Text = 100 : .TextBox_MB.Text = 100 : .TextBox_MC.Text = 100 : .TextBox_MMAX.Text = 100
-            .TextBox_DESLOCAMENTO.Text = 1 : .TextBox_VIGA_VSD.Text = 50
-            .Button_CARREGAMENTOS.PerformClick()
-        End With
+        Momentos_Manuais()
         Assert.Empty(Clica(Belnetor.Button_VIGA_CALCULAR))
         Dim Wx = (30 * 40 ^ 3 - 29 * 38 ^ 3) / (6 * 40), Zx = 30 * 1 * 39 + 1 * 38 ^ 2 / 4
         Dim Mpl = Zx * 25, Mr = 0.7 * 25 * Wx, LambP = 0.38 * Math.Sqrt(E / 25), LambR = 0.83 * Math.Sqrt(E / (0.7 * 25))
@@ -308,12 +313,7 @@ Public Class BelnetorCalculoTests
         Escolhe(Belnetor.TabPage_VIGA, Belnetor.ComboBox_ESCOLHA_TIPO_PERFIL_VIGA, "Perfil W Tipo I", "310x32,7")
         Aco("MR250")
         Belnetor.TextBox_VIGA_LB.Text = 500
-        Belnetor.ListBox_VIGA_CARREGAMENTOS.SelectedItem = "Entrada Manual do Momento, Cortante e Deslocamento Maximo"
-        With Global.Belnetor.My.MyProject.Forms.Form_CARREGAMENTOS_VIGA_MANUAL
-            .TextBox_MA.Text = 100 : .TextBox_MB.Text = 100 : .TextBox_MC.Text = 100 : .TextBox_MMAX.Text = 100
-            .TextBox_DESLOCAMENTO.Text = 1 : .TextBox_VIGA_VSD.Text = 50
-            .Button_CARREGAMENTOS.PerformClick()
-        End With
+        Momentos_Manuais()
         Assert.Equal(10000, Belnetor.Msd_VIGA, 6)
         Assert.Empty(Clica(Belnetor.Button_VIGA_CALCULAR))
         'λ = 500 / 2,155 = 232 passa de λr (160): viga longa, Mrd = Mcr / γa1, abaixo de FLA e FLM (Zx fy / γa1 = 107,5 kN.m)

@@ -404,10 +404,10 @@ Partial Public Class Form_PRINCIPAL
 
 #Region "Combobox - Tipo_Perfil_Escora"
 
-    Public Sub ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.SelectedIndexChanged
+    Public Sub ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.SelectedIndexChanged, ComboBox_ESCOLHA_TIPO_PERFIL_TRELICA.SelectedIndexChanged, ComboBox_ESCOLHA_TIPO_PERFIL_VIGA.SelectedIndexChanged, ComboBox_ESCOLHA_TIPO_PERFIL_PILAR.SelectedIndexChanged
 
 
-        Tipo = ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.Text
+        Tipo = CType(sender, ComboBox).Text
         FUN_Filtra_Tipo(Tipo)
         FUN_Picture(Tipo)
 
@@ -416,8 +416,9 @@ Partial Public Class Form_PRINCIPAL
         RichTextBox_CALCULOS.Text &= "(1) Escolha o Tipo de Perfil: " & Environment.NewLine
         RichTextBox_CALCULOS.Text &= "Tipo: " & Tipo & Environment.NewLine
 
-        ' The beam and column combos open the custom section form too (Form_PRINCIPAL.11.vb).
-        If ComboBox_ESCOLHA_TIPO_PERFIL_ESCORA.Text = "Custom Perfil I Soldado" Then
+        ' This handler serves the truss, beam and column combos too; only the strut, beam and column
+        ' combos list this type.
+        If Tipo = "Custom Perfil I Soldado" Then
             Form_CUSTOM.Show()
         End If
 

@@ -1,28 +1,6 @@
 Partial Public Class Form_PRINCIPAL
     Inherits System.Windows.Forms.Form
 
-#Region "Combobox - Tipo_Perfil_Trelica, Viga e Pilar"
-
-    Public Sub ComboBox_ESCOLHA_TIPO_PERFIL_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_ESCOLHA_TIPO_PERFIL_TRELICA.SelectedIndexChanged, ComboBox_ESCOLHA_TIPO_PERFIL_VIGA.SelectedIndexChanged, ComboBox_ESCOLHA_TIPO_PERFIL_PILAR.SelectedIndexChanged
-
-        Tipo = CType(sender, ComboBox).Text
-        FUN_Filtra_Tipo(Tipo)
-        FUN_Picture(Tipo)
-
-        'Codigo para Mostrar dados no richtextbox
-        RichTextBox_CALCULOS.Text &= Environment.NewLine
-        RichTextBox_CALCULOS.Text &= "(1) Escolha o Tipo de Perfil: " & Environment.NewLine
-        RichTextBox_CALCULOS.Text &= "Tipo: " & Tipo & Environment.NewLine
-
-        ' Only the beam and column combos list this type.
-        If Tipo = "Custom Perfil I Soldado" Then
-            Form_CUSTOM.Show()
-        End If
-
-    End Sub
-
-#End Region
-
 #Region "DataGridView - Perfis (Mono)"
 
     'O WinForms do Mono não dispara RowHeaderMouseClick: o clique no cabeçalho da linha chega por aqui
