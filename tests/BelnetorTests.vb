@@ -204,6 +204,20 @@ Public Class BelnetorTests
         Assert.Equal({Impressas, Impressas}, Previas)
     End Sub
 
+    'Pela impressora de verdade (o controlador padrão, para um arquivo PostScript que o Ghostscript lê): cada caractere do log, uma vez e em ordem, com as linhas longas quebradas
+    <Fact>
+    Public Sub Imprimir_Na_Impressora_Leva_Cada_Caractere_Do_Log()
+        Belnetor.RichTextBox_CALCULOS.Text = String.Join(Environment.NewLine, Enumerable.Range(1, 150).Select(Function(Linha) "Linha " & Linha & If(Linha Mod 10 = 0, String.Concat(Enumerable.Repeat(" palavra" & Linha, 30)), "")))
+        Dim Saida = Path.ChangeExtension(Arquivo, ".ps")
+        Belnetor.PrintDocument1.PrintController = New StandardPrintController()
+        Belnetor.PrintDocument1.PrinterSettings.PrintToFile = True
+        Belnetor.PrintDocument1.PrinterSettings.PrintFileName = Saida
+        Dialogs.Fechando(Sub() Belnetor.ImpressãoToolStripMenuItem.PerformClick())
+        Dim Texto = Process.Start(New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=txtwrite -sOutputFile=- """ & Saida & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        File.Delete(Saida)
+        Assert.Equal(String.Concat(Log.Where(Function(C) Not Char.IsWhiteSpace(C))), String.Concat(Texto.Where(Function(C) Not Char.IsWhiteSpace(C))))
+    End Sub
+
     <Fact>
     Public Sub About_Mostra_A_Caixa_E_Fechar_Fecha()
         Assert.Contains("Programa: Belnetor", Assert.Single(Dialogs.Fechando(Sub() Belnetor.AboutToolStripMenuItem1.PerformClick())))

@@ -11,8 +11,14 @@ Namespace RichTextBoxPrintCtrl
             Dim Texto As String = Me.Text.Substring(charFrom, charTo - charFrom)
             Dim Formato As New StringFormat(StringFormatFlags.LineLimit)
             Dim Cabem, Linhas As Integer
-            e.Graphics.MeasureString(Texto, Me.Font, e.MarginBounds.Size, Formato, Cabem, Linhas)
-            e.Graphics.DrawString(Texto.Substring(0, Cabem), Me.Font, Brushes.Black, e.MarginBounds, Formato)
+            Dim Margens As RectangleF = e.MarginBounds
+            'No Mono, o Graphics da impressora (o único sem área visível) só desenha o texto como MeasureString o mede em pontos (as margens vêm em centésimos de polegada); o da prévia, uma imagem, só na unidade padrão
+            If e.Graphics.IsVisibleClipEmpty Then
+                e.Graphics.PageUnit = GraphicsUnit.Point
+                Margens = New RectangleF(Margens.X * 0.72F, Margens.Y * 0.72F, Margens.Width * 0.72F, Margens.Height * 0.72F)
+            End If
+            e.Graphics.MeasureString(Texto, Me.Font, Margens.Size, Formato, Cabem, Linhas)
+            e.Graphics.DrawString(Texto.Substring(0, Cabem), Me.Font, Brushes.Black, Margens, Formato)
             Return charFrom + Cabem
         End Function
 
