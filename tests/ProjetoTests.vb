@@ -221,8 +221,9 @@ Public Class ProjetoTests
         Assert.True(Janela.TextBox_VIGA_DIST_ENRIJECEDORES.Visible)
         Janela.TextBox_VIGA_DIST_ENRIJECEDORES.Text = "27"
         Janela.Button_VIGA_CALCULAR.PerformClick()
-        'Sem contenção lateral: FLT com Cb = 12,5 Mmax / (2,5 Mmax + 3 Ma + 4 Mb + 3 Mc) = 1 (momentos iguais)
-        Assert.Contains("Cb = 1" & Environment.NewLine, Janela.RichTextBox_CALCULOS.Text)
+        'Sem contenção lateral: FLT com Cb = 12,5 Mmax / (2,5 Mmax + 3 Ma + 4 Mb + 3 Mc), Ma = Mc = 3 q L² / 32 + p L / 8 nos quartos do vão
+        Dim Quarto = 3 * 0.02 * 300 ^ 2 / 32 + 10 * 300 / 8
+        Assert.Contains("Cb = " & Math.Round(12.5 * Janela.Mmax / (6.5 * Janela.Mmax + 6 * Quarto), 2) & Environment.NewLine, Janela.RichTextBox_CALCULOS.Text)
         Assert.True(Janela.Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Visible)
         Assert.EndsWith(" KN.m", Janela.Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Text)
         'a / h = 27 / 18,16: kv = 5 + 5 / (a / h)²

@@ -45,9 +45,9 @@ Public Class Form_CARREGAMENTOS
                 ' distributed load and the central point load.
                 Form_PRINCIPAL.Deslocamento_Maximo = 0.013020833333333334 * (q * L ^ 4 / (Aux_E * I)) + 0.020833333333333332 * (p * L ^ 3 / (Aux_E * I))
                 Form_PRINCIPAL.Mmax = (q * L ^ 2 / 8) + (p * L / 4)
-                Form_PRINCIPAL.Ma = (-Momento / 2) + (p * L / 4) + (q * L ^ 2 / 8)
+                Form_PRINCIPAL.Ma = (-Momento / 2) + (p * L / 8) + (3 * q * L ^ 2 / 32)
                 Form_PRINCIPAL.Mb = (q * L ^ 2 / 8) + (p * L / 4)
-                Form_PRINCIPAL.Mc = (Momento / 2) + (p * L / 4) + (q * L ^ 2 / 8)
+                Form_PRINCIPAL.Mc = (Momento / 2) + (p * L / 8) + (3 * q * L ^ 2 / 32)
                 ' The results must be set before this call.
                 Form_PRINCIPAL.Carregamentos(Caso)
                 Me.Close()
