@@ -76,7 +76,7 @@ Partial Public Class Form_PRINCIPAL
             Fy = 37
             Fu = 49
         ElseIf Tipo_Aco = "CFR 400" Then
-            Fy = 37
+            Fy = 25
             Fu = 38
         ElseIf Tipo_Aco = "CFR 500" Then
             Fy = 31
