@@ -13,7 +13,7 @@ Partial Public Class Form_PRINCIPAL
     ''' Runs the whole column check and appends each step to RichTextBox_CALCULOS without clearing
     ''' it first. Inputs must share one unit system. The report prints cm, cm² and KN, so E and Fy
     ''' are in kN/cm² and Ag in cm², which makes Nrd come out in kN. With no As clause the return
-    ''' type is Object: the rounded Nrd when L &lt;= Lmax, otherwise the MsgBox button result.
+    ''' type is Object: the rounded Nrd when L &lt;= Lmax, otherwise 0.
     ''' </summary>
     Function FUN_Nrd_Compressao(ByRef K As Double, _
                                 ByRef L As Double, _
@@ -79,7 +79,7 @@ Partial Public Class Form_PRINCIPAL
 
             ' This is computed for every type but read only in the non-angle branch; equal-leg
             ' angles always get Qa = 1.
-            Lambda_AA = h / tf
+            Lambda_AA = h / tw
 
             If Tipo = "Cantoneira Abas Iguais" Then
                 Qa = 1
@@ -96,7 +96,7 @@ Partial Public Class Form_PRINCIPAL
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Para Todos os Perfis Exceto Cantoneira de Abas Iguais:" & Environment.NewLine
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
-                RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Lambda AA = h / tf" & Environment.NewLine
+                RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Lambda AA = h / tw" & Environment.NewLine
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Lambda AA = " & Round(Lambda_AA, 2) & Environment.NewLine
                 RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
@@ -112,27 +112,27 @@ Partial Public Class Form_PRINCIPAL
                     RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                     RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Qa = " & Qa & Environment.NewLine
                 Else
-                    Bef = 1.92 * tf * Sqrt(E / Fy) * (1 - (0.34 / Lambda_AA) * Sqrt(E / Fy))
+                    Bef = 1.92 * tw * Sqrt(E / Fy) * (1 - (0.34 / Lambda_AA) * Sqrt(E / Fy))
 
                     RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                     RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Se Lambda AA > Lambda AA Limite então:" & Environment.NewLine
                     RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
-                    RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Bef = 1.92 * Tf * Math.Sqrt(E / Fy) * (1 - (0.34 / Lambda_AA) * Math.Sqrt(E / Fy))" & Environment.NewLine
+                    RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Bef = 1.92 * Tw * Math.Sqrt(E / Fy) * (1 - (0.34 / Lambda_AA) * Math.Sqrt(E / Fy))" & Environment.NewLine
                     RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                     RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Bef = " & Round(Bef, 2) & " cm" & Environment.NewLine
 
                     'Atenção
                     If Bef <= h Then
                         ' The width beyond Bef is treated as ineffective and its area, (h - Bef) *
-                        ' tf, is removed from Ag. Qa is rounded to 2 decimals.
-                        Aef = Ag - (h - Bef) * tf
+                        ' tw, is removed from Ag. Qa is rounded to 2 decimals.
+                        Aef = Ag - (h - Bef) * tw
 
                         Qa = Round(Aef / Ag, 2)
 
                         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Se Bef <= b então:" & Environment.NewLine
                         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
-                        RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Aef = Ag - (b - Bef) * tf" & Environment.NewLine
+                        RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Aef = Ag - (b - Bef) * tw" & Environment.NewLine
                         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
                         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Aef = " & Round(Aef, 2) & " cm²" & Environment.NewLine
                         RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
@@ -394,8 +394,10 @@ Partial Public Class Form_PRINCIPAL
             RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
             RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "O Comprimento (L) Está Maior Que o Limite!!!" & Environment.NewLine
 
-            ' The dialog blocks until the user closes it. This path appends no Nrd to the report.
-            Return MsgBox("Comprimento Maior que o Limite")
+            ' The dialog blocks until the user closes it. This path appends no Nrd to the report
+            ' and returns Nrd unassigned (zero).
+            MsgBox("Comprimento Maior que o Limite")
+            Return Nrd
         End If
     End Function
 #End Region
