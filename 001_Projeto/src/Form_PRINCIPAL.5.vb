@@ -472,9 +472,9 @@ Partial Public Class Form_PRINCIPAL
                     Me.RichTextBox_CALCULOS.Text &= "Mrd = " & Math.Round(FLT_Mrd / 100, 2) & " KN.m" & System.Environment.NewLine()
 
                 ElseIf FLT_lambdaP < FLT_lambda And FLT_lambda <= FLT_lambdaR Then
-                    ' Unlike FLA and FLM, the interpolated moment here is scaled by Cb. With Cb =
-                    ' 1.136 at λ = λp the result is 1.136 * Mpl / ya1.
-                    FLT_Mrd = (Cb / ya1) * (FLT_Mpl - (FLT_Mpl - FLT_Mr) * ((FLT_lambda - FLT_lambdaP) / (FLT_lambdaR - FLT_lambdaP)))
+                    ' Unlike FLA and FLM, the interpolated moment here is scaled by Cb, and capped
+                    ' at Mpl / ya1. With Cb = 1.136 at λ = λp the result is the cap.
+                    FLT_Mrd = Math.Min((Cb / ya1) * (FLT_Mpl - (FLT_Mpl - FLT_Mr) * ((FLT_lambda - FLT_lambdaP) / (FLT_lambdaR - FLT_lambdaP))), FLT_Mpl / ya1)
 
                     Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine
 
@@ -636,14 +636,14 @@ Partial Public Class Form_PRINCIPAL
                     Dim H_FLM_lambda As Double = bf / (2 * tf)
                     ' Same flange λp as in the normal path: 10.75 for E / Fy = 800.
                     Dim H_FLM_lambdaP As Double = 0.38 * Math.Sqrt(E / Fy)
-                    ' The ElseIf tests below select their branch using this starting value (the
-                    ' web λr, 161.22 in the example). The Kc-based flange λr computed inside the
-                    ' two upper branches is used only in their formulas and report.
-                    Dim H_FLM_lambdaR As Double = FLA_lambdaR
+                    ' The ElseIf tests below select their branch using this flange λr, built
+                    ' from the same clamped Kc formula that the two upper branches recompute
+                    ' for their formulas and report.
+                    Dim H_FLM_lambdaR As Double = 0.95 * Math.Sqrt((Math.Min(0.76, Math.Max(0.35, 4 / Math.Sqrt(h / tw))) * E) / (0.7 * Fy))
 
                     ' Kpg is computed once from ar and from how far h / tw exceeds 5.7 * sqrt(E /
                     ' Fy). It multiplies W * Fy in all three flange branches.
-                    Dim Kpg As Double = 1 - (((ar / 1200) + (300 * ar)) * ((h / tw) - 5.7 * Math.Sqrt(E / Fy)))
+                    Dim Kpg As Double = 1 - ((ar / (1200 + (300 * ar))) * ((h / tw) - 5.7 * Math.Sqrt(E / Fy)))
 
                     If H_FLM_lambda <= H_FLM_lambdaP Then
                         FLM_Mrd = Kpg * W * Fy / ya1
@@ -663,7 +663,7 @@ Partial Public Class Form_PRINCIPAL
                         Me.RichTextBox_CALCULOS.Text &= "Seção Compacta" & System.Environment.NewLine
 
                         Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine()
-                        Me.RichTextBox_CALCULOS.Text &= "Kpg = 1 - (ar / 1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & System.Environment.NewLine
+                        Me.RichTextBox_CALCULOS.Text &= "Kpg = 1 - ar / (1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & System.Environment.NewLine
                         Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine()
                         Me.RichTextBox_CALCULOS.Text &= "Kpg = " & Math.Round(Kpg, 2) & System.Environment.NewLine
 
@@ -712,7 +712,7 @@ Partial Public Class Form_PRINCIPAL
                         Me.RichTextBox_CALCULOS.Text &= "Lambda R = " & Math.Round(H_FLM_lambdaR, 2) & System.Environment.NewLine
 
                         Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine()
-                        Me.RichTextBox_CALCULOS.Text &= "Kpg = 1 - (ar / 1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & System.Environment.NewLine
+                        Me.RichTextBox_CALCULOS.Text &= "Kpg = 1 - ar / (1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & System.Environment.NewLine
                         Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine()
                         Me.RichTextBox_CALCULOS.Text &= "Kpg = " & Kpg & System.Environment.NewLine
 
@@ -765,7 +765,7 @@ Partial Public Class Form_PRINCIPAL
                         Me.RichTextBox_CALCULOS.Text &= "Lambda R = " & Math.Round(H_FLM_lambdaR, 2) & System.Environment.NewLine
 
                         Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine()
-                        Me.RichTextBox_CALCULOS.Text &= "Kpg = 1 - (ar / 1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & System.Environment.NewLine
+                        Me.RichTextBox_CALCULOS.Text &= "Kpg = 1 - ar / (1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & System.Environment.NewLine
                         Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine()
                         Me.RichTextBox_CALCULOS.Text &= "Kpg = " & Math.Round(Kpg, 2) & System.Environment.NewLine
 
@@ -839,15 +839,15 @@ Partial Public Class Form_PRINCIPAL
         End If
 
         If Contencao_Lateral = 0 Then
-            ' FLA wins any tie, while FLM must be strictly lower than both others. The separate
-            ' FLT test below can only succeed when neither branch of this chain did, so it never
-            ' overrides a choice made here.
+            ' FLA wins any tie, and FLM wins a tie with FLT. The separate FLT test below can only
+            ' succeed when neither branch of this chain did, so it never overrides a choice made
+            ' here.
             If FLA_Mrd <= FLM_Mrd And FLA_Mrd <= FLT_Mrd Then
                 Mrd = FLA_Mrd
                 Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine
 
                 Me.RichTextBox_CALCULOS.Text &= "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLA." & System.Environment.NewLine
-            ElseIf FLM_Mrd < FLA_Mrd And FLM_Mrd < FLT_Mrd Then
+            ElseIf FLM_Mrd < FLA_Mrd And FLM_Mrd <= FLT_Mrd Then
                 Mrd = FLM_Mrd
                 Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine
 
