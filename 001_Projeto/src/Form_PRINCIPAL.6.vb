@@ -58,7 +58,7 @@ Partial Public Class Form_PRINCIPAL
         ' = 20000 and Fy = 25 they are 1.1 * 28.28 = 31.1 and PI * 33.81 = 106.2.
         LambdaAux2 = Math.PI * Math.Sqrt(E / (0.7 * Fy))
         ' With ar >= 0, Kpg stays at or below 1 only while Ht / tw is at least 5.7 * Sqrt(E / Fy).
-        Kpg = 1 - (ar / 1200 + 300 * ar) * ((Ht / tw) - 5.7 * Math.Sqrt(E / Fy))
+        Kpg = 1 - (ar / (1200 + 300 * ar)) * ((Ht / tw) - 5.7 * Math.Sqrt(E / Fy))
 
         RichTextBox_CALCULOS.Text += Environment.NewLine
         RichTextBox_CALCULOS.Text += "======================================================" + Environment.NewLine
