@@ -60,7 +60,7 @@ Partial Public Class Form_PRINCIPAL
     End Sub
     Public Sub FUN_Verificacao_Dados_Entrada_2(ByRef Ma As Double, ByRef Mb As Double, ByRef Mc As Double, ByRef Mmax As Double, ByRef Deslocamento_Maximo As Double)
 
-        If Not IsNumeric(Ma) Or Not IsNumeric(Mmax) Or Not IsNumeric(Mb) Or Not IsNumeric(Mc) Then
+        If Ma = 0 And Mmax = 0 And Mb = 0 And Mc = 0 Then
             MsgBox("Entrar com o Carregamento")
         End If
         ' Zero counts as "no deflection entered".
@@ -110,8 +110,12 @@ Partial Public Class Form_PRINCIPAL
         ElseIf ListBox_VIGA_ENRIJECEDORES.Text = "Com Enrijecedores" Then
             ' This branch needs a number in the distance box. When "Sem Enrijecedores" is chosen,
             ' a is left unchanged.
-            a = CDbl(TextBox_VIGA_DIST_ENRIJECEDORES.Text)
-            RichTextBox_CALCULOS.Text &= "Distancia Entre Enrijecedores Transversais - a = " & a & " cm" & Environment.NewLine
+            If Not IsNumeric(TextBox_VIGA_DIST_ENRIJECEDORES.Text) Then
+                MsgBox("Entrar com a Distancia Entre Enrijecedores Transversais - a")
+            Else
+                a = CDbl(TextBox_VIGA_DIST_ENRIJECEDORES.Text)
+                RichTextBox_CALCULOS.Text &= "Distancia Entre Enrijecedores Transversais - a = " & a & " cm" & Environment.NewLine
+            End If
         End If
 
 
