@@ -80,9 +80,10 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text &= "Se L > Lmax Então:" & Environment.NewLine
             RichTextBox_CALCULOS.Text &= Environment.NewLine
             RichTextBox_CALCULOS.Text &= "O comprimento (L) está maior que o comprimento limite!" & Environment.NewLine
-            ' This branch returns whatever MsgBox returns, and the summary window gets no entry
-            ' for it.
-            Return MsgBox("O comprimento (L) está maior que o comprimento limite!")
+            ' This branch shows a message and returns Nrd unassigned (zero), and the summary window
+            ' gets no entry for it.
+            MsgBox("O comprimento (L) está maior que o comprimento limite!")
+            Return Nrd
         End If
     End Function
 
@@ -156,14 +157,14 @@ Partial Public Class Form_BELNETOR
             Else
 
                 ' This branch runs only when h/tw exceeds 1.49 * sqrt(E/Fy), so the bracket stays
-                ' above 1 - 0.34/1.49 ≈ 0.77 and Bef stays positive. For example, tf = 0.8,
+                ' above 1 - 0.34/1.49 ≈ 0.77 and Bef stays positive. For example, tw = 0.8,
                 ' sqrt(E/Fy) = 28.28 and Lambda AA = 50 give Bef ≈ 35.09 cm.
-                Bef = 1.92 * tf * Math.Sqrt(E / Fy) * (1 - (0.34 / LambdaAAIn) * Math.Sqrt(E / Fy))
+                Bef = 1.92 * tw * Math.Sqrt(E / Fy) * (1 - (0.34 / LambdaAAIn) * Math.Sqrt(E / Fy))
 
                 RichTextBox_CALCULOS.Text &= Environment.NewLine
                 RichTextBox_CALCULOS.Text &= "Se Lambda AA > Lambda AA limite então:" & Environment.NewLine
                 RichTextBox_CALCULOS.Text &= Environment.NewLine
-                RichTextBox_CALCULOS.Text &= "Bef = 1.92 * tf * (E / Fy)^1/2 * (1 - (0.34 / Lambda AA) * (E / Fy)^1/2 )" & Environment.NewLine
+                RichTextBox_CALCULOS.Text &= "Bef = 1.92 * tw * (E / Fy)^1/2 * (1 - (0.34 / Lambda AA) * (E / Fy)^1/2 )" & Environment.NewLine
                 RichTextBox_CALCULOS.Text &= Environment.NewLine
                 RichTextBox_CALCULOS.Text &= "Bef = " & Math.Round(Bef, 2) & " cm" & Environment.NewLine
                 Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
@@ -172,14 +173,14 @@ Partial Public Class Form_BELNETOR
                 ' When the effective width covers the full h, no area is removed and Qa stays 1.
                 If Bef <= h Then
 
-                    Aef = Ag - (h - Bef) * tf
+                    Aef = Ag - (h - Bef) * tw
                     ' Qa is rounded to two decimals, and it is at most 1 because the removed strip
                     ' is non-negative here.
                     Qa = Math.Round(Aef / Ag, 2)
                     RichTextBox_CALCULOS.Text &= Environment.NewLine
                     RichTextBox_CALCULOS.Text &= "Se Bef <= b então:" & Environment.NewLine
                     RichTextBox_CALCULOS.Text &= Environment.NewLine
-                    RichTextBox_CALCULOS.Text &= "Aef = Ag - (b - Bef) * tf" & Environment.NewLine
+                    RichTextBox_CALCULOS.Text &= "Aef = Ag - (b - Bef) * tw" & Environment.NewLine
                     RichTextBox_CALCULOS.Text &= Environment.NewLine
                     RichTextBox_CALCULOS.Text &= "Aef = " & Math.Round(Aef, 2) & " cm²" & Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
