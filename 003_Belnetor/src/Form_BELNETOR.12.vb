@@ -115,10 +115,11 @@ Partial Public Class Form_BELNETOR
 
         ElseIf lambdap < lambda And lambda <= lambdar Then
             ' This is a linear interpolation between Mpl at lambdap and Mr at lambdar, scaled by
-            ' Cb / ya1. Halfway between the two limits it gives (Cb / ya1) * (Mpl + Mr) / 2. This
+            ' Cb / ya1 and capped at Mpl / ya1. Halfway between the two limits it gives
+            ' (Cb / ya1) * (Mpl + Mr) / 2, or the cap if that is smaller. This
             ' branch is entered only when lambdar > lambdap, so the denominator is never zero
             ' here.
-            Mrd = (Cb / ya1) * (Mpl - ((Mpl - Mr) * ((lambda - lambdap) / (lambdar - lambdap))))
+            Mrd = Math.Min((Cb / ya1) * (Mpl - ((Mpl - Mr) * ((lambda - lambdap) / (lambdar - lambdap)))), Mpl / ya1)
             RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
             RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & "Lambda = Lb / Ry" & Environment.NewLine
             RichTextBox_CALCULOS.Text = RichTextBox_CALCULOS.Text & Environment.NewLine
