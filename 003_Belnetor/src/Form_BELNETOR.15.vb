@@ -13,10 +13,10 @@ Partial Public Class Form_BELNETOR
         Dim Aux_M1 As Double
         Dim Aux_M2 As Double
 
-        ' Min and Max compare signed values, so M1 is the algebraically smaller moment, not the
-        ' smaller magnitude. If M2 is zero, M1 / M2 is infinite or NaN, and so is Cm.
-        Aux_M1 = Math.Min(Aux_Msd_Inf, Aux_Msd_Sup)
-        Aux_M2 = Math.Max(Aux_Msd_Inf, Aux_Msd_Sup)
+        ' M2 is the end moment of larger magnitude and M1 is the other one, both keeping their
+        ' signs. If M2 is zero, M1 / M2 is infinite or NaN, and so is Cm.
+        Aux_M1 = If(Math.Abs(Aux_Msd_Inf) < Math.Abs(Aux_Msd_Sup), Aux_Msd_Inf, Aux_Msd_Sup)
+        Aux_M2 = If(Math.Abs(Aux_Msd_Inf) < Math.Abs(Aux_Msd_Sup), Aux_Msd_Sup, Aux_Msd_Inf)
 
         Dim Cm As Double
         ' Cm is rounded to two decimals before B1 uses it. For M1 = 2000 and M2 = 5000, Cm = 0.6 -
@@ -65,9 +65,10 @@ Partial Public Class Form_BELNETOR
 
         '************************
         Dim B1 As Double
-        ' B1 grows without bound as Nsd approaches Ne. When Nsd exceeds Ne the result is negative,
-        ' and the check below turns it into 1.
+        ' B1 grows without bound as Nsd approaches Ne. When Nsd exceeds Ne the column is unstable
+        ' and B1 is taken as infinite.
         B1 = Math.Round(Cm / (1 - Nsd / Ne), 2)
+        If Nsd > Ne Then B1 = Double.PositiveInfinity
 
         RichTextBox_CALCULOS.Text &= Environment.NewLine
         RichTextBox_CALCULOS.Text &= "Cálculo do Coeficiente Amplificador B1:" & Environment.NewLine
@@ -97,8 +98,8 @@ Partial Public Class Form_BELNETOR
 
         '*********************
         Dim Msd_Final As Double
-        ' Only the larger end moment is amplified.
-        Msd_Final = Math.Round(B1 * Aux_M2, 2)
+        ' Only the larger end moment is amplified, taken by its magnitude.
+        Msd_Final = Math.Round(B1 * Math.Abs(Aux_M2), 2)
 
         RichTextBox_CALCULOS.Text &= Environment.NewLine
         RichTextBox_CALCULOS.Text &= "======================================================" & Environment.NewLine
