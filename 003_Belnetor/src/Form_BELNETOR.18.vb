@@ -24,7 +24,7 @@ Partial Public Class Form_BELNETOR
     End Sub
     Public Sub FUN_Verificacao_Dados_Entrada_2(ByRef Ma As Double, ByRef Mb As Double, ByRef Mc As Double, ByRef Mmax As Double, ByRef Deslocamento_Maximo As Double)
         ' This method only shows messages; it never changes its ByRef arguments.
-        If IsNumeric(Ma) = False Or IsNumeric(Mmax) = False Or IsNumeric(Mb) = False Or IsNumeric(Mc) = False Then MsgBox("Entrar com o Carregamento")
+        If Ma = 0 And Mmax = 0 And Mb = 0 And Mc = 0 Then MsgBox("Entrar com o Carregamento")
         ' A maximum displacement of zero is treated as not entered.
         If Deslocamento_Maximo = 0 Then MsgBox("Entrar com o Deslocamento Maximo")
     End Sub
@@ -37,7 +37,7 @@ Partial Public Class Form_BELNETOR
         If IsNumeric(TextBox_VIGA_LB.Text) = False Then MsgBox("Entrar com o Comprimento Destravado da Barra - Lb") Else Lb = TextBox_VIGA_LB.Text : RichTextBox_CALCULOS.Text += "Comprimento Destravado da Barra - Lb = " & Lb & " cm" & Environment.NewLine
         ' An empty selection selects the first item and forces a = 0. "Com Enrijecedores" reads
         ' the stiffener distance. Any other selection leaves a unchanged.
-        If ListBox_VIGA_ENRIJECEDORES.Text = "" Then ListBox_VIGA_ENRIJECEDORES.SetSelected(0, True) : a = 0 Else If ListBox_VIGA_ENRIJECEDORES.Text = "Com Enrijecedores" Then a = TextBox_VIGA_DIST_ENRIJECEDORES.Text : RichTextBox_CALCULOS.Text += "Distancia Entre Enrijecedores Transversais - a = " & a & " cm" & Environment.NewLine
+        If ListBox_VIGA_ENRIJECEDORES.Text = "" Then ListBox_VIGA_ENRIJECEDORES.SetSelected(0, True) : a = 0 Else If ListBox_VIGA_ENRIJECEDORES.Text = "Com Enrijecedores" Then If IsNumeric(TextBox_VIGA_DIST_ENRIJECEDORES.Text) = False Then MsgBox("Entrar com a Distancia Entre Enrijecedores Transversais - a") Else a = TextBox_VIGA_DIST_ENRIJECEDORES.Text : RichTextBox_CALCULOS.Text += "Distancia Entre Enrijecedores Transversais - a = " & a & " cm" & Environment.NewLine
         ' This repeats the checks above so the report ends with a note whenever any required input
         ' is missing.
         If IsNumeric(TextBox_VIGA_LB.Text) = False Or IsNumeric(TextBox_VIGA_FU.Text) = False Or IsNumeric(TextBox_VIGA_E.Text) = False Or IsNumeric(TextBox_VIGA_FY.Text) = False Then RichTextBox_CALCULOS.Text += Environment.NewLine : RichTextBox_CALCULOS.Text += "Entrar com os dados que forão indicados!" & Environment.NewLine
