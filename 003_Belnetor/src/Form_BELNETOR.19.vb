@@ -122,7 +122,7 @@ Partial Public Class Form_BELNETOR
         If Texto = "CGR 400" Then Fy = 25 : Fu = 38
         ' Both grade names map to the same strengths.
         If Texto = "CGR 500" Or Texto = "CGR 500A" Then Fy = 37 : Fu = 49
-        If Texto = "CFR 400" Then Fy = 37 : Fu = 38
+        If Texto = "CFR 400" Then Fy = 25 : Fu = 38
         If Texto = "CFR 500" Then Fy = 31 : Fu = 45
 
         RichTextBox_CALCULOS.Text &= "Fy: " & Fy & " KN/cm²" & Environment.NewLine
