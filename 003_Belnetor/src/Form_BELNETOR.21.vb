@@ -239,13 +239,14 @@ Partial Public Class Form_BELNETOR
 
         ' And evaluates both sides even after a cancel. FileName is an empty string then, not
         ' Nothing, so the Length check does not throw.
-        If oSaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK _
-                    And oSaveFileDialog1.FileName.Length > 0 Then
-            oWorkBook.SaveAs(oSaveFileDialog1.FileName)
-
+        Try
+            If oSaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK _
+                        And oSaveFileDialog1.FileName.Length > 0 Then
+                oWorkBook.SaveAs(oSaveFileDialog1.FileName)
+            End If
+        Finally
             oExcel.Quit()
-
-        End If
+        End Try
 
     End Sub
 
