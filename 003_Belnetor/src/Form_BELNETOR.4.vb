@@ -22,9 +22,12 @@ Partial Public Class Form_BELNETOR
         Dim Msdy_Final As Double
 
 
-        ' CDbl parses using the current culture and throws on empty or non-numeric text. Nothing
-        ' here catches that, so the click stops before any result is shown.
-        Lb = CDbl(TextBox_PILAR_LB.Text)
+        ' The inputs are parsed using the current culture. Empty or non-numeric text shows a
+        ' message and stops the click before any result is shown.
+        If Not Double.TryParse(TextBox_PILAR_LB.Text, Lb) OrElse Not Double.TryParse(TextBox_PILAR_E.Text, Modulo_E) OrElse Not Double.TryParse(TextBox_PILAR_FY.Text, Fy) Then
+            MessageBox.Show("Preencha comprimento, módulo E e Fy com valores numéricos válidos.")
+            Exit Sub
+        End If
 
         ' Effective buckling lengths are the input length scaled by the per-axis factor. For
         ' example, Lb = 300 and Kx = 0.8 give Lx = 240. Kx and Ky must be set on this form before
