@@ -88,8 +88,8 @@ Partial Public Class Form_BELNETOR
         ' Ct is held within 0.6 to 0.9 only after the raw value is logged, so the log shows both.
         ' Example: NPX = 2, DPX = 5, Xg = 3 gives 1 - 0.6 = 0.4, which is raised to 0.6. With NPX
         ' = 1 the divisor is zero. If Xg is above zero, Ct becomes minus infinity and is raised to
-        ' 0.6. If Xg is zero, Ct is NaN, fails both tests and flows into Ae and Nrd_B.
-        If Ct < 0.6 Then
+        ' 0.6. If Xg is zero, Ct is NaN and is likewise set to 0.6.
+        If Ct < 0.6 Or Double.IsNaN(Ct) Then
             Ct = 0.6
 
             Me.RichTextBox_CALCULOS.Text &= Environment.NewLine
