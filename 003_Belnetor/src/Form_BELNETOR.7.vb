@@ -250,7 +250,7 @@ Partial Class Form_BELNETOR
                 'OBSERVAÇÃO: o Kc já foi verificado no incio do procedimento.
                 '4.2.Q - c.5 - p.75
                 Lambda_AL_1 = 0.64 * Math.Sqrt(E / (Fy * kc))
-                Lambda_AL_2 = 1.17 * Math.Sqrt(E / (Fy * kc))
+                Lambda_AL_2 = 1.17 * Math.Sqrt(E / (Fy / kc))
 
                 ' The lower bound is the Lambda_ALLimite computed from the clamped kc. The upper
                 ' bound is Lambda_AL_2.
@@ -260,7 +260,7 @@ Partial Class Form_BELNETOR
                     Qs = 1.415 - 0.65 * Lambda_AL * Math.Sqrt(Fy / (kc * E))
 
                     RichTextBox_CALCULOS.Text += Environment.NewLine
-                    RichTextBox_CALCULOS.Text += ("Se Lambda AL > 0.64 * (E / (Fy * kc))^1/2 e Lambda AL <= 1.17 * (E / (Fy * kc))^1/2 então: ") + Environment.NewLine
+                    RichTextBox_CALCULOS.Text += ("Se Lambda AL > 0.64 * (E / (Fy / kc))^1/2 e Lambda AL <= 1.17 * (E / (Fy / kc))^1/2 então: ") + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += ("Qs = 1.415 - 0.65 * Lambda AL * (Fy / (kc * E))^1/2") + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
