@@ -105,7 +105,7 @@ Partial Public Class Form_BELNETOR
             ElseIf Contencao_Lateral = 0 Then
 
                 ' A tie between FLA and another limit state goes to FLA because this test uses <=.
-                ' The two tests after it are strict.
+                ' A tie between FLM and FLT after it goes to FLM.
                 If MplFLA <= MplFLM And MplFLA <= MplFLT Then
                     Mrd = MplFLA
                     RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -118,7 +118,7 @@ Partial Public Class Form_BELNETOR
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                     Return Mrd
-                ElseIf MplFLM < MplFLA And MplFLM < MplFLT Then
+                ElseIf MplFLM < MplFLA And MplFLM <= MplFLT Then
                     Mrd = MplFLM
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM." + Environment.NewLine
@@ -261,7 +261,7 @@ Partial Public Class Form_BELNETOR
                     ElseIf Contencao_Lateral = 0 Then
 
                         ' A tie between tension flange yielding and another state goes to tension
-                        ' flange yielding. The later tests are strict.
+                        ' flange yielding. A later tie between FLM Esbelta and FLT Esbelta goes to FLM Esbelta.
                         If MplFLMTracionada <= MplFLMEsbelta And MplFLMTracionada <= MplFLTEsbelta Then
                             Mrd = MplFLMTracionada
                             RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -274,7 +274,7 @@ Partial Public Class Form_BELNETOR
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                             Return Mrd
-                        ElseIf MplFLMEsbelta < MplFLMTracionada And MplFLMEsbelta < MplFLTEsbelta Then
+                        ElseIf MplFLMEsbelta < MplFLMTracionada And MplFLMEsbelta <= MplFLTEsbelta Then
                             Mrd = MplFLMEsbelta
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM Esbelta." + Environment.NewLine
@@ -310,10 +310,10 @@ Partial Public Class Form_BELNETOR
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "Escolha Outro Perfil : Relação (h / tw) excedeu 260 cm" + Environment.NewLine
 
-                    ' Returns the MsgBox result after the user closes the dialog, not a
-                    ' resistance. A caller that treats the return value as a moment gets that
-                    ' result instead.
-                    Return MsgBox("Escolha Outro Perfil : Relação h / tw excedeu 260 cm")
+                    ' Shows the message and returns 0 after the user closes the dialog, since no
+                    ' resistance applies.
+                    MsgBox("Escolha Outro Perfil : Relação h / tw excedeu 260 cm")
+                    Return 0
                 End If
             Else
                 RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -324,13 +324,13 @@ Partial Public Class Form_BELNETOR
                 Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                 Form_RESUMO.RichTextBox_CALCULOS.Text += "Escolha Outro Perfil: ar > 10" + Environment.NewLine
 
-                ' As above, the caller receives the MsgBox result rather than a moment.
-                Return MsgBox("Escolha Outro Perfil: ar > 10")
+                ' As above, the caller receives 0 rather than a moment.
+                MsgBox("Escolha Outro Perfil: ar > 10")
+                Return 0
             End If
         End If
         ' Reached only when no branch above returns. That happens when Contencao_Lateral is
-        ' neither 0 nor 1, or when no candidate is strictly the smallest, e.g. FLM equal to FLT
-        ' and both below FLA.
+        ' neither 0 nor 1.
         Return 0
     End Function
 End Class
