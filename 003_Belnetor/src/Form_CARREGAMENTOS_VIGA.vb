@@ -59,7 +59,7 @@ Public Class Form_CARREGAMENTOS_VIGA
                     .Text = .Text & Environment.NewLine
                     .Text = .Text & "p = " & Math.Round(p, 2) & " KN" & Environment.NewLine
                     .Text = .Text & "q = " & Math.Round(q * 100, 2) & " KN/m" & Environment.NewLine
-                    .Text = .Text & "M = " & Math.Round(Momento, 2) & " KN.m" & Environment.NewLine
+                    .Text = .Text & "M = " & Math.Round(Momento / 100, 2) & " KN.m" & Environment.NewLine
                     .Text = .Text & Environment.NewLine
                     .Text = .Text & "Deslocamento Maximo = Abs( 5 / 384 * (q * L^4) / (E * I)  + 1 / 48 * (p * L^3) / (E * I) )" & Environment.NewLine
                     .Text = .Text & Environment.NewLine
@@ -126,7 +126,7 @@ Public Class Form_CARREGAMENTOS_VIGA
                     .Text = .Text & Environment.NewLine
                     .Text = .Text & "p = " & Math.Round(p, 2) & " KN" & Environment.NewLine
                     .Text = .Text & "q = " & Math.Round(q * 100, 2) & " KN/m" & Environment.NewLine
-                    .Text = .Text & "M = " & Math.Round(Momento, 2) & " KN.m" & Environment.NewLine
+                    .Text = .Text & "M = " & Math.Round(Momento / 100, 2) & " KN.m" & Environment.NewLine
                     .Text = .Text & Environment.NewLine
 
                     .Text = .Text & "Deslocamento Maximo = Abs(((q * L^4) / (8 * E * I)) + ((p * L^3) / (3 * E * I)) + ((M * L^2) / (2 * E * I))" & Environment.NewLine
@@ -174,8 +174,8 @@ Public Class Form_CARREGAMENTOS_VIGA
                 Deslocamento_Maximo = Math.Abs(1)
                 ' The term (q L/2 + p/2 - 3M/(2L)) is the support reaction; it is multiplied by
                 ' L/2 here and by L/4 for Ma, where q L^2/32 is q(L/4)^2/2.
-                Mmax = Math.Abs(-q * L ^ 3 / 12 - p * L / 8 + Momento / 4 + (q * L / 2 + p / 2 - (3 * Momento) / (2 * L)) * L / 2 - q * L ^ 2 / 8)
-                Ma = Math.Abs(-q * L ^ 3 / 12 - p * L / 8 + Momento / 4 + (q * L / 2 + p / 2 - (3 * Momento) / (2 * L)) * L / 4 - q * L ^ 2 / 32)
+                Mmax = Math.Abs(-q * L ^ 2 / 12 - p * L / 8 + Momento / 4 + (q * L / 2 + p / 2 - (3 * Momento) / (2 * L)) * L / 2 - q * L ^ 2 / 8)
+                Ma = Math.Abs(-q * L ^ 2 / 12 - p * L / 8 + Momento / 4 + (q * L / 2 + p / 2 - (3 * Momento) / (2 * L)) * L / 4 - q * L ^ 2 / 32)
                 Mb = Mmax
                 Mc = Ma
                 Form_BELNETOR.Deslocamento_Maximo = Deslocamento_Maximo
