@@ -63,6 +63,10 @@ Public Class Form_PERFIL_CUSTOM
             If TextBox_H.Text = "" Then
                 h = d - 2 * tf
             Else
+                If Not IsNumeric(TextBox_H.Text) Then
+                    MsgBox("Entrar com a h (cm)")
+                    Exit Sub
+                End If
                 h = CDbl(TextBox_H.Text)
             End If
 
