@@ -60,10 +60,11 @@ Public Class Projeto003Tests
         Assert.Equal(Ae * 400 / 1.35 / 1000, CDbl(Janela.Label_RUPTURA_SECAO_LIQUIDA_RESULTADO.Text), 6)
         Assert.Equal(605 * 250 / 1.1 / 1000, CDbl(Janela.Label_ESCOAMENTO_SECAO_BRUTA_RESULTADO.Text), 6)
         'Uma linha em Y: só o caminho 2 (largura da aba 50,8, espaçamento Y 0)
-        Dim C2 = (2 * 50 + 30) * 6.35 - 2.5 * 13 * 6.35
+        Dim B2 = (2 * 50 + 30) * 6.35
+        Dim C2 = B2 - 2.5 * 13 * 6.35
         Dim F2 = (0 + 50.8 / 2 - 0.5 * 13) * 6.35
         Dim H2 = 400 / 1.35 * (0.6 * C2 + 0.5 * F2) / 1000
-        Dim I2 = (0.6 * 250 * C2 + 0.5 * 400 * F2) / 1.35 / 1000
+        Dim I2 = (0.6 * 250 * B2 + 0.5 * 400 * F2) / 1.35 / 1000
         Assert.Equal(Math.Min(H2, I2), CDbl(Janela.Label_CISALHAMENTO_BLOCO_RESULTADO.Text), 6)
     End Sub
 
@@ -78,10 +79,11 @@ Public Class Projeto003Tests
         Return CDbl(Janela.Label_CISALHAMENTO_BLOCO_RESULTADO.Text)
     End Function
 
-    'Bloco pelo caminho k: B = n (lc + borda) t, C = B - n (nx - 0,5) df t, G = min(fu/ya2 (0,6 C + Ct F), (0,6 fy C + Ct fu F)/ya2)
+    'Bloco pelo caminho k: B = n (lc + borda) t, C = B - n (nx - 0,5) df t, G = min(fu/ya2 (0,6 C + Ct F), (0,6 fy B + Ct fu F)/ya2)
     Private Function Caminho(ByVal N As Integer, ByVal NPX As Integer, ByVal F As Double, ByVal Ct As Double) As Double
-        Dim C = N * ((NPX - 1) * 50 + 30) * 6.35 - N * (NPX - 0.5) * 13 * 6.35
-        Return Math.Min(400 / 1.35 * (0.6 * C + Ct * F) / 1000, (0.6 * 250 * C + Ct * 400 * F) / 1.35 / 1000)
+        Dim B = N * ((NPX - 1) * 50 + 30) * 6.35
+        Dim C = B - N * (NPX - 0.5) * 13 * 6.35
+        Return Math.Min(400 / 1.35 * (0.6 * C + Ct * F) / 1000, (0.6 * 250 * B + Ct * 400 * F) / 1.35 / 1000)
     End Function
 
     <Fact>

@@ -151,6 +151,15 @@ Public Class Janela
 
     Sub Button_CALCULAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CALCULAR.Click
 
+        If Var_ya1 = 0 OrElse Var_ya2 = 0 Then
+            MsgBox("Selecione o tipo de ações.")
+            Exit Sub
+        End If
+        If Var_Coeficiente_Tensao = 0 Then
+            MsgBox("Selecione o coeficiente de tensão.")
+            Exit Sub
+        End If
+
         'Diâmetro do parafuso e furo
         Var_Diamentro_Parafuso = TextBox_DIAMETRO_PARAFUSO.Text
         ' Example: the default 9.5 mm bolt gives a 13 mm hole.
@@ -180,14 +189,15 @@ Public Class Janela
         ' = 20 mm and 3 bolts at 50 mm give 1 - 20/100 = 0.8. With one bolt in X, lc is 0 and a
         ' positive ec gives -Infinity, which the floor below lifts to 0.6.
         Var_Fator_Redutor_Area = 1 - Var_Excentricidade / ((Var_Numero_Parafuso_X - 1) * Var_Distancia_Parafuso_X)
-        ' Ct is floored at 0.6, and no upper cap is applied here.
+        ' Ct is kept between 0.6 and 0.9.
         If Var_Fator_Redutor_Area < 0.6 Then
             Var_Fator_Redutor_Area = 0.6
+        ElseIf Var_Fator_Redutor_Area > 0.9 Then
+            Var_Fator_Redutor_Area = 0.9
         End If
         Var_Area_Liquida_Efetiva = Var_Fator_Redutor_Area * Var_Area_Liquida
         ' mm² times MPa gives N, so dividing by 1000 yields kN. Rupture divides by ya2 and
-        ' yielding by ya1. Both are 0 until a load combination is picked, and these results then
-        ' come out as Infinity.
+        ' yielding by ya1. Both are checked above to be set by a load combination.
         Var_Ruptura_Secao_Liquida = Var_Area_Liquida_Efetiva * (Var_Tensao_Ruptura_Aco / (Var_ya2)) / 1000
         Var_Escoamento_Secao_Bruta = Var_Area_Bruta * (Var_Tensao_Escoamento_Aco / Var_ya1) / 1000
 
@@ -233,11 +243,10 @@ Public Class Janela
         ' With one line in Y this term is 0.
         V_F1 = (Var_Numero_Parafuso_Y - 1) * (Var_Distancia_Parafuso_Y - Var_Diamentro_Furo) * Var_Espessura
 
-        ' Var_Coeficiente_Tensao stays 0 until a tension item is chosen, and that drops the
-        ' tension area from both terms.
+        ' Var_Coeficiente_Tensao is checked above, so a tension item has been chosen here.
         V_H1 = (((Var_Tensao_Ruptura_Aco) / Var_ya2) * ((0.6 * V_C1) + (Var_Coeficiente_Tensao * (V_F1))) / 1000)
 
-        V_I = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * V_C1) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * V_F1)) / 1000
+        V_I = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * V_B1) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * V_F1)) / 1000
 
         ' The smaller of V_H1 and V_I governs path 1.
         If (V_H1 <= V_I) Then
@@ -260,7 +269,7 @@ Public Class Janela
 
         V_H2 = (((Var_Tensao_Ruptura_Aco) / Var_ya2) * ((0.6 * V_C2) + (Var_Coeficiente_Tensao * (V_F2))) / 1000)
 
-        V_I = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * V_C2) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * V_F2)) / 1000
+        V_I = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * V_B2) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * V_F2)) / 1000
 
         If (V_H2 <= V_I) Then
             V_G2 = V_H2
