@@ -14,7 +14,11 @@ Partial Public Class Form_PRINCIPAL
     Public Sub Button_PILAR_CALCULAR_Click(sender As Object, e As EventArgs) Handles Button_PILAR_CALCULAR.Click
         Dim Lb, Modulo_E, Contencao_Lateral, Cb, Fy, Lx, Ly As Double
         ' Text is converted to Double implicitly with the current culture. Empty or non-numeric
-        ' text throws before any report line is written.
+        ' text shows a message and stops the click before any report line is written.
+        If Not IsNumeric(TextBox_PILAR_LB.Text) Or Not IsNumeric(TextBox_PILAR_E.Text) Or Not IsNumeric(TextBox_PILAR_FY.Text) Or Not IsNumeric(TextBox_PILAR_LX.Text) Or Not IsNumeric(TextBox_PILAR_LY.Text) Then
+            MsgBox("Preencha comprimento, módulo E e Fy com valores numéricos válidos.")
+            Exit Sub
+        End If
         Lb = TextBox_PILAR_LB.Text
         Modulo_E = TextBox_PILAR_E.Text
         Fy = TextBox_PILAR_FY.Text
@@ -120,8 +124,8 @@ Partial Public Class Form_PRINCIPAL
         ' Connection length is (NPX - 1) * DPX, and the ratio is rounded to 2 places before it is
         ' subtracted from 1. Example: Xg 2.5, NPX 3, DPX 7.5 gives 2.5 / 15 = 0.1667, rounded to
         ' 0.17, so FRA = 0.83. With NPX = 1 the divisor is zero. A positive Xg then yields
-        ' -Infinity, which the clamp below lifts to 0.6. Xg = 0 yields NaN, which fails both clamp
-        ' tests and passes through unchanged.
+        ' -Infinity, which the clamp below lifts to 0.6. Xg = 0 yields NaN, which is likewise set
+        ' to 0.6.
         FRA = (1 - (Round(Xg / ((NPX - 1) * DPX), 2)))
 
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
@@ -135,7 +139,7 @@ Partial Public Class Form_PRINCIPAL
 
         ' FRA is kept within 0.6 to 0.9. The report shows a clamped line only when a bound was
         ' applied.
-        If FRA < 0.6 Then
+        If FRA < 0.6 Or Double.IsNaN(FRA) Then
             FRA = 0.6
 
             RichTextBox_CALCULOS.Text += System.Environment.NewLine
