@@ -269,6 +269,37 @@ Public Class BelnetorCalculoTests
     End Sub
 
     <Fact>
+    Public Sub Alma_Esbelta_Na_Compressao_Usa_A_Espessura_Da_Alma()
+        'h 100, tw 0,5, Ag 140: h / tw = 200 passa de 1,49 (E/fy)^1/2; bef = 1,92 tw (E/fy)^1/2 (1 - 0,34 / 200 (E/fy)^1/2)
+        Dim Raiz = Math.Sqrt(E / 25)
+        Dim Bef = 1.92 * 0.5 * Raiz * (1 - 0.34 / 200 * Raiz)
+        Assert.Equal(Math.Round((140 - (100 - Bef) * 0.5) / 140, 2), CDbl(Belnetor.FUN_Flambagem_Local_Alma(100, 0.5, "Perfil VS", E, 25, 140)), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Carregamento_Caso_C_Da_O_Momento_Com_L_Ao_Quadrado()
+        'Caso C, q = 60 kN/m em 5 m: Mmax = |-q L² / 12 + (q L / 2) L / 2 - q L² / 8| = q L² / 24
+        Escolhe(Belnetor.TabPage_VIGA, Belnetor.ComboBox_ESCOLHA_TIPO_PERFIL_VIGA, "Perfil VS", "500x61")
+        Aco("MR250")
+        Belnetor.TextBox_VIGA_LB.Text = 500
+        Belnetor.ListBox_VIGA_CARREGAMENTOS.SelectedItem = "Carregamentos Comuns"
+        With Global.Belnetor.My.MyProject.Forms.Form_CARREGAMENTOS_VIGA
+            .RadioButtonC.Checked = True
+            .TextBox_P.Text = 0 : .TextBox_Q.Text = 60 : .TextBox_M.Text = 0
+            .Button_OK.PerformClick()
+        End With
+        Assert.Equal(0.6 * 500 ^ 2 / 24, Belnetor.Msd_VIGA, 6)
+    End Sub
+
+    <Fact>
+    Public Sub Pilar_Amplifica_O_Maior_Momento_Em_Modulo()
+        'Pontas -1 e -3 kN.m: M2 = -3, Cm = 0,6 - 0,4 / 3 = 0,47; Nsd pequeno dá B1 = 1 e Msd = 3 kN.m
+        Assert.Equal(300.0, CDbl(Belnetor.FUN_Msd_Final(-100, -300, 1, E, 1000, 1, 300)), 6)
+        'Nsd acima de Ne = π² E I / (K L)²: a coluna é instável e B1 é infinito
+        Assert.True(Double.IsPositiveInfinity(CDbl(Belnetor.FUN_Msd_Final(100, 300, 10000, E, 1000, 1, 300))))
+    End Sub
+
+    <Fact>
     Public Sub Viga_Custom_Laminada_Com_Mesa_Semicompacta()
         'I laminado 40 x 30 x 1 x 1 cm, MR250, contida: alma compacta (38 < 106,3); mesa λ = 15 entre λp 10,7 e λr 28,1 (laminados): a FLM governa
         Belnetor.TabControl.SelectedTab = Belnetor.TabPage_VIGA

@@ -233,6 +233,9 @@ Public Class BelnetorTests
             Belnetor.ComboBox_TIPO_ACO.SelectedItem = Aco
             Assert.True(CDbl(Belnetor.TextBox_VIGA_FY.Text) > 0 AndAlso CDbl(Belnetor.TextBox_VIGA_FU.Text) >= CDbl(Belnetor.TextBox_VIGA_FY.Text), Aco)
         Next
+        'CFR 400: fy 250 MPa e fu 380 MPa
+        Belnetor.ComboBox_TIPO_ACO.SelectedItem = "CFR 400"
+        Assert.Equal("25", Belnetor.TextBox_VIGA_FY.Text)
     End Sub
 
     <Fact>

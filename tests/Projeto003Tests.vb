@@ -104,6 +104,13 @@ Public Class Projeto003Tests
     End Sub
 
     <Fact>
+    Public Sub Ct_Tem_Maximo_De_0_9()
+        'Cinco parafusos em X: Ct = 1 - 15 / 200 = 0,925 cai para 0,9
+        Cisalhamento("5", "1", "0", "Uniforme")
+        Assert.Equal(0.9 * (605 - 6.35 * 13), CDbl(Janela.Label_AREA_LIQUIDA_EFETIVA_RESULTADO.Text), 6)
+    End Sub
+
+    <Fact>
     Public Sub Duas_Linhas_Em_Y_Usam_O_Menor_Caminho()
         'Duas linhas a 25 mm: o menor dos caminhos 1 (n = 2, F1 = (25 - 13) t) e 2
         Dim F1 = (25 - 13) * 6.35

@@ -59,6 +59,9 @@ Public Class ProjetoTests
         Assert.Equal("41.5", Janela.TextBox_PILAR_FY.Text)
         Assert.Equal("52", Janela.TextBox_VIGA_FU.Text)
         Assert.Contains("(4) Tipo de Aço: AR415", Janela.RichTextBox_CALCULOS.Text)
+        'CFR 400: fy 250 MPa e fu 380 MPa
+        Janela.ComboBox_TIPO_ACO.SelectedItem = "CFR 400"
+        Assert.Equal("25", Janela.TextBox_ESCORA_FY.Text)
     End Sub
 
     <Fact>
@@ -179,6 +182,16 @@ Public Class ProjetoTests
     End Sub
 
     <Fact>
+    Public Sub Compressao_Com_Alma_Esbelta_Usa_A_Espessura_Da_Alma()
+        'VS h 100, tw 0,5, tf 1,5, Ag 140: h / tw = 200 passa de 1,49 (E/fy)^1/2; bef = 1,92 tw (E/fy)^1/2 (1 - 0,34 / 200 (E/fy)^1/2)
+        Janela.FUN_Nrd_Compressao(1, 100, 5, 100, "Perfil VS", 20000, 25, 140, 30, 1.5, 103, 0.5)
+        Dim Raiz = Math.Sqrt(20000 / 25)
+        Dim Bef = 1.92 * 0.5 * Raiz * (1 - 0.34 / 200 * Raiz)
+        Assert.Contains("Lambda AA = 200" & Environment.NewLine, Janela.RichTextBox_CALCULOS.Text)
+        Assert.Contains("Qa = " & Math.Round((140 - (100 - Bef) * 0.5) / 140, 2) & Environment.NewLine, Janela.RichTextBox_CALCULOS.Text)
+    End Sub
+
+    <Fact>
     Public Sub Calcular_Trelica_Da_A_Tracao_Do_Tirante_E_A_Compressao()
         'Duas linhas em Y: NPX e NPY diferentes têm de chegar à tração na ordem do tirante
         Tirante(Janela.TabPage_TIRANTE, "TIRANTE", 2)
@@ -243,6 +256,14 @@ Public Class ProjetoTests
         Manual.Button_CARREGAMENTOS.PerformClick()
         Assert.Equal({100.0, 200, 300, 400, 0.5}, {Janela.Ma, Janela.Mb, Janela.Mc, Janela.Mmax, Janela.Deslocamento_Maximo})
         Assert.Contains("Mmax = 4 KN.m", Janela.RichTextBox_CALCULOS.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Viga_De_Alma_Esbelta_Usa_O_Kpg_Do_Anexo_H()
+        'h / tw = 200 passa de 5,7 (E/fy)^1/2; ar = h tw / (bf tf) = 1,11; mesa compacta (b / 2t = 10): Mrd = Kpg W fy / ya1
+        Janela.tf = 1.5
+        Dim Kpg = 1 - 1.11 / (1200 + 300 * 1.11) * (200 - 5.7 * Math.Sqrt(20000 / 25))
+        Assert.Equal(Kpg * 5000 * 25 / 1.1, CDbl(Janela.FUN_Mrd(1, 20000, 25, 5000, 5500, 1.1, 100, 30, 0.5, "Perfil VS", 0, 0, 0, 0, 300, 5, 1000)), 6)
     End Sub
 
     <Fact>
