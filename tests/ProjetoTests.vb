@@ -44,7 +44,7 @@ Public Class ProjetoTests
         Assert.All(Janela.DataGridView_PERFIS.Rows.Cast(Of DataGridViewRow), Sub(Linha) Assert.Equal(Tipo, Linha.Cells(0).Value))
     End Sub
 
-    '=== Programa (issue 4) ===
+    '=== Programa ===
 
     <Fact>
     Public Sub Abre_Com_As_Abas()
@@ -394,7 +394,7 @@ Public Class ProjetoTests
         Assert.Equal("RESISTE AO ESFORÇO", Janela.Label_ESCORA_COMPRESSAO_VALIDACAO_RESULTADO.Text)
     End Sub
 
-    '=== Menus e botões (issue 5) ===
+    '=== Menus e botões ===
 
     <Fact>
     Public Sub Tipo_De_Perfil_Da_Trelica_Viga_E_Pilar_Filtra_A_Tabela()
