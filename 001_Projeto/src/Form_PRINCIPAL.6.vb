@@ -28,13 +28,13 @@ Partial Public Class Form_PRINCIPAL
         Dim Ht, rt, Lambda_Rot, Kpg As Double
 
         'AUXILIAR DE CALCULO
-        Dim Fmax As Double
+        Dim Cb As Double
 
-        ' Fmax holds Cb, built from the peak moment and three section moments. For uniform moment
+        ' Cb is built from the peak moment and three section moments. For uniform moment
         ' (all four equal to 100) it is 1250 / 1250 = 1.00. Rounding happens first, so Mrd uses
         ' the two-decimal value. All four moments at zero give 0 / 0, which is NaN for Double
         ' rather than an exception.
-        Fmax = Math.Round(12.5 * Mmax / (2.5 * Mmax + 3 * Ma + 4 * Mb + 3 * Mc), 2)
+        Cb = Math.Round(12.5 * Mmax / (2.5 * Mmax + 3 * Ma + 4 * Mb + 3 * Mc), 2)
 
         RichTextBox_CALCULOS.Text += Environment.NewLine
         RichTextBox_CALCULOS.Text += "======================================================" + Environment.NewLine
@@ -43,7 +43,7 @@ Partial Public Class Form_PRINCIPAL
         RichTextBox_CALCULOS.Text += Environment.NewLine
         RichTextBox_CALCULOS.Text += "Cb = (12.5 * Mmax) / (2.5 * Mmax + 3 * Ma + 4 * Mb + 3 * Mc)" + Environment.NewLine
         RichTextBox_CALCULOS.Text += Environment.NewLine
-        RichTextBox_CALCULOS.Text += "Cb = " & Fmax & Environment.NewLine
+        RichTextBox_CALCULOS.Text += "Cb = " & Cb & Environment.NewLine
 
         'DETERMINAR OS PARÂMETROS RESISTENTES ESTÁTICOS DO MATERIAL
         Ht = d - 2 * tf
@@ -83,7 +83,7 @@ Partial Public Class Form_PRINCIPAL
             RichTextBox_CALCULOS.Text += "Mrd = (Kpg * W * Fy) / ya1" + Environment.NewLine
         ElseIf (LambdaAux1 < Lambda_Rot And Lambda_Rot <= LambdaAux2) Then
             'TO SEMI_COMPACTADO
-            Mrd_FLT_ESB = (1 / ya1) * Fmax * Kpg * (1 - 0.3 * ((Lambda_Rot - LambdaAux1) / (LambdaAux2 - LambdaAux1))) * W * Fy
+            Mrd_FLT_ESB = (1 / ya1) * Cb * Kpg * (1 - 0.3 * ((Lambda_Rot - LambdaAux1) / (LambdaAux2 - LambdaAux1))) * W * Fy
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Se Lambda P < Lambda e Lambda <= Lambda R então:" + Environment.NewLine
@@ -105,7 +105,7 @@ Partial Public Class Form_PRINCIPAL
 
         ElseIf Lambda_Rot > LambdaAux2 Then
             'TO ESBELTA
-            Mrd_FLT_ESB = (1 / ya1) * (Fmax * Kpg * Math.PI ^ 2 * E * W) / (Lambda_Rot ^ 2)
+            Mrd_FLT_ESB = (1 / ya1) * (Cb * Kpg * Math.PI ^ 2 * E * W) / (Lambda_Rot ^ 2)
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Se Lambda > Lambda R então:" + Environment.NewLine

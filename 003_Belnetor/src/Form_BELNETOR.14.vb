@@ -12,9 +12,7 @@ Partial Public Class Form_BELNETOR
     ''' the values passed in. None of the parameters is assigned.
     ''' </summary>
     Public Function FUN_FLT_Esbelta(ByRef Mmax As Double, ByRef Ma As Double, ByRef Mb As Double, ByRef Mc As Double, ByRef bf As Double, ByRef tf As Double, ByRef tw As Double, ByRef Lb As Double, ByRef E As Double, ByRef Fy As Double, ByRef W As Double, ByRef ya1 As Double, ByRef ar As Double, ByRef d As Double, ByRef h As Double)
-        ' Despite its name, Kpg holds the design moment Mrd from here on. The plate-girder factor
-        ' is Krc, which the report prints under the label "Kpg".
-        Dim Kpg, Cb, lambda, ryt As Double
+        Dim Mrd, Cb, lambda, ryt As Double
 
         ' Cb is rounded to two decimals before it enters Mrd. With the quarter-point example (100,
         ' 60, 20, 20), Cb = 1250 / 570 = 2.19. With equal moments throughout, Cb = 1.0. All four
@@ -27,9 +25,9 @@ Partial Public Class Form_BELNETOR
         lambda = Lb / ryt
         Dim lambdaP As Double = 1.1 * Sqrt(E / Fy)
         Dim lambdaR As Double = PI * Sqrt(E / (0.7 * Fy))
-        ' Krc is computed once and used by every branch. When h/tw is below 5.7*Sqrt(E/Fy), Krc
+        ' Kpg is computed once and used by every branch. When h/tw is below 5.7*Sqrt(E/Fy), Kpg
         ' comes out above 1.
-        Dim Krc As Double = 1 - (ar / (1200 + (300 * ar))) * ((h / tw) - (5.7 * Sqrt(E / Fy)))
+        Dim Kpg As Double = 1 - (ar / (1200 + (300 * ar))) * ((h / tw) - (5.7 * Sqrt(E / Fy)))
         RichTextBox_CALCULOS.Text += Environment.NewLine
         RichTextBox_CALCULOS.Text += "======================================================" & Environment.NewLine
         RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -65,10 +63,10 @@ Partial Public Class Form_BELNETOR
         Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
         Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda P = " & Round(lambdaP, 2) & Environment.NewLine
 
-        ' If lambda is NaN, no branch matches, Kpg keeps its initial 0, and the function returns 0
+        ' If lambda is NaN, no branch matches, Mrd keeps its initial 0, and the function returns 0
         ' without writing any Mrd line.
         If lambda <= lambdaP Then
-            Kpg = Krc * W * Fy / ya1
+            Mrd = Kpg * W * Fy / ya1
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Se Lambda <= Lambda P então:" & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -78,18 +76,18 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text += Environment.NewLine
             ' Mrd is held in a unit 100 times smaller than the printed KN.m, hence the division by
             ' 100 before rounding.
-            RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
 
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Seção Compacta" & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
 
         ElseIf lambdaP < lambda And lambda <= lambdaR Then
             ' The reduction factor runs linearly from 1 at lambdaP to 0.7 at lambdaR. Cb
             ' multiplies it, so the result can exceed the compact-section value, which the check
             ' below handles.
-            Kpg = ((1 / ya1) * Cb * Krc * (1 - (0.3 * ((lambda - lambdaP) / (lambdaR - lambdaP)))) * W * Fy)
+            Mrd = ((1 / ya1) * Cb * Kpg * (1 - (0.3 * ((lambda - lambdaP) / (lambdaR - lambdaP)))) * W * Fy)
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Lambda R = PI * (E / (0.7 * Fy))^1/2" & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -101,44 +99,44 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Kpg = 1 - ar / (1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
-            RichTextBox_CALCULOS.Text += "Kpg = " & Round(Krc, 2) & Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Kpg = " & Round(Kpg, 2) & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Mrd = (1 / ya1) * Cb * Kpg * (1 - 0.3 * ((Lambda - Lambda P) / (Lambda R - Lambda P))) * W * Fy" & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
-            RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
 
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda R = " & Round(lambdaR, 2) & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Seção Semicompacta" & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text += "Kpg = " & Round(Krc, 2) & Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text += "Kpg = " & Round(Kpg, 2) & Environment.NewLine
 
             ' Exactly one of this test and the next one runs, so the summary receives a single Mrd
             ' line. The detailed report shows the uncapped value first and then the capped one.
-            If Kpg <= (Krc * W * Fy / ya1) Then
+            If Mrd <= (Kpg * W * Fy / ya1) Then
                 Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
             End If
 
 
-            If Kpg > (Krc * W * Fy / ya1) Then
-                Kpg = Krc * W * Fy / ya1
+            If Mrd > (Kpg * W * Fy / ya1) Then
+                Mrd = Kpg * W * Fy / ya1
                 RichTextBox_CALCULOS.Text += Environment.NewLine
                 RichTextBox_CALCULOS.Text += "Se Mrd > ((Kpg * W * Fy) / ya1) Então:" & Environment.NewLine
                 RichTextBox_CALCULOS.Text += Environment.NewLine
                 RichTextBox_CALCULOS.Text += "Mrd = (Kpg * W * Fy) / ya1" & Environment.NewLine
                 RichTextBox_CALCULOS.Text += Environment.NewLine
-                RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+                RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
 
                 Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
             End If
 
         ElseIf lambda > lambdaR Then
             ' At lambda = lambdaR, PI^2*E/lambdaR^2 equals 0.7*Fy, so this branch meets the middle
             ' branch's value there.
-            Kpg = ((1 / ya1) * (Cb * Krc * (PI ^ 2) * E * W) / (lambda ^ 2))
+            Mrd = ((1 / ya1) * (Cb * Kpg * (PI ^ 2) * E * W) / (lambda ^ 2))
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Lambda R = PI * (E / (0.7 * Fy))^1/2" & Environment.NewLine
@@ -151,41 +149,41 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Kpg = 1 - ar / (1200 + 300 * ar) * ((h / tw) - 5.7 * (E / Fy)^1/2)" & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
-            RichTextBox_CALCULOS.Text += "Kpg = " & Round(Krc, 2) & Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Kpg = " & Round(Kpg, 2) & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Mrd = (1 / ya1) * (Cb * Kpg * PI^2 * E * W) / Lambda^2)" & Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
-            RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
 
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda R = " & Round(lambdaR, 2) & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Seção Esbelta" & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text += "Kpg = " & Round(Krc, 2) & Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text += "Kpg = " & Round(Kpg, 2) & Environment.NewLine
 
-            If Kpg <= (Krc * W * Fy / ya1) Then
+            If Mrd <= (Kpg * W * Fy / ya1) Then
 
                 Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
             End If
-            If Kpg > (Krc * W * Fy / ya1) Then
-                Kpg = Krc * W * Fy / ya1
+            If Mrd > (Kpg * W * Fy / ya1) Then
+                Mrd = Kpg * W * Fy / ya1
                 RichTextBox_CALCULOS.Text += Environment.NewLine
                 RichTextBox_CALCULOS.Text += "Se Mrd > ((Kpg * W * Fy) / ya1) Então:" & Environment.NewLine
                 RichTextBox_CALCULOS.Text += Environment.NewLine
                 RichTextBox_CALCULOS.Text += "Mrd = (Kpg * W * Fy) / ya1" & Environment.NewLine
                 RichTextBox_CALCULOS.Text += Environment.NewLine
-                RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+                RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
 
                 Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Kpg / 100, 2) & "KN.m" & Environment.NewLine
+                Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " & Round(Mrd / 100, 2) & "KN.m" & Environment.NewLine
             End If
 
         End If
         ' The returned value is rounded in the internal unit, not in KN.m.
-        Kpg = Round(Kpg, 2)
-        Return Kpg
+        Mrd = Round(Mrd, 2)
+        Return Mrd
     End Function
 
 

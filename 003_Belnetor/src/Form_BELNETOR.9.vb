@@ -38,7 +38,7 @@ Partial Public Class Form_BELNETOR
         ' Holds the class label, and the branch below compares these exact strings, so a label
         ' must match in both places. If λ is NaN (h and tw both zero) none of the three tests sets
         ' it, and the empty value goes to the slender branch.
-        Dim Mmax1 As String = ""
+        Dim Classificacao As String = ""
         λ = h / tw
         λp = 3.76 * Math.Sqrt(E / Fy)
         λr = 5.7 * Math.Sqrt(E / Fy)
@@ -52,13 +52,13 @@ Partial Public Class Form_BELNETOR
         ' webs.
         MplFLA = FUN_FLA(E, Fy, W, ya1, h, bf, tw, Tipo, Z)
 
-        If λ <= λp Then Mmax1 = "Compacta"
-        If λp < λ And λ <= λr Then Mmax1 = "Semicompacta"
-        If λ > λr Then Mmax1 = "Esbelta"
+        If λ <= λp Then Classificacao = "Compacta"
+        If λp < λ And λ <= λr Then Classificacao = "Semicompacta"
+        If λ > λr Then Classificacao = "Esbelta"
 
         ' Compact and semicompact webs follow the same path here. Any difference between them lies
         ' in the values the called limit-state functions return.
-        If Mmax1 = "Compacta" Or Mmax1 = "Semicompacta" Then
+        If Classificacao = "Compacta" Or Classificacao = "Semicompacta" Then
 
             Dim MplFLM As Double
             ' tf and d are not parameters of this function, so they are read from the form fields.
