@@ -11,11 +11,11 @@ Partial Public Class Form_BELNETOR
     ''' </summary>
     Function FUN_Compressao(ByRef K As Double, ByRef L As Double, ByRef rmin As Double, ByRef h As Double, ByRef Tipo As String, ByRef E As Double, ByRef Fy As Double, ByRef Ag As Double, ByRef bf As Double, ByRef tf As Double, ByRef d As Double, ByRef tw As Double, ByRef Eixo As Integer)
 
-        Dim Lamb_mmax, Lamb, Qs, LambdaAA, LambdaAAIn, Fcr, Nrd As Double
+        Dim Lmax, Lamb, Q, Qa, Qs, Fcr, Nrd As Double
         ' The limit length comes from the slenderness cap of 200. For example, rmin = 2.5 cm and K
         ' = 1 give Lmax = 500 cm. It is rounded before the comparison with L, so the rounded value
         ' decides the branch.
-        Lamb_mmax = Math.Round(200 * rmin / K, 2)
+        Lmax = Math.Round(200 * rmin / K, 2)
 
         RichTextBox_CALCULOS.Text &= Environment.NewLine
         RichTextBox_CALCULOS.Text &= "Cálculo do Comprimento Limite (Lmax):" & Environment.NewLine
@@ -33,14 +33,14 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text &= "Lmax = (200 * ry) / Ky" & Environment.NewLine
         End If
         RichTextBox_CALCULOS.Text &= Environment.NewLine
-        RichTextBox_CALCULOS.Text &= "Lmax = " & Lamb_mmax & " cm" & Environment.NewLine
+        RichTextBox_CALCULOS.Text &= "Lmax = " & Lmax & " cm" & Environment.NewLine
 
         Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
         Form_RESUMO.RichTextBox_CALCULOS.Text &= "Comprimento Limite (Lmax):" & Environment.NewLine
         Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
-        Form_RESUMO.RichTextBox_CALCULOS.Text &= "Lmax = " & Lamb_mmax & " cm" & Environment.NewLine
+        Form_RESUMO.RichTextBox_CALCULOS.Text &= "Lmax = " & Lmax & " cm" & Environment.NewLine
 
-        If L <= Lamb_mmax Then
+        If L <= Lmax Then
 
             ' The slenderness is rounded to two decimals here, and that rounded value is what
             ' FUN_Flambagem_Global receives.
@@ -66,13 +66,13 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text &= "Indice de Esbeltez = " & Lamb & Environment.NewLine
 
-            ' The order is fixed. Each call appends its own section to the reports, Qs needs both
-            ' local results, Fcr needs Qs, and Nrd needs Fcr and Qs.
-            LambdaAA = FUN_Flambagem_Local_Alma(h, tw, Tipo, E, Fy, Ag)
-            LambdaAAIn = FUN_Flambagem_Local_Mesa(bf, tf, Tipo, E, Fy, d, tw, h)
-            Qs = FUN_Flambagem_Local(LambdaAA, LambdaAAIn)
-            Fcr = FUN_Flambagem_Global(Lamb, Fy, Qs, E)
-            Nrd = FUN_Nrd_Compressao(Fcr, Qs, Fy, Ag, ya1)
+            ' The order is fixed. Each call appends its own section to the reports, Q needs both
+            ' local results, Fcr needs Q, and Nrd needs Fcr and Q.
+            Qa = FUN_Flambagem_Local_Alma(h, tw, Tipo, E, Fy, Ag)
+            Qs = FUN_Flambagem_Local_Mesa(bf, tf, Tipo, E, Fy, d, tw, h)
+            Q = FUN_Flambagem_Local(Qa, Qs)
+            Fcr = FUN_Flambagem_Global(Lamb, Fy, Q, E)
+            Nrd = FUN_Nrd_Compressao(Fcr, Q, Fy, Ag, ya1)
 
             Return Nrd
         Else
@@ -93,7 +93,7 @@ Partial Public Class Form_BELNETOR
     ''' </summary>
     Function FUN_Flambagem_Local_Alma(ByRef h As Double, ByRef tw As Double, ByRef Tipo As String, ByRef E As Double, ByRef Fy As Double, ByRef Ag As Double)
 
-        Dim Bef, LambdaAAIn, Aef, QaIn, Qa As Double
+        Dim Bef, LambdaAA, Aef, LambdaAALimite, Qa As Double
 
         RichTextBox_CALCULOS.Text &= Environment.NewLine
         RichTextBox_CALCULOS.Text &= "======================================================" & Environment.NewLine
@@ -110,7 +110,7 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text &= "Flambagem Local da Alma - (Qa):" & Environment.NewLine
         End If
 
-        LambdaAAIn = h / tw
+        LambdaAA = h / tw
 
         ' Only this exact type string skips the width-to-thickness check and fixes Qa at 1.
         If Tipo = "Cantoneira Abas Iguais" Then
@@ -126,25 +126,25 @@ Partial Public Class Form_BELNETOR
         Else
 
             ' For example, E = 20000 and Fy = 25 give 1.49 * sqrt(800) = 42.14.
-            QaIn = 1.49 * Math.Sqrt(E / Fy)
+            LambdaAALimite = 1.49 * Math.Sqrt(E / Fy)
 
             RichTextBox_CALCULOS.Text &= Environment.NewLine
             RichTextBox_CALCULOS.Text &= "Para todos os perfis exceto cantoneira de abas iguais:" & Environment.NewLine
             RichTextBox_CALCULOS.Text &= Environment.NewLine
             RichTextBox_CALCULOS.Text &= "Lambda AA = h / tw" & Environment.NewLine
             RichTextBox_CALCULOS.Text &= Environment.NewLine
-            RichTextBox_CALCULOS.Text &= "Lambda AA = " & Math.Round(LambdaAAIn, 2) & Environment.NewLine
+            RichTextBox_CALCULOS.Text &= "Lambda AA = " & Math.Round(LambdaAA, 2) & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text &= "Lambda AA = " & Math.Round(LambdaAAIn, 2) & Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text &= "Lambda AA = " & Math.Round(LambdaAA, 2) & Environment.NewLine
 
             RichTextBox_CALCULOS.Text &= Environment.NewLine
             RichTextBox_CALCULOS.Text &= "Lambda AA Limite = 1.49 * (E / Fy)^1/2" & Environment.NewLine
             RichTextBox_CALCULOS.Text &= Environment.NewLine
-            RichTextBox_CALCULOS.Text &= "Lambda AA Limite = " & Math.Round(QaIn, 2) & Environment.NewLine
+            RichTextBox_CALCULOS.Text &= "Lambda AA Limite = " & Math.Round(LambdaAALimite, 2) & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text &= "Lambda AA Limite = " & Math.Round(QaIn, 2) & Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text &= "Lambda AA Limite = " & Math.Round(LambdaAALimite, 2) & Environment.NewLine
 
-            If LambdaAAIn <= QaIn Then
+            If LambdaAA <= LambdaAALimite Then
 
                 Qa = 1
                 RichTextBox_CALCULOS.Text &= Environment.NewLine
@@ -159,7 +159,7 @@ Partial Public Class Form_BELNETOR
                 ' This branch runs only when h/tw exceeds 1.49 * sqrt(E/Fy), so the bracket stays
                 ' above 1 - 0.34/1.49 ≈ 0.77 and Bef stays positive. For example, tw = 0.8,
                 ' sqrt(E/Fy) = 28.28 and Lambda AA = 50 give Bef ≈ 35.09 cm.
-                Bef = 1.92 * tw * Math.Sqrt(E / Fy) * (1 - (0.34 / LambdaAAIn) * Math.Sqrt(E / Fy))
+                Bef = 1.92 * tw * Math.Sqrt(E / Fy) * (1 - (0.34 / LambdaAA) * Math.Sqrt(E / Fy))
 
                 RichTextBox_CALCULOS.Text &= Environment.NewLine
                 RichTextBox_CALCULOS.Text &= "Se Lambda AA > Lambda AA limite então:" & Environment.NewLine

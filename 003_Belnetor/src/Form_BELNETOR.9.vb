@@ -47,10 +47,10 @@ Partial Public Class Form_BELNETOR
         Dim Mr As Double = W * Fy
         Dim Mrd As Double
 
-        Dim MplFLA As Double
+        Dim MrdFLA As Double
         ' Web local buckling is computed for every class before classification, including slender
         ' webs.
-        MplFLA = FUN_FLA(E, Fy, W, ya1, h, bf, tw, Tipo, Z)
+        MrdFLA = FUN_FLA(E, Fy, W, ya1, h, bf, tw, Tipo, Z)
 
         If λ <= λp Then Classificacao = "Compacta"
         If λp < λ And λ <= λr Then Classificacao = "Semicompacta"
@@ -60,23 +60,23 @@ Partial Public Class Form_BELNETOR
         ' in the values the called limit-state functions return.
         If Classificacao = "Compacta" Or Classificacao = "Semicompacta" Then
 
-            Dim MplFLM As Double
+            Dim MrdFLM As Double
             ' tf and d are not parameters of this function, so they are read from the form fields.
             ' Those fields must be set before FUN_Mrd runs, or FUN_FLM receives zeros.
-            MplFLM = FUN_FLM(E, Fy, W, ya1, tf, bf, tw, d, Tipo, Z, h)
+            MrdFLM = FUN_FLM(E, Fy, W, ya1, tf, bf, tw, d, Tipo, Z, h)
 
-            Dim MplFLT As Double
-            ' With lateral restraint (Contencao_Lateral = 1) MplFLT is never computed and stays 0.
+            Dim MrdFLT As Double
+            ' With lateral restraint (Contencao_Lateral = 1) MrdFLT is never computed and stays 0.
             ' That is why it is only compared in the unrestrained branch below.
             If Contencao_Lateral = 0 Then
-                MplFLT = FUN_FLT(Mmax, Ma, Mb, Mc, Lb, R, E, Fy, Iy, W, ya1, tf, bf, tw, d, Tipo, Z, h)
+                MrdFLT = FUN_FLT(Mmax, Ma, Mb, Mc, Lb, R, E, Fy, Iy, W, ya1, tf, bf, tw, d, Tipo, Z, h)
             End If
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "======================================================" + Environment.NewLine
             If Contencao_Lateral = 1 Then
-                If MplFLA <= MplFLM Then
-                    Mrd = MplFLA
+                If MrdFLA <= MrdFLM Then
+                    Mrd = MrdFLA
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLA" + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -90,7 +90,7 @@ Partial Public Class Form_BELNETOR
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                     Return Mrd
                 Else
-                    Mrd = MplFLM
+                    Mrd = MrdFLM
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -106,8 +106,8 @@ Partial Public Class Form_BELNETOR
 
                 ' A tie between FLA and another limit state goes to FLA because this test uses <=.
                 ' A tie between FLM and FLT after it goes to FLM.
-                If MplFLA <= MplFLM And MplFLA <= MplFLT Then
-                    Mrd = MplFLA
+                If MrdFLA <= MrdFLM And MrdFLA <= MrdFLT Then
+                    Mrd = MrdFLA
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLA." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -118,8 +118,8 @@ Partial Public Class Form_BELNETOR
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                     Return Mrd
-                ElseIf MplFLM < MplFLA And MplFLM <= MplFLT Then
-                    Mrd = MplFLM
+                ElseIf MrdFLM < MrdFLA And MrdFLM <= MrdFLT Then
+                    Mrd = MrdFLM
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -130,8 +130,8 @@ Partial Public Class Form_BELNETOR
                     Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                     Return Mrd
-                ElseIf MplFLT < MplFLA And MplFLT < MplFLM Then
-                    Mrd = MplFLT
+                ElseIf MrdFLT < MrdFLA And MrdFLT < MrdFLM Then
+                    Mrd = MrdFLT
                     RichTextBox_CALCULOS.Text += Environment.NewLine
                     RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLT." + Environment.NewLine
                     RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -211,20 +211,20 @@ Partial Public Class Form_BELNETOR
                     Form_RESUMO.RichTextBox_CALCULOS.Text += "Passou" + Environment.NewLine
 
 
-                    Dim MplFLMTracionada As Double
-                    MplFLMTracionada = FUN_Escoamento_Mesa_Tracionada(W, Fy, ya1)
+                    Dim MrdFLMTracionada As Double
+                    MrdFLMTracionada = FUN_Escoamento_Mesa_Tracionada(W, Fy, ya1)
 
-                    Dim MplFLMEsbelta As Double
+                    Dim MrdFLMEsbelta As Double
                     ' ar from the check above is passed in, so the area ratio also feeds the
                     ' slender flange resistance.
-                    MplFLMEsbelta = FUN_FLM_Esbelta(W, Fy, ya1, ar, tw, E, d, tf, h)
+                    MrdFLMEsbelta = FUN_FLM_Esbelta(W, Fy, ya1, ar, tw, E, d, tf, h)
 
-                    Dim MplFLTEsbelta As Double
+                    Dim MrdFLTEsbelta As Double
 
-                    ' As in the compact path, MplFLTEsbelta stays 0 under lateral restraint and is
+                    ' As in the compact path, MrdFLTEsbelta stays 0 under lateral restraint and is
                     ' only compared in the unrestrained branch.
                     If Contencao_Lateral = 0 Then
-                        MplFLTEsbelta = FUN_FLT_Esbelta(Mmax, Ma, Mb, Mc, bf, tf, tw, Lb, E, Fy, W, ya1, R, d, h)
+                        MrdFLTEsbelta = FUN_FLT_Esbelta(Mmax, Ma, Mb, Mc, bf, tf, tw, Lb, E, Fy, W, ya1, R, d, h)
                     End If
 
                     RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -232,8 +232,8 @@ Partial Public Class Form_BELNETOR
 
                     If Contencao_Lateral = 1 Then
 
-                        If MplFLMTracionada <= MplFLMEsbelta Then
-                            Mrd = MplFLMTracionada
+                        If MrdFLMTracionada <= MrdFLMEsbelta Then
+                            Mrd = MrdFLMTracionada
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Escoamento da Mesa Tracionada" + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -245,7 +245,7 @@ Partial Public Class Form_BELNETOR
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                             Return Mrd
                         Else
-                            Mrd = MplFLMEsbelta
+                            Mrd = MrdFLMEsbelta
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM Esbelta." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -262,8 +262,8 @@ Partial Public Class Form_BELNETOR
 
                         ' A tie between tension flange yielding and another state goes to tension
                         ' flange yielding. A later tie between FLM Esbelta and FLT Esbelta goes to FLM Esbelta.
-                        If MplFLMTracionada <= MplFLMEsbelta And MplFLMTracionada <= MplFLTEsbelta Then
-                            Mrd = MplFLMTracionada
+                        If MrdFLMTracionada <= MrdFLMEsbelta And MrdFLMTracionada <= MrdFLTEsbelta Then
+                            Mrd = MrdFLMTracionada
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Escoamento da Mesa Tracionada." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -274,8 +274,8 @@ Partial Public Class Form_BELNETOR
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                             Return Mrd
-                        ElseIf MplFLMEsbelta < MplFLMTracionada And MplFLMEsbelta <= MplFLTEsbelta Then
-                            Mrd = MplFLMEsbelta
+                        ElseIf MrdFLMEsbelta < MrdFLMTracionada And MrdFLMEsbelta <= MrdFLTEsbelta Then
+                            Mrd = MrdFLMEsbelta
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLM Esbelta." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -286,8 +286,8 @@ Partial Public Class Form_BELNETOR
                             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
                             Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd: " + CType(Math.Round((Mrd / 100.0), 2), String) + " KN.m" + Environment.NewLine
                             Return Mrd
-                        ElseIf MplFLTEsbelta < MplFLMTracionada And MplFLTEsbelta < MplFLMEsbelta Then
-                            Mrd = MplFLTEsbelta
+                        ElseIf MrdFLTEsbelta < MrdFLMTracionada And MrdFLTEsbelta < MrdFLMEsbelta Then
+                            Mrd = MrdFLTEsbelta
                             RichTextBox_CALCULOS.Text += Environment.NewLine
                             RichTextBox_CALCULOS.Text += "O Menor Momento Fletor Resistente de Cálculo é Para Estado Limite Ultimo FLT Esbelta." + Environment.NewLine
                             RichTextBox_CALCULOS.Text += Environment.NewLine
