@@ -44,15 +44,15 @@ Partial Public Class Form_PRINCIPAL
         Dim Nrd_Tração As Double
 
         Dim Nsd_Tração As Double
-        Dim tipo_A_B As Double
+        Dim D_Furo As Double
         Dim NPx, NPy As Integer
-        Dim dpx, dpy, dpb As Double
-        Dim fu, fy, d_parafuso As Double
+        Dim Fy, Fu, D_Parafuso As Double
+        Dim DPX, DPY, DPB As Double
 
         FUN_Verificacao_Dados_Entrada()
         ' The gate below tests the text boxes themselves, not the values these calls produce. A
         ' required input must appear in that condition to block the calculation.
-        FUN_Verificacao_Dados_Entrada_TIRANTE(Nsd_Tração, NPy, NPx, fu, fy, d_parafuso, dpy, dpx, dpb, tipo_A_B)
+        FUN_Verificacao_Dados_Entrada_TIRANTE(Nsd_Tração, NPy, NPx, DPX, DPY, DPB, Fu, Fy, D_Parafuso, D_Furo)
 
 
         ' And evaluates every operand, so all the IsNumeric calls run even after one has failed.
@@ -69,7 +69,7 @@ Partial Public Class Form_PRINCIPAL
             RichTextBox_CALCULOS.Text += "Inicio do Cálculo da Resistência à Tração:" & System.Environment.NewLine
 
             'CálCULO DA CAPACIDADE RESISTENTE DA BARRA TRACIONADA À TRAÇÃO
-            Nrd_Tração = FUN_Nrd_Tracao(Ag, tw, bf, tipo_A_B, NPx, NPy, Xg, fu, fy, d_parafuso, dpx, dpy, ya1, ya2, Cts)
+            Nrd_Tração = FUN_Nrd_Tracao(Ag, tw, bf, D_Furo, NPx, NPy, Xg, DPX, DPY, DPB, Fy, Fu, ya1, ya2, Cts)
 
             Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.Visible = True
             Label_TIRANTE_TRACAO_VALIDACAO_RESULTADO.Visible = True
@@ -96,8 +96,8 @@ Partial Public Class Form_PRINCIPAL
 
 
     ''' <summary>
-    ''' Strut check. It follows the same steps as the tension check, with the buckling length and
-    ''' bolt spacing passed into FUN_Nrd_Compressao.
+    ''' Strut check. It follows the same steps as the tension check, with K, L, E and Fy
+    ''' passed into FUN_Nrd_Compressao.
     ''' </summary>
     Public Sub Button_ESCORA_CALCULAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ESCORA_CALCULAR.Click
 
@@ -105,16 +105,16 @@ Partial Public Class Form_PRINCIPAL
 
         'VARIÁVEIS PARA CÁLCULO DO Nrd/Compressão
         'Características do perfil
-        Dim Lf As Double
-        Dim Ne As Double
-        Dim r_parafuso As Double
-        Dim Espaço_parafusos_X As Double
+        Dim K As Double
+        Dim L As Double
+        Dim Modulo_E As Double
+        Dim Fy As Double
 
         'Constantes dados entrada
         Dim Nsd_Compressao As Double
 
         FUN_Verificacao_Dados_Entrada()
-        FUN_Verificacao_Dados_Entrada_ESCORA(Nsd_Compressao, r_parafuso, Ne, Espaço_parafusos_X, Lf)
+        FUN_Verificacao_Dados_Entrada_ESCORA(Nsd_Compressao, Modulo_E, L, Fy, K)
 
         ' Unlike the tension checks, this gate does not require ListBox_COEFICIENTE_TENSAO, and
         ' Cts is not passed to the compression calculation.
@@ -130,7 +130,7 @@ Partial Public Class Form_PRINCIPAL
 
             ' Rmin, h, bf, tf, d, tw and Ag come from the form fields and are not read from the
             ' strut text boxes.
-            Nrd_Compressao = FUN_Nrd_Compressao(Lf, Ne, Rmin, h, Tipo, r_parafuso, Espaço_parafusos_X, Ag, bf, tf, d, tw)
+            Nrd_Compressao = FUN_Nrd_Compressao(K, L, Rmin, h, Tipo, Modulo_E, Fy, Ag, bf, tf, d, tw)
 
             Label_ESCORA_RESISTENCIA_COMPRESSAO_RESULTADO.Visible = True
             Label_ESCORA_COMPRESSAO_VALIDACAO_RESULTADO.Visible = True
@@ -165,24 +165,24 @@ Partial Public Class Form_PRINCIPAL
         'VARIÁVEIS PARA CÁLCULO DO Nrd/TRAÇÃO
 
         Dim Nsd_Tração As Double
-        Dim tipo_A_B As Double
+        Dim D_Furo As Double
         Dim NPx, NPy As Integer
-        Dim dpx, dpy, dpb As Double
-        Dim fu, fy, d_parafuso As Double
+        Dim Fy, Fu, D_Parafuso As Double
+        Dim DPX, DPY, DPB As Double
 
 
         'VARIÁVEIS PARA CÁLCULO DO Nrd/Compressao
         'Características do perfil
-        Dim Lf As Double
-        Dim Ne As Double
+        Dim K As Double
+        Dim L As Double
 
         'Constantes dados entrada
         Dim Nsd_Compressao As Double
-        Dim r_parafuso As Double
+        Dim Modulo_E As Double
 
         FUN_Verificacao_Dados_Entrada()
-        FUN_Verificacao_Dados_Entrada_TRELICA_TRACAO(Nsd_Tração, NPy, NPx, fu, fy, d_parafuso, dpy, dpx, dpb, tipo_A_B)
-        FUN_Verificacao_Dados_Entrada_TRELICA_COMPRESSAO(Nsd_Compressao, r_parafuso, Ne, Lf)
+        FUN_Verificacao_Dados_Entrada_TRELICA_TRACAO(Nsd_Tração, NPy, NPx, DPX, DPY, DPB, Fu, Fy, D_Parafuso, D_Furo)
+        FUN_Verificacao_Dados_Entrada_TRELICA_COMPRESSAO(Nsd_Compressao, Modulo_E, L, K)
 
         ' Tension and compression share one gate. A missing field on either side stops both
         ' results from being computed or updated.
@@ -194,7 +194,7 @@ Partial Public Class Form_PRINCIPAL
             RichTextBox_CALCULOS.Text += System.Environment.NewLine
             RichTextBox_CALCULOS.Text += "Inicio do Cálculo da Resistência à Tração:" & System.Environment.NewLine
 
-            Nrd_Tração = FUN_Nrd_Tracao(Ag, tw, bf, tipo_A_B, NPx, NPy, Xg, fu, fy, d_parafuso, dpx, dpy, ya1, ya2, Cts)
+            Nrd_Tração = FUN_Nrd_Tracao(Ag, tw, bf, D_Furo, NPx, NPy, Xg, DPX, DPY, DPB, Fy, Fu, ya1, ya2, Cts)
 
             'CÁLCULO DA CAPACIDADE RESISTENTE DA BARRA COMPRIMIDA A COMPRESSÃO
 
@@ -203,9 +203,7 @@ Partial Public Class Form_PRINCIPAL
             RichTextBox_CALCULOS.Text += System.Environment.NewLine
             RichTextBox_CALCULOS.Text += "Inicio do Cálculo da Resistencia à Compressão:" & System.Environment.NewLine
 
-            ' The truss compression call receives dpx in the position where the strut call passes
-            ' Espaço_parafusos_X.
-            Nrd_Compressao = FUN_Nrd_Compressao(Lf, Ne, Rmin, h, Tipo, r_parafuso, dpx, Ag, bf, tf, d, tw)
+            Nrd_Compressao = FUN_Nrd_Compressao(K, L, Rmin, h, Tipo, Modulo_E, Fy, Ag, bf, tf, d, tw)
 
             'VISIBILODADE PARA O VALOR CÁLCULADO DA TRAÇÃO
             Label_TRELICA_RESISTENCIA_TRACAO_RESULTADO.Visible = True
