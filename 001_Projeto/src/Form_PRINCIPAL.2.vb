@@ -256,35 +256,35 @@ Partial Public Class Form_PRINCIPAL
         'VARIÁVEIS PARA CÁLCULO DO MOMENTO RESISTENTE
 
         'Atribuir o coeficiente de dificuldade de instabilidade
-        Dim Lb As Double
-        Dim fu As Double
         Dim Modulo_E As Double
-        Dim fy As Double
-        Dim Cb As Double
-        Dim Cb_Entrada As Double
+        Dim Fy As Double
+        Dim Fu As Double
+        Dim Lb As Double
+        Dim Contencao_Lateral As Double
+        Dim a As Double
 
         FUN_Verificacao_Dados_Entrada()
-        FUN_Verificacao_Dados_Entrada_VIGA(Lb, fu, Modulo_E, fy, Cb_Entrada)
+        FUN_Verificacao_Dados_Entrada_VIGA(Modulo_E, Fy, Fu, Lb, a)
 
         ' This gate does not require the stress-coefficient list, which the tension and truss
         ' checks do.
         If Nome <> "" And ListBox_TIPO_ACOES.Text <> "" And IsNumeric(TextBox_VIGA_LB.Text) = True And IsNumeric(TextBox_VIGA_FU.Text) = True And IsNumeric(TextBox_VIGA_E.Text) = True And IsNumeric(TextBox_VIGA_FY.Text) = True Then
 
-            'Cb = 1 significa que não utilizaremos travamentos laterais.
+            'Contencao_Lateral = 1 significa que não utilizaremos travamentos laterais.
             'Para o coeficiente de impossibilidade de instabilidade
             If CheckBox_VIGA_CONTENCAO_LATERAL.Checked = True Then
-                ' Only the checkbox sets Cb here. The Cb_Entrada value read from the form goes to
+                ' Only the checkbox sets Contencao_Lateral here. The a value read from the form goes to
                 ' FUN_Cisalhamento, not to FUN_Mrd.
-                Cb = 1
+                Contencao_Lateral = 1
             Else
-                Cb = 0
+                Contencao_Lateral = 0
                 ' When the box is checked this read is skipped, and Ma, Mb, Mc, Mmax and
                 ' Deslocamento_Maximo are form fields, so FUN_Mrd receives whatever an earlier run
                 ' left in them.
                 FUN_Verificacao_Dados_Entrada_2(Ma, Mb, Mc, Mmax, Deslocamento_Maximo)
             End If
 
-            Mrd = FUN_Mrd(Cb, Lb, fu, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, fy, Ry, Iy)
+            Mrd = FUN_Mrd(Contencao_Lateral, Modulo_E, Fy, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy)
 
             Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Visible = True
             Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Visible = True
@@ -309,7 +309,7 @@ Partial Public Class Form_PRINCIPAL
 
         ' This call sits outside the input check above, so it runs on every click, even when the
         ' fields failed that check and no moment was computed.
-        FUN_Cisalhamento(h, tw, Lb, fu, Cb_Entrada, d, ya1)
+        FUN_Cisalhamento(h, tw, Modulo_E, Fy, a, d, ya1)
 
     End Sub
 

@@ -12,7 +12,7 @@ Partial Public Class Form_PRINCIPAL
     ''' and the rest) come from form fields, not from the text boxes. Fields never set are 0.
     ''' </summary>
     Public Sub Button_PILAR_CALCULAR_Click(sender As Object, e As EventArgs) Handles Button_PILAR_CALCULAR.Click
-        Dim Lb, Modulo_E, Contencao_Lateral, Cb, Fy, Lx, Ly As Double
+        Dim Lb, Modulo_E, Contencao_Lateral, Fy, Lx, Ly As Double
         ' Text is converted to Double implicitly with the current culture. Empty or non-numeric
         ' text shows a message and stops the click before any report line is written.
         If Not IsNumeric(TextBox_PILAR_LB.Text) Or Not IsNumeric(TextBox_PILAR_E.Text) Or Not IsNumeric(TextBox_PILAR_FY.Text) Or Not IsNumeric(TextBox_PILAR_LX.Text) Or Not IsNumeric(TextBox_PILAR_LY.Text) Then
@@ -25,9 +25,9 @@ Partial Public Class Form_PRINCIPAL
         Lx = TextBox_PILAR_LX.Text
         Ly = TextBox_PILAR_LY.Text
         If CheckBox_PILAR_CONTENCAO_LATERAL.Checked Then
-            Cb = 1
+            Contencao_Lateral = 1
         Else
-            Cb = 0
+            Contencao_Lateral = 0
         End If
 
         Dim Nrdx, Nrdy, Nrd As Double
@@ -62,7 +62,7 @@ Partial Public Class Form_PRINCIPAL
         ' Sub_Momento_Pilar call directly before the FUN_Mrd for the same axis so they run in
         ' matching pairs.
         Call Sub_Momento_Pilar(Msdx_Sup, Msdx_Inf, Lx)
-        MRdx = FUN_Mrd(Cb, Modulo_E, Fy, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy)
+        MRdx = FUN_Mrd(Contencao_Lateral, Modulo_E, Fy, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy)
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
         RichTextBox_CALCULOS.Text += "=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=X=" + System.Environment.NewLine
         RichTextBox_CALCULOS.Text += System.Environment.NewLine
@@ -72,7 +72,7 @@ Partial Public Class Form_PRINCIPAL
         Call Sub_Momento_Pilar(Msdy_Sup, Msdy_Inf, Ly)
         ' The y-axis check passes Wy and Zy. All other arguments, Ry and Iy for the lateral-torsional
         ' buckling among them, are the same as for the x axis.
-        MRdy = FUN_Mrd(Cb, Modulo_E, Fy, Wy, Zy, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy)
+        MRdy = FUN_Mrd(Contencao_Lateral, Modulo_E, Fy, Wy, Zy, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Iy)
         ' Each axis must pair its own inertia, effective length factor and length (Ix/Kx/Lx,
         ' Iy/Ky/Ly). Both axes use the same axial force.
         Msdx = FUN_Msd_Final(Msdx_Inf, Msdx_Sup, Nsd_Compressao, Modulo_E, Ix, Kx, Lx)

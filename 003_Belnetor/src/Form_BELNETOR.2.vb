@@ -16,18 +16,18 @@ Partial Public Class Form_BELNETOR
 
         FUN_Verificacao_Dados_Entrada()
 
-        Dim Fu As Double
-        Dim Fy As Double
+        Dim DPY As Double
+        Dim DPX As Double
         Dim NPX As Integer
         Dim NPY As Integer
-        Dim Ft_Sd As Double
-        Dim Ft_Rd As Double
-        Dim Diametro_Parafuso As Double
-        Dim Dp_B As Double
-        Dim Dp_X As Double
-        Dim Dp_Y As Double
+        Dim D_Parafuso As Double
+        Dim Carga_Tracao As Double
+        Dim D_Furo As Double
+        Dim Fy As Double
+        Dim DPB As Double
+        Dim Fu As Double
 
-        FUN_Verificacao_Dados_Entrada_TIRANTE(Ft_Rd, NPY, NPX, Fy, Fu, Dp_X, Dp_Y, Dp_B, Ft_Sd, Diametro_Parafuso)
+        FUN_Verificacao_Dados_Entrada_TIRANTE(Carga_Tracao, NPY, NPX, DPX, DPY, DPB, Fu, Fy, D_Parafuso, D_Furo)
 
         '==================================================
         ' Tração
@@ -50,16 +50,16 @@ Partial Public Class Form_BELNETOR
                     ' latest calculation.
                     Form_RESUMO.RichTextBox_CALCULOS.Text = "Inicio do Cálculo da Resistência à Tração:" & Environment.NewLine
 
-                    Dim RESISTENCIA_TRACAO As Double = FUN_Nrd_Tracao(Ag, tw, bf, Diametro_Parafuso, NPX, NPY, Xg, Fy, Fu, Dp_X, Dp_B, Dp_Y, ya1, ya2, Cts)
+                    Dim RESISTENCIA_TRACAO As Double = FUN_Nrd_Tracao(Ag, tw, bf, D_Furo, NPX, NPY, Xg, DPX, DPY, DPB, Fy, Fu, ya1, ya2, Cts)
                     Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.Visible = True
                     Label_TIRANTE_TRACAO_VALIDACAO_RESULTADO.Visible = True
                     ' The Double is shown unrounded in the current culture's format, so the
                     ' decimal separator may be a comma.
                     Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.Text = RESISTENCIA_TRACAO & " KN"
 
-                    ' A result equal to Ft_Rd counts as a pass. Only a value strictly below it is
+                    ' A result equal to Carga_Tracao counts as a pass. Only a value strictly below it is
                     ' marked red.
-                    If RESISTENCIA_TRACAO < Ft_Rd Then
+                    If RESISTENCIA_TRACAO < Carga_Tracao Then
 
                         Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.ForeColor = Color.Red
                         Label_TIRANTE_TRACAO_VALIDACAO_RESULTADO.ForeColor = Color.Red
@@ -92,15 +92,15 @@ Partial Public Class Form_BELNETOR
     Sub Button_ESCORA_CALCULAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ESCORA_CALCULAR.Click
 
         FUN_Verificacao_Dados_Entrada()
-        Dim Fu As Integer = 0
+        Dim Eixo As Integer = 0
 
-        Dim Fy As Double
+        Dim Modulo_E As Double
         Dim l As Double
         Dim Fsd As Double
-        Dim E_Elasticidade As Double
-        Dim Fcrd As Double
+        Dim Fy As Double
+        Dim K As Double
 
-        FUN_Verificacao_Dados_Entrada_ESCORA(Fsd, Fy, l, E_Elasticidade, Fcrd)
+        FUN_Verificacao_Dados_Entrada_ESCORA(Fsd, Modulo_E, l, Fy, K)
 
         '==================================================
         ' Compressão
@@ -115,7 +115,7 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text &= "Inicio do Cálculo da Resistencia à Compressão:" & Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text = "Inicio do Cálculo da Resistencia à Compressão:" & Environment.NewLine
 
-            Dim RESISTENCIA_COMPRESSAO As Double = FUN_Compressao(Fcrd, l, Rmin, h, Tipo, Fy, E_Elasticidade, Ag, bf, tf, d, tw, Fu)
+            Dim RESISTENCIA_COMPRESSAO As Double = FUN_Compressao(K, l, Rmin, h, Tipo, Modulo_E, Fy, Ag, bf, tf, d, tw, Eixo)
             Label_ESCORA_RESISTENCIA_COMPRESSAO_RESULTADO.Visible = True
             Label_ESCORA_COMPRESSAO_VALIDACAO_RESULTADO.Visible = True
             Label_ESCORA_RESISTENCIA_COMPRESSAO_RESULTADO.Text = RESISTENCIA_COMPRESSAO & " KN"

@@ -11,14 +11,14 @@ Partial Public Class Form_BELNETOR
     ''' click changes nothing visible.
     ''' </summary>
     Public Sub Button_TRELICA_CALCULAR_Click(sender As Object, e As EventArgs) Handles Button_TRELICA_CALCULAR.Click
-        Dim Modulo_E, D_Parafuso, E_Tracao, Dpb, Dpx, Dpy As Double
+        Dim Modulo_E, D_Furo, D_Parafuso, Dpb, Dpx, Dpy As Double
         Dim Indice As Integer = 0
         FUN_Verificacao_Dados_Entrada()
         Dim Fu, Fy, Coef_K, Comprimento_L As Double
         Dim Npx, Npy As Integer
         Dim Resistencia_Compressao, Resistencia_Tracao, Carga_Compressao, Carga_Tracao As Double
 
-        FUN_Verificacao_Dados_Entrada_TRELICA_TRACAO(Carga_Tracao, Npy, Npx, Dpx, Dpy, Dpb, Fu, Fy, E_Tracao, D_Parafuso)
+        FUN_Verificacao_Dados_Entrada_TRELICA_TRACAO(Carga_Tracao, Npy, Npx, Dpx, Dpy, Dpb, Fu, Fy, D_Parafuso, D_Furo)
         FUN_Verificacao_Dados_Entrada_TRELICA_COMPRESSAO(Carga_Compressao, Modulo_E, Comprimento_L, Coef_K)
 
         ' VB's And does not short-circuit, so every IsNumeric test runs. The inputs are re-checked
@@ -35,7 +35,7 @@ Partial Public Class Form_BELNETOR
                 ' Assigned, not appended, so each run restarts the summary window. The main log
                 ' keeps growing across runs.
                 My.Forms.Form_RESUMO.RichTextBox_CALCULOS.Text = "Resistência à Tração:" & Environment.NewLine
-                Resistencia_Tracao = CDbl(FUN_Nrd_Tracao(Ag, tw, bf, D_Parafuso, Npx, Npy, Xg, Dpx, Dpy, Dpb, Fy, Fu, ya1, ya2, Cts))
+                Resistencia_Tracao = CDbl(FUN_Nrd_Tracao(Ag, tw, bf, D_Furo, Npx, Npy, Xg, Dpx, Dpy, Dpb, Fy, Fu, ya1, ya2, Cts))
 
                 RichTextBox_CALCULOS.Text &= Environment.NewLine
                 RichTextBox_CALCULOS.Text &= "======================================================" & Environment.NewLine
@@ -87,14 +87,14 @@ Partial Public Class Form_BELNETOR
     ''' Beam check: moment and shear strength are compared with Msd_VIGA and Vsd_VIGA.
     ''' </summary>
     Public Sub Button_VIGA_CALCULAR_Click(sender As Object, e As EventArgs) Handles Button_VIGA_CALCULAR.Click
-        Dim Fy, Fator_Cisalhamento, Contencao_Lateral, Fu, Modulo_E, Lb, Momento_Resistente As Double
+        Dim Modulo_E, a, Contencao_Lateral, Fu, Fy, Lb, Momento_Resistente As Double
         ' Msd and Vsd are copied before the validation routines run. The comparisons below use
         ' these copies, while the summary prints the fields.
         Dim Msd As Double = Msd_VIGA
         Dim Cortante_Resistente As Double
         Dim Vsd As Double = Vsd_VIGA
         FUN_Verificacao_Dados_Entrada()
-        FUN_Verificacao_Dados_Entrada_VIGA(Fy, Modulo_E, Fu, Lb, Fator_Cisalhamento)
+        FUN_Verificacao_Dados_Entrada_VIGA(Modulo_E, Fy, Fu, Lb, a)
 
         ' This guard does not require a stress coefficient, unlike the truss guard.
         If Nome <> "" And ListBox_TIPO_ACOES.Text <> "" And IsNumeric(TextBox_VIGA_LB.Text) And IsNumeric(TextBox_VIGA_FU.Text) And IsNumeric(TextBox_VIGA_E.Text) And IsNumeric(TextBox_VIGA_FY.Text) Then
@@ -122,11 +122,11 @@ Partial Public Class Form_BELNETOR
             ' shown as 250 kN.m.
             My.Forms.Form_RESUMO.RichTextBox_CALCULOS.Text &= "Msd = " & Math.Round(Msd_VIGA / 100, 2) & " KN.m" & Environment.NewLine
 
-            Momento_Resistente = CDbl(FUN_Mrd(Contencao_Lateral, Fy, Modulo_E, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Ix, Iy))
+            Momento_Resistente = CDbl(FUN_Mrd(Contencao_Lateral, Modulo_E, Fy, Wx, Zx, ya1, h, bf, tw, Tipo, Mmax, Ma, Mb, Mc, Lb, Ry, Ix, Iy))
 
             My.Forms.Form_RESUMO.RichTextBox_CALCULOS.Text &= Environment.NewLine
             My.Forms.Form_RESUMO.RichTextBox_CALCULOS.Text &= "======================================================" & Environment.NewLine
-            Cortante_Resistente = CDbl(FUN_Cisalhamento(h, tw, Fy, Modulo_E, Fator_Cisalhamento, d, ya1))
+            Cortante_Resistente = CDbl(FUN_Cisalhamento(h, tw, Modulo_E, Fy, a, d, ya1))
 
             Label_VIGA_MOMENTO_RESISTENTE_RESULTADO.Visible = True
             Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Visible = True
