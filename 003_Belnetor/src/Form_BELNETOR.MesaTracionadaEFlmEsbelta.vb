@@ -27,7 +27,7 @@ Partial Public Class Form_BELNETOR
 
         ' Mrd is rounded to 2 decimals in the units of W*Fy before it is returned. FUN_FLM_Esbelta
         ' does not round its result.
-        Mrd = CDbl(System.Math.Round(((W * Fy) / ya1), 2))
+        Mrd = System.Math.Round(((W * Fy) / ya1), 2)
         RichTextBox_CALCULOS.Text += Environment.NewLine
         RichTextBox_CALCULOS.Text += "======================================================" + Environment.NewLine
         RichTextBox_CALCULOS.Text += Environment.NewLine
@@ -37,11 +37,11 @@ Partial Public Class Form_BELNETOR
         RichTextBox_CALCULOS.Text += Environment.NewLine
         ' Only the displayed value is divided by 100; the "KN.m" label assumes W*Fy is in kN.cm. W
         ' = 1000, Fy = 25 and ya1 = 1.1 give Mrd = 22727.27 returned and 227.27 KN.m shown.
-        RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+        RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
         Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
         Form_RESUMO.RichTextBox_CALCULOS.Text += "Momento Fletor Resistente de Cálculo Para Estado Limite Ultimo Escoamento Mesa Tracionada (ANEXO H)" + Environment.NewLine
         Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-        Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+        Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
 
         Return Mrd
 
@@ -98,18 +98,18 @@ Partial Public Class Form_BELNETOR
         ' VERIFICAR O ESTADO DA SEÇÃO TRANSVERSAL
         '----------------------------------------------------------------------
 
-        Lamb = CDbl(bf / (2 * tf))
+        Lamb = bf / (2 * tf)
         ' With E = 20000 and Fy = 25, LambP = 0.38*28.28, about 10.75. With Kc = 0.40, LambR =
         ' 0.95*(0.40*20000/17.5)^1/2, about 20.31.
-        LambP = CDbl(0.38 * Math.Sqrt(E / Fy))
+        LambP = 0.38 * Math.Sqrt(E / Fy)
         ' With E = 20000 and Fy = 25, 5.7*(E/Fy)^1/2 is about 161.2. With ar = 1 and h/tw = 200,
         ' Kpg = 1 - (1/1500)*38.8, about 0.974. All three branches multiply by Kpg.
-        Kpg = CDbl(1 - ((ar / (1200 + (300 * ar))) * (((h / tw) - (5.7 * Math.Sqrt(E / Fy))))))
+        Kpg = 1 - ((ar / (1200 + (300 * ar))) * (((h / tw) - (5.7 * Math.Sqrt(E / Fy)))))
 
         ' Kc is rounded to 2 decimals before it is held to 0.35..0.76. h/tw = 100 gives 0.40. h/tw
         ' = 20 gives 0.89, which is cut to 0.76. h/tw = 150 gives 0.33, which is raised to 0.35.
         ' tw = 0 makes h/tw infinite and Kc 0, so Kc becomes 0.35.
-        Kc = CDbl(Math.Round((4 / Math.Sqrt(h / tw)), 2))
+        Kc = Math.Round((4 / Math.Sqrt(h / tw)), 2)
         If (Kc < 0.35) Then
             Kc = 0.35
         ElseIf (Kc > 0.76) Then
@@ -118,13 +118,13 @@ Partial Public Class Form_BELNETOR
         ' LambR must be known before the branch test that follows. The semicompact and slender
         ' branches recompute Kc and LambR with the same formulas only to log each step, so a
         ' change here has to be repeated there.
-        LambR = CDbl(0.95 * Math.Sqrt((Kc * E) / (0.7 * Fy)))
+        LambR = 0.95 * Math.Sqrt((Kc * E) / (0.7 * Fy))
         '----------------------------------------------------------------------
         If (Lamb <= LambP) Then
             ' Seção Compacta
 
 
-            Mrd = CDbl(Kpg * W * Fy / ya1)
+            Mrd = Kpg * W * Fy / ya1
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             ' Every branch writes Lambda and Lambda P first. Only the semicompact and slender
@@ -147,7 +147,7 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Mrd = (Kpg * W * Fy) / ya1" + Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
-            RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
 
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda = " + CStr(Math.Round(Lamb, 2)) + Environment.NewLine
@@ -158,7 +158,7 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Kpg = " + CStr(Math.Round(Kpg, 2)) + Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
             '----------------------------------------------------------------------
         ElseIf ((LambP < Lamb) And (Lamb <= LambR)) Then
             ' Seção Semicompacta
@@ -177,7 +177,7 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda P = " + CStr(Math.Round(LambP, 2)) + Environment.NewLine
 
             ' Anexo F
-            Kc = CDbl(Math.Round((4 / Math.Sqrt(h / tw)), 2))
+            Kc = Math.Round((4 / Math.Sqrt(h / tw)), 2)
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Kc = 4 / (h / tw)^1/2" + Environment.NewLine
@@ -202,13 +202,13 @@ Partial Public Class Form_BELNETOR
                 Form_RESUMO.RichTextBox_CALCULOS.Text += "Kc Maximo = " + CStr(Kc) + Environment.NewLine
             End If
 
-            LambR = CDbl(0.95 * Math.Sqrt((Kc * E) / (0.7 * Fy)))
+            LambR = 0.95 * Math.Sqrt((Kc * E) / (0.7 * Fy))
 
             ' Mrd drops linearly from Kpg*W*Fy/ya1 at Lamb = LambP to 0.7 of that at Lamb = LambR.
             ' This branch is reached only when LambP < Lamb <= LambR, so LambR - LambP is positive
             ' here. With LambP = 10.75, LambR = 20.31 and Lamb = 15.53, the factor is 1 - 0.3*0.5
             ' = 0.85.
-            Mrd = CDbl(((1 / ya1) * Kpg) * (1 - (0.3 * ((Lamb - LambP) / (LambR - LambP)))) * W * Fy)
+            Mrd = ((1 / ya1) * Kpg) * (1 - (0.3 * ((Lamb - LambP) / (LambR - LambP)))) * W * Fy
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Lambda R = 0.95 * ((Kc * E) / (0.7 * Fy))^1/2" + Environment.NewLine
@@ -225,7 +225,7 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Mrd = (1 / ya1) * Kpg * (1 - 0.3 * ((Lambda - Lambda P) / (Lambda R - Lambda_P))) * W * Fy" + Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
-            RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
 
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda R = " + CStr(Math.Round(LambR, 2)) + Environment.NewLine
@@ -234,7 +234,7 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Seção Semicompacta" + Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
             '----------------------------------------------------------------------
         ElseIf (Lamb > LambR) Then
             ' Seção Esbelta
@@ -253,7 +253,7 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda P = " + CStr(Math.Round(LambP, 2)) + Environment.NewLine
 
             ' Anexo F
-            Kc = CDbl(Math.Round((4 / Math.Sqrt(h / tw)), 2))
+            Kc = Math.Round((4 / Math.Sqrt(h / tw)), 2)
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Kc = 4 / (h / tw)^1/2" + Environment.NewLine
@@ -278,11 +278,11 @@ Partial Public Class Form_BELNETOR
                 Form_RESUMO.RichTextBox_CALCULOS.Text += "Kc Maximo = " + CStr(Kc) + Environment.NewLine
             End If
 
-            LambR = CDbl(0.95 * Math.Sqrt((Kc * E) / (0.7 * Fy)))
+            LambR = 0.95 * Math.Sqrt((Kc * E) / (0.7 * Fy))
 
             ' This is elastic buckling. At Lamb = LambR it gives 0.9*0.7/0.95^2, about 0.698 of
             ' Kpg*W*Fy/ya1, so it meets the semicompact curve almost without a step.
-            Mrd = CDbl((1 / ya1) * (0.9 * Kpg * E * Kc * W) / (Lamb ^ 2))
+            Mrd = (1 / ya1) * (0.9 * Kpg * E * Kc * W) / (Lamb ^ 2)
 
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Lambda R = 0.95 * ((Kc * E) / (0.7 * Fy))^1/2" + Environment.NewLine
@@ -299,7 +299,7 @@ Partial Public Class Form_BELNETOR
             RichTextBox_CALCULOS.Text += Environment.NewLine
             RichTextBox_CALCULOS.Text += "Mrd = 1 / ya1 * (0.9 * Kpg * E * Kc * W) / Lambda^2" + Environment.NewLine
             RichTextBox_CALCULOS.Text += Environment.NewLine
-            RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+            RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
 
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Lambda R = " + CStr(Math.Round(LambR, 2)) + Environment.NewLine
@@ -308,7 +308,7 @@ Partial Public Class Form_BELNETOR
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += "Seção Esbelta" + Environment.NewLine
             Form_RESUMO.RichTextBox_CALCULOS.Text += Environment.NewLine
-            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(CDbl(Math.Round((Mrd / 100), 2))) + " KN.m" + Environment.NewLine
+            Form_RESUMO.RichTextBox_CALCULOS.Text += "Mrd = " + CStr(Math.Round((Mrd / 100), 2)) + " KN.m" + Environment.NewLine
         End If
 
         Return Mrd
