@@ -204,29 +204,29 @@ Public Class Janela
 
         'Análise de Tensões Cisalhantes
         '================================================================================================================================================================
-        Dim V_B1 As Double
-        Dim V_B2 As Double
-        Dim V_C1 As Double
-        Dim V_C2 As Double
-        Dim V_F1 As Double
-        Dim V_F2 As Double
-        Dim V_G1 As Double
-        Dim V_G2 As Double
-        Dim V_H1 As Double
-        Dim V_H2 As Double
+        Dim Var_Area_Bruta_Cisalhada_1 As Double
+        Dim Var_Area_Bruta_Cisalhada_2 As Double
+        Dim Var_Area_Liquida_Cisalhada_1 As Double
+        Dim Var_Area_Liquida_Cisalhada_2 As Double
+        Dim Var_Area_Liquida_Tracionada_1 As Double
+        Dim Var_Area_Liquida_Tracionada_2 As Double
+        Dim Var_Bloco_1 As Double
+        Dim Var_Bloco_2 As Double
+        Dim Var_Ruptura_Bloco_1 As Double
+        Dim Var_Ruptura_Bloco_2 As Double
 
-        Dim V_I As Double
-        Dim V_N As Integer
+        Dim Var_Escoamento_Bloco As Double
+        Dim Var_Numero_Planos As Integer
         '================================================================================================================================================================
 
         'Musgo (Para basicamente qualquer coisa)
 
         If (Var_Numero_Parafuso_Y <= 1) Then
-            ' V_N is 1 for a single line in Y and 2 for any greater count. It multiplies only the
-            ' B1 and C1 areas.
-            V_N = 1
+            ' Var_Numero_Planos is 1 for a single line in Y and 2 for any greater count. It multiplies
+            ' only the shear areas of path 1.
+            Var_Numero_Planos = 1
         Else
-            V_N = 2
+            Var_Numero_Planos = 2
         End If
 
         '================================================================================================================================================================
@@ -234,26 +234,26 @@ Public Class Janela
         '  1	 2	 3
         '==}
 
-        V_B1 = V_N * ((Var_Numero_Parafuso_X - 1) * Var_Distancia_Parafuso_X + Var_Distancia_Parafuso_Borda) * Var_Espessura
+        Var_Area_Bruta_Cisalhada_1 = Var_Numero_Planos * ((Var_Numero_Parafuso_X - 1) * Var_Distancia_Parafuso_X + Var_Distancia_Parafuso_Borda) * Var_Espessura
 
         ' The end bolt counts as half a hole, hence nx - 0.5. Example: 3 bolts with a 13 mm hole
         ' remove 2.5 * 13 = 32.5 mm per line.
-        V_C1 = V_B1 - V_N * (Var_Numero_Parafuso_X - 0.5) * Var_Diamentro_Furo * Var_Espessura
+        Var_Area_Liquida_Cisalhada_1 = Var_Area_Bruta_Cisalhada_1 - Var_Numero_Planos * (Var_Numero_Parafuso_X - 0.5) * Var_Diamentro_Furo * Var_Espessura
 
         ' With one line in Y this term is 0.
-        V_F1 = (Var_Numero_Parafuso_Y - 1) * (Var_Distancia_Parafuso_Y - Var_Diamentro_Furo) * Var_Espessura
+        Var_Area_Liquida_Tracionada_1 = (Var_Numero_Parafuso_Y - 1) * (Var_Distancia_Parafuso_Y - Var_Diamentro_Furo) * Var_Espessura
 
         ' Var_Coeficiente_Tensao is checked above, so a tension item has been chosen here.
-        V_H1 = (((Var_Tensao_Ruptura_Aco) / Var_ya2) * ((0.6 * V_C1) + (Var_Coeficiente_Tensao * (V_F1))) / 1000)
+        Var_Ruptura_Bloco_1 = (((Var_Tensao_Ruptura_Aco) / Var_ya2) * ((0.6 * Var_Area_Liquida_Cisalhada_1) + (Var_Coeficiente_Tensao * (Var_Area_Liquida_Tracionada_1))) / 1000)
 
-        V_I = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * V_B1) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * V_F1)) / 1000
+        Var_Escoamento_Bloco = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * Var_Area_Bruta_Cisalhada_1) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * Var_Area_Liquida_Tracionada_1)) / 1000
 
-        ' The smaller of V_H1 and V_I governs path 1.
-        If (V_H1 <= V_I) Then
-            V_G1 = V_H1
+        ' The smaller of Var_Ruptura_Bloco_1 and Var_Escoamento_Bloco governs path 1.
+        If (Var_Ruptura_Bloco_1 <= Var_Escoamento_Bloco) Then
+            Var_Bloco_1 = Var_Ruptura_Bloco_1
         Else
 
-            V_G1 = V_I
+            Var_Bloco_1 = Var_Escoamento_Bloco
         End If
 
         '================================================================================================================================================================
@@ -261,21 +261,21 @@ Public Class Janela
         '  1	 2
         '==
 
-        V_B2 = ((Var_Numero_Parafuso_X - 1) * Var_Distancia_Parafuso_X + Var_Distancia_Parafuso_Borda) * Var_Espessura
+        Var_Area_Bruta_Cisalhada_2 = ((Var_Numero_Parafuso_X - 1) * Var_Distancia_Parafuso_X + Var_Distancia_Parafuso_Borda) * Var_Espessura
 
-        V_C2 = V_B2 - ((Var_Numero_Parafuso_X - 0.5) * Var_Diamentro_Furo * Var_Espessura)
+        Var_Area_Liquida_Cisalhada_2 = Var_Area_Bruta_Cisalhada_2 - ((Var_Numero_Parafuso_X - 0.5) * Var_Diamentro_Furo * Var_Espessura)
 
-        V_F2 = ((Var_Numero_Parafuso_Y - 1) * Var_Distancia_Parafuso_Y + ((Var_Largura - Var_Distancia_Parafuso_Y) / 2) - (((Var_Numero_Parafuso_Y) - 0.5) * Var_Diamentro_Furo)) * Var_Espessura
+        Var_Area_Liquida_Tracionada_2 = ((Var_Numero_Parafuso_Y - 1) * Var_Distancia_Parafuso_Y + ((Var_Largura - Var_Distancia_Parafuso_Y) / 2) - (((Var_Numero_Parafuso_Y) - 0.5) * Var_Diamentro_Furo)) * Var_Espessura
 
-        V_H2 = (((Var_Tensao_Ruptura_Aco) / Var_ya2) * ((0.6 * V_C2) + (Var_Coeficiente_Tensao * (V_F2))) / 1000)
+        Var_Ruptura_Bloco_2 = (((Var_Tensao_Ruptura_Aco) / Var_ya2) * ((0.6 * Var_Area_Liquida_Cisalhada_2) + (Var_Coeficiente_Tensao * (Var_Area_Liquida_Tracionada_2))) / 1000)
 
-        V_I = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * V_B2) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * V_F2)) / 1000
+        Var_Escoamento_Bloco = (1 / Var_ya2) * ((0.6 * (Var_Tensao_Escoamento_Aco) * Var_Area_Bruta_Cisalhada_2) + (Var_Coeficiente_Tensao * (Var_Tensao_Ruptura_Aco) * Var_Area_Liquida_Tracionada_2)) / 1000
 
-        If (V_H2 <= V_I) Then
-            V_G2 = V_H2
+        If (Var_Ruptura_Bloco_2 <= Var_Escoamento_Bloco) Then
+            Var_Bloco_2 = Var_Ruptura_Bloco_2
         Else
 
-            V_G2 = V_I
+            Var_Bloco_2 = Var_Escoamento_Bloco
         End If
 
         '================================================================================================================================================================
@@ -283,17 +283,17 @@ Public Class Janela
         If (Var_Numero_Parafuso_Y > 1) Then
 
             ' With two or more lines in Y, the smaller of the two paths governs.
-            If (V_G1 <= V_G2) Then
-                Var_Cisalhamento_Bloco = V_G1
+            If (Var_Bloco_1 <= Var_Bloco_2) Then
+                Var_Cisalhamento_Bloco = Var_Bloco_1
 
             Else
-                Var_Cisalhamento_Bloco = V_G2
+                Var_Cisalhamento_Bloco = Var_Bloco_2
 
             End If
 
         Else
             ' With a single line in Y, only path 2 is reported.
-            Var_Cisalhamento_Bloco = V_G2
+            Var_Cisalhamento_Bloco = Var_Bloco_2
 
 
         End If
