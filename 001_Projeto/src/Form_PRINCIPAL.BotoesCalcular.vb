@@ -273,8 +273,8 @@ Partial Public Class Form_PRINCIPAL
             'Contencao_Lateral = 1 significa que não utilizaremos travamentos laterais.
             'Para o coeficiente de impossibilidade de instabilidade
             If CheckBox_VIGA_CONTENCAO_LATERAL.Checked = True Then
-                ' Only the checkbox sets Contencao_Lateral here. The a value read from the form goes to
-                ' FUN_Cisalhamento, not to FUN_Mrd.
+                ' Only the checkbox sets Contencao_Lateral here. The a value read from the form goes
+                ' to FUN_Cisalhamento, not to FUN_Mrd.
                 Contencao_Lateral = 1
             Else
                 Contencao_Lateral = 0

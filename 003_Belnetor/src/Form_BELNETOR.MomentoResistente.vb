@@ -261,7 +261,8 @@ Partial Public Class Form_BELNETOR
                     ElseIf Contencao_Lateral = 0 Then
 
                         ' A tie between tension flange yielding and another state goes to tension
-                        ' flange yielding. A later tie between FLM Esbelta and FLT Esbelta goes to FLM Esbelta.
+                        ' flange yielding. A later tie between FLM Esbelta and FLT Esbelta goes to
+                        ' FLM Esbelta.
                         If MrdFLMTracionada <= MrdFLMEsbelta And MrdFLMTracionada <= MrdFLTEsbelta Then
                             Mrd = MrdFLMTracionada
                             RichTextBox_CALCULOS.Text += Environment.NewLine

@@ -24,10 +24,11 @@ Partial Public Class Form_BELNETOR
 
         ' The inputs are parsed using the current culture. Empty or non-numeric text shows a
         ' message and stops the click before any result is shown.
-        If Not Double.TryParse(TextBox_PILAR_LB.Text, Lb) OrElse Not Double.TryParse(TextBox_PILAR_E.Text, Modulo_E) OrElse Not Double.TryParse(TextBox_PILAR_FY.Text, Fy) Then
-            MessageBox.Show("Preencha comprimento, módulo E e Fy com valores numéricos válidos.")
+        If Not IsNumeric(TextBox_PILAR_LB.Text) Or Not IsNumeric(TextBox_PILAR_E.Text) Or Not IsNumeric(TextBox_PILAR_FY.Text) Then
+            MsgBox("Preencha comprimento, módulo E e Fy com valores numéricos válidos.")
             Exit Sub
         End If
+        Lb = CDbl(TextBox_PILAR_LB.Text)
 
         ' Effective buckling lengths are the input length scaled by the per-axis factor. For
         ' example, Lb = 300 and Kx = 0.8 give Lx = 240. Kx and Ky must be set on this form before

@@ -57,8 +57,8 @@ Partial Public Class Form_BELNETOR
                     ' decimal separator may be a comma.
                     Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.Text = RESISTENCIA_TRACAO & " KN"
 
-                    ' A result equal to Carga_Tracao counts as a pass. Only a value strictly below it is
-                    ' marked red.
+                    ' A result equal to Carga_Tracao counts as a pass. Only a value strictly below it
+                    ' is marked red.
                     If RESISTENCIA_TRACAO < Carga_Tracao Then
 
                         Label_TIRANTE_RESISTENCIA_TRACAO_RESULTADO.ForeColor = Color.Red
