@@ -353,6 +353,14 @@ Public Class BelnetorCalculoTests
         Assert.Equal(Math.Round(Mcr / 1.1 / 100, 2), Valor(Belnetor.Label_VIGA_MOMENTO_RESISTENTE_RESULTADO), 6)
         Assert.Contains("Viga Longa", Global.Belnetor.My.MyProject.Forms.Form_RESUMO.RichTextBox_CALCULOS.Text)
         Assert.Equal("NÃO RESISTE AO ESFORÇO", Belnetor.Label_VIGA_MOMENTO_VALIDACAO_RESULTADO.Text)
+        'Alma esbelta (h / tw = 200, ar = h tw / (bf tf) = 1,11, ry 5): a FLT do anexo H usa o Kpg de ar, com rt da mesa e de um terço da alma
+        Belnetor.tf = 1.5 : Belnetor.d = 103
+        Dim Kpg = 1 - 1.11 / (1200 + 300 * 1.11) * (200 - 5.7 * Math.Sqrt(E / 25))
+        Dim Rt = Math.Sqrt((30 ^ 3 * 1.5 + 0.5 ^ 3 * 100 / 3) / (12 * (1.5 * 30 + 0.5 * 100 / 3)))
+        Dim Lp = 1.1 * Math.Sqrt(E / 25), Lr = Math.PI * Math.Sqrt(E / (0.7 * 25))
+        Dim Mrd As Double
+        Assert.Empty(Dialogs.Fechando(Sub() Mrd = CDbl(Belnetor.FUN_Mrd(0, E, 25, 5000, 5500, 1.1, 100, 30, 0.5, "Perfil VS", 10, 10, 10, 10, 600, 5, 1000, 1000))))
+        Assert.Equal(Math.Round(Kpg * (1 - 0.3 * (600 / Rt - Lp) / (Lr - Lp)) * 5000 * 25 / 1.1, 2), Mrd, 6)
     End Sub
 
     <Fact>

@@ -30,7 +30,7 @@ Public Class BelnetorDadosTests
     'Os campos da seção que Exportar Dados escreve, como texto
     Private Function Secao() As String()
         With Belnetor
-            Return {.Tipo, .Nome, .Massa, .Ag, .d, .bf, .tw, .h, .Ix, .Wx, .Zx, .Rx, .Iy, .Wy, .Zy, .Xg, .Yg}.Select(Function(Valor) CStr(Valor)).ToArray()
+            Return {.Tipo, .Nome, .Massa, .Ag, .d, .bf, .tw, .h, .Ix, .Wx, .Zx, .Rx, .Iy, .Wy, .Zy, .Ry, .Rmin, .Xg, .Yg}.Select(Function(Valor) CStr(Valor)).ToArray()
         End With
     End Function
 
@@ -59,6 +59,7 @@ Public Class BelnetorDadosTests
 
         Dim Linhas = File.ReadAllLines(Arquivo)
         Assert.Contains("B3" & vbTab & "203x203x71,6", Linhas)
+        Assert.Contains("A17" & vbTab & "Ry (cm)", Linhas)
         Assert.Contains("A21" & vbTab & "Nsd (KN)", Linhas)
         Assert.Contains("B21" & vbTab & "120", Linhas)
         Assert.DoesNotContain(Linhas, Function(Linha) Linha.StartsWith("A25"))

@@ -66,6 +66,9 @@ Public Class Projeto003Tests
         Dim H2 = 400 / 1.35 * (0.6 * C2 + 0.5 * F2) / 1000
         Dim I2 = (0.6 * 250 * B2 + 0.5 * 400 * F2) / 1.35 / 1000
         Assert.Equal(Math.Min(H2, I2), CDbl(Janela.Label_CISALHAMENTO_BLOCO_RESULTADO.Text), 6)
+        'Uma caixa vazia para o cálculo com uma mensagem
+        Janela.TextBox_DIAMETRO_PARAFUSO.Text = ""
+        Assert.Equal({"Preencha os dados de entrada com valores numéricos."}, Dialogs.Fechando(Sub() Janela.Button_CALCULAR.PerformClick()))
     End Sub
 
     Private Function Cisalhamento(ByVal NPX As String, ByVal NPY As String, ByVal DistY As String, ByVal Tensao As String) As Double

@@ -264,6 +264,12 @@ Public Class ProjetoTests
         Janela.tf = 1.5
         Dim Kpg = 1 - 1.11 / (1200 + 300 * 1.11) * (200 - 5.7 * Math.Sqrt(20000 / 25))
         Assert.Equal(Kpg * 5000 * 25 / 1.1, CDbl(Janela.FUN_Mrd(1, 20000, 25, 5000, 5500, 1.1, 100, 30, 0.5, "Perfil VS", 0, 0, 0, 0, 300, 5, 1000)), 6)
+        'Sem contenção lateral governa a FLT do anexo H: rt da mesa e de um terço da alma, λ = Lb / rt entre λp e λr, Cb = 1
+        Janela.d = 103
+        Dim Rt = Math.Sqrt((30 ^ 3 * 1.5 + 0.5 ^ 3 * 100 / 3) / (12 * (1.5 * 30 + 0.5 * 100 / 3)))
+        Dim Lp = 1.1 * Math.Sqrt(20000 / 25), Lr = Math.PI * Math.Sqrt(20000 / (0.7 * 25))
+        Dim FLT = Kpg * (1 - 0.3 * (300 / Rt - Lp) / (Lr - Lp)) * 5000 * 25 / 1.1
+        Assert.Equal(Math.Round(FLT, 2), CDbl(Janela.FUN_Mrd(0, 20000, 25, 5000, 5500, 1.1, 100, 30, 0.5, "Perfil VS", 10, 10, 10, 10, 300, 5, 1000)), 6)
     End Sub
 
     <Fact>

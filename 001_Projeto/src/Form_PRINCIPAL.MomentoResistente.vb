@@ -150,8 +150,8 @@ Partial Public Class Form_PRINCIPAL
         Dim Kc As Double
         Dim Mcr As Double
         Dim Cb As Double
-        ' FLT_Mrd has no initial value, so it is 0 on every path that does not reach the FLT
-        ' branch (Contencao_Lateral = 1 or the annex path).
+        ' FLT_Mrd has no initial value, so it is 0 on every path that does not reach an FLT
+        ' check (Contencao_Lateral = 1, or an annex profile rejected by its ar or h / tw limit).
         Dim FLT_Mrd As Double
 
         ' Only non-slender webs take the FLM and FLT path; a slender web goes to the annex H block
@@ -783,8 +783,8 @@ Partial Public Class Form_PRINCIPAL
                         Me.RichTextBox_CALCULOS.Text &= "Mrd = " & Math.Round(FLM_Mrd / 100, 2) & " KN.m" & System.Environment.NewLine
                     End If
 
-                    ' The annex path only computes and reports Cb. No FLT check runs here, so
-                    ' FLT_Mrd stays 0.
+                    ' Without continuous bracing the annex path reports Cb and takes FLT_Mrd from
+                    ' the annex H lateral-torsional buckling check.
                     If Contencao_Lateral = 0 Then
                         'Cálculo do Cb:
                         Cb = Math.Round(((12.5 * (Mmax)) / (2.5 * Mmax + 3 * Ma + 4 * Mb + 3 * Mc)), 2)
@@ -799,6 +799,8 @@ Partial Public Class Form_PRINCIPAL
                         Me.RichTextBox_CALCULOS.Text &= "Cb = (12.5 * Mmax) / (2.5 * Mmax + 3 * Ma + 4 * Mb + 3 * Mc)" & System.Environment.NewLine
                         Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine()
                         Me.RichTextBox_CALCULOS.Text &= "Cb = " & Cb & System.Environment.NewLine
+
+                        FLT_Mrd = FUN_FLT_Esbelta(Mmax, Ma, Mb, Mc, bf, tf, tw, Lb, E, Fy, W, ya1, ar, d)
                     End If
                 Else
                     Me.RichTextBox_CALCULOS.Text &= System.Environment.NewLine

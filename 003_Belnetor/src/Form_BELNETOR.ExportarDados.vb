@@ -40,11 +40,11 @@ Partial Public Class Form_BELNETOR
         oWorkSheet.Range("A17").Value = "Ry (cm)"
         oWorkSheet.Range("A18").Value = "Rmin (cm)"
 
-        oWorkSheet.Range("A17").Value = "Xg (cm)"
-        oWorkSheet.Range("A18").Value = "Yg (cm)"
+        oWorkSheet.Range("C17").Value = "Xg (cm)"
+        oWorkSheet.Range("C18").Value = "Yg (cm)"
 
-        ' Column B holds the values for the labels in column A on the same row, so a row added or
-        ' moved here must also be added or moved there.
+        ' Column B holds the values for the labels in column A on the same row, and column D
+        ' those for column C, so a row added or moved here must also be added or moved there.
         oWorkSheet.Range("B2").Value = Me.Tipo
         oWorkSheet.Range("B3").Value = Me.Nome
         oWorkSheet.Range("B4").Value = Me.Massa
@@ -63,8 +63,8 @@ Partial Public Class Form_BELNETOR
         oWorkSheet.Range("B17").Value = Me.Ry
         oWorkSheet.Range("B18").Value = Me.Rmin
 
-        oWorkSheet.Range("B17").Value = Me.Xg
-        oWorkSheet.Range("B18").Value = Me.Yg
+        oWorkSheet.Range("D17").Value = Me.Xg
+        oWorkSheet.Range("D18").Value = Me.Yg
 
         ' Row 20 is written for every tab. The tab blocks below start at row 21.
         oWorkSheet.Range("A20").Value = "Combinação de Ações"

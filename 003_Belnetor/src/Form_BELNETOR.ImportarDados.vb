@@ -21,9 +21,13 @@ Partial Public Class Form_BELNETOR
             oWorkSheet = oExcel.Workbooks.Open(IMPORTAR_DADOS.FileName).Worksheets(1)
 
             ' Rows 2 to 18 hold the section: the first word of each label in column A is the name
-            ' of the field that takes the value in column B, such as Ag for "Ag (cm2)".
+            ' of the field that takes the value in column B, such as Ag for "Ag (cm2)". Xg and Yg
+            ' stand beside Ry and Rmin, in columns C and D of rows 17 and 18.
             For Linha As Integer = 2 To 18
                 CallByName(Me, Split(oWorkSheet.Range("A" & Linha).Value, " ")(0), CallType.Let, oWorkSheet.Range("B" & Linha).Value)
+            Next
+            For Linha As Integer = 17 To 18
+                CallByName(Me, Split(oWorkSheet.Range("C" & Linha).Value, " ")(0), CallType.Let, oWorkSheet.Range("D" & Linha).Value)
             Next
             SUB_Mostra_Valores_Textbox()
             ' Row 20 holds the load combination.

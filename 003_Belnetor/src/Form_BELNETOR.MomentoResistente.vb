@@ -224,7 +224,7 @@ Partial Public Class Form_BELNETOR
                     ' As in the compact path, MrdFLTEsbelta stays 0 under lateral restraint and is
                     ' only compared in the unrestrained branch.
                     If Contencao_Lateral = 0 Then
-                        MrdFLTEsbelta = FUN_FLT_Esbelta(Mmax, Ma, Mb, Mc, bf, tf, tw, Lb, E, Fy, W, ya1, R, d, h)
+                        MrdFLTEsbelta = FUN_FLT_Esbelta(Mmax, Ma, Mb, Mc, bf, tf, tw, Lb, E, Fy, W, ya1, ar, d, h)
                     End If
 
                     RichTextBox_CALCULOS.Text += Environment.NewLine

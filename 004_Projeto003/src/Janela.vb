@@ -160,6 +160,13 @@ Public Class Janela
             Exit Sub
         End If
 
+        For Each Caixa As TextBox In {TextBox_DIAMETRO_PARAFUSO, TextBox_NPX, TextBox_NPY, TextBox_DISTANCIA_PARAFUSO_X, TextBox_DISTANCIA_PARAFUSO_Y, TextBox_DISTANCIA_PARAFUSO_BORDA, TextBox_TENSAO_RUPTURA_ACO, TextBox_TENSAO_ESCOAMENTO_ACO}
+            If Not IsNumeric(Caixa.Text) Then
+                MsgBox("Preencha os dados de entrada com valores numéricos.")
+                Exit Sub
+            End If
+        Next
+
         'Diâmetro do parafuso e furo
         Var_Diamentro_Parafuso = TextBox_DIAMETRO_PARAFUSO.Text
         ' Example: the default 9.5 mm bolt gives a 13 mm hole.
@@ -167,8 +174,7 @@ Public Class Janela
 
         'Número de parafusos
         Var_Numero_Parafuso_X = TextBox_NPX.Text
-        ' Text that is not numeric throws InvalidCastException here. For the Integer fields a
-        ' decimal entry is rounded.
+        ' For the Integer fields a decimal entry is rounded.
         Var_Numero_Parafuso_Y = TextBox_NPY.Text
 
         'Distâncias entre parafusos
